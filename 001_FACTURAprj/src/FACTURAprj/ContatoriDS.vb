@@ -1,0 +1,5 @@
+Namespace FACTURAprj
+Partial Class ContatoriDS
+
+End Class
+End Namespace

@@ -1,0 +1,579 @@
+Namespace FACTURAprj
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class IvaFRM
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim AliqIvaLabel As System.Windows.Forms.Label
+        Dim DescrIvaLabel As System.Windows.Forms.Label
+        Dim CodIvaLabel As System.Windows.Forms.Label
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(IvaFRM))
+        Me.TbPanelImg = New DevExpress.Utils.ImageCollection(Me.components)
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.BtnClose = New DevExpress.XtraEditors.SimpleButton()
+        Me.BtnMin = New DevExpress.XtraEditors.SimpleButton()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.DS = New FACTURAprj.IvaDS()
+        Me.BS = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TA = New FACTURAprj.IvaDSTableAdapters.IvaTableAdapter()
+        Me.DataPanel = New System.Windows.Forms.Panel()
+        Me.AliqIvaSpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.DescrIvaTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CodIvaTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DataNavImg = New System.Windows.Forms.ImageList(Me.components)
+        Me.DataNav = New DevExpress.XtraEditors.DataNavigator()
+        Me.BarMng = New Syncfusion.Windows.Forms.Tools.ToolStripEx()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.BtnToggle = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
+        Me.BtnEdit = New System.Windows.Forms.ToolStripButton()
+        Me.BtnNew = New System.Windows.Forms.ToolStripButton()
+        Me.BtnDel = New System.Windows.Forms.ToolStripButton()
+        Me.LbSpace = New System.Windows.Forms.ToolStripLabel()
+        Me.BtnSave = New System.Windows.Forms.ToolStripButton()
+        Me.BtnUndo = New System.Windows.Forms.ToolStripButton()
+        Me.LbSpace1 = New System.Windows.Forms.ToolStripLabel()
+        Me.BtnPreview = New System.Windows.Forms.ToolStripButton()
+        Me.DataList = New DevExpress.XtraGrid.GridControl()
+        Me.BandedGridView1 = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridView()
+        Me.GridBand1 = New DevExpress.XtraGrid.Views.BandedGrid.GridBand()
+        Me.colIDiva = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+        Me.colCodIva = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+        Me.colDescrIva = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+        Me.colAliqIva = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+        AliqIvaLabel = New System.Windows.Forms.Label()
+        DescrIvaLabel = New System.Windows.Forms.Label()
+        CodIvaLabel = New System.Windows.Forms.Label()
+        CType(Me.TbPanelImg, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BS, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.DataPanel.SuspendLayout()
+        CType(Me.AliqIvaSpinEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DescrIvaTextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CodIvaTextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BarMng.SuspendLayout()
+        CType(Me.DataList, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BandedGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'AliqIvaLabel
+        '
+        AliqIvaLabel.AutoSize = True
+        AliqIvaLabel.Location = New System.Drawing.Point(58, 106)
+        AliqIvaLabel.Name = "AliqIvaLabel"
+        AliqIvaLabel.Size = New System.Drawing.Size(65, 13)
+        AliqIvaLabel.TabIndex = 4
+        AliqIvaLabel.Text = "Aliquota (%):"
+        '
+        'DescrIvaLabel
+        '
+        DescrIvaLabel.AutoSize = True
+        DescrIvaLabel.Location = New System.Drawing.Point(58, 80)
+        DescrIvaLabel.Name = "DescrIvaLabel"
+        DescrIvaLabel.Size = New System.Drawing.Size(65, 13)
+        DescrIvaLabel.TabIndex = 2
+        DescrIvaLabel.Text = "Descrizione:"
+        '
+        'CodIvaLabel
+        '
+        CodIvaLabel.AutoSize = True
+        CodIvaLabel.Location = New System.Drawing.Point(80, 54)
+        CodIvaLabel.Name = "CodIvaLabel"
+        CodIvaLabel.Size = New System.Drawing.Size(43, 13)
+        CodIvaLabel.TabIndex = 0
+        CodIvaLabel.Text = "Codice:"
+        '
+        'TbPanelImg
+        '
+        Me.TbPanelImg.ImageSize = New System.Drawing.Size(34, 18)
+        Me.TbPanelImg.ImageStream = CType(resources.GetObject("TbPanelImg.ImageStream"), DevExpress.Utils.ImageCollectionStreamer)
+        Me.TbPanelImg.Images.SetKeyName(0, "Close16A.png")
+        Me.TbPanelImg.Images.SetKeyName(1, "Minus16A.png")
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(30, Byte), Integer), CType(CType(62, Byte), Integer))
+        Me.Panel1.Controls.Add(Me.BtnClose)
+        Me.Panel1.Controls.Add(Me.BtnMin)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.PictureBox1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(949, 44)
+        Me.Panel1.TabIndex = 168
+        '
+        'BtnClose
+        '
+        Me.BtnClose.AllowFocus = False
+        Me.BtnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnClose.ImageIndex = 0
+        Me.BtnClose.ImageList = Me.TbPanelImg
+        Me.BtnClose.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.BtnClose.Location = New System.Drawing.Point(468, 6)
+        Me.BtnClose.Margin = New System.Windows.Forms.Padding(0)
+        Me.BtnClose.Name = "BtnClose"
+        Me.BtnClose.Size = New System.Drawing.Size(34, 18)
+        Me.BtnClose.TabIndex = 129
+        '
+        'BtnMin
+        '
+        Me.BtnMin.AllowFocus = False
+        Me.BtnMin.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnMin.ImageIndex = 1
+        Me.BtnMin.ImageList = Me.TbPanelImg
+        Me.BtnMin.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.BtnMin.Location = New System.Drawing.Point(423, 6)
+        Me.BtnMin.Margin = New System.Windows.Forms.Padding(0)
+        Me.BtnMin.Name = "BtnMin"
+        Me.BtnMin.Size = New System.Drawing.Size(34, 18)
+        Me.BtnMin.TabIndex = 128
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(21, Byte), Integer), CType(CType(175, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Label1.Location = New System.Drawing.Point(62, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(102, 18)
+        Me.Label1.TabIndex = 123
+        Me.Label1.Text = "Tabella IVA"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(12, 9)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(27, 26)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 3
+        Me.PictureBox1.TabStop = False
+        '
+        'DS
+        '
+        Me.DS.DataSetName = "IvaDS"
+        Me.DS.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BS
+        '
+        Me.BS.DataMember = "Iva"
+        Me.BS.DataSource = Me.DS
+        '
+        'TA
+        '
+        Me.TA.ClearBeforeFill = True
+        '
+        'DataPanel
+        '
+        Me.DataPanel.BackColor = System.Drawing.Color.White
+        Me.DataPanel.Controls.Add(AliqIvaLabel)
+        Me.DataPanel.Controls.Add(Me.AliqIvaSpinEdit)
+        Me.DataPanel.Controls.Add(DescrIvaLabel)
+        Me.DataPanel.Controls.Add(Me.DescrIvaTextEdit)
+        Me.DataPanel.Controls.Add(CodIvaLabel)
+        Me.DataPanel.Controls.Add(Me.CodIvaTextEdit)
+        Me.DataPanel.Location = New System.Drawing.Point(109, 151)
+        Me.DataPanel.Name = "DataPanel"
+        Me.DataPanel.Size = New System.Drawing.Size(345, 178)
+        Me.DataPanel.TabIndex = 178
+        Me.DataPanel.Visible = False
+        '
+        'AliqIvaSpinEdit
+        '
+        Me.AliqIvaSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BS, "AliqIva", True))
+        Me.AliqIvaSpinEdit.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.AliqIvaSpinEdit.Location = New System.Drawing.Point(129, 103)
+        Me.AliqIvaSpinEdit.Name = "AliqIvaSpinEdit"
+        Me.AliqIvaSpinEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.AliqIvaSpinEdit.Properties.DisplayFormat.FormatString = "N1"
+        Me.AliqIvaSpinEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.AliqIvaSpinEdit.Properties.EditFormat.FormatString = "N1"
+        Me.AliqIvaSpinEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.AliqIvaSpinEdit.Properties.Increment = New Decimal(New Integer() {5, 0, 0, 65536})
+        Me.AliqIvaSpinEdit.Size = New System.Drawing.Size(62, 20)
+        Me.AliqIvaSpinEdit.TabIndex = 2
+        '
+        'DescrIvaTextEdit
+        '
+        Me.DescrIvaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BS, "DescrIva", True))
+        Me.DescrIvaTextEdit.Location = New System.Drawing.Point(129, 77)
+        Me.DescrIvaTextEdit.Name = "DescrIvaTextEdit"
+        Me.DescrIvaTextEdit.Properties.MaxLength = 25
+        Me.DescrIvaTextEdit.Size = New System.Drawing.Size(150, 20)
+        Me.DescrIvaTextEdit.TabIndex = 1
+        '
+        'CodIvaTextEdit
+        '
+        Me.CodIvaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BS, "CodIva", True))
+        Me.CodIvaTextEdit.Location = New System.Drawing.Point(129, 51)
+        Me.CodIvaTextEdit.Name = "CodIvaTextEdit"
+        Me.CodIvaTextEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.CodIvaTextEdit.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.CodIvaTextEdit.Properties.MaxLength = 5
+        Me.CodIvaTextEdit.Size = New System.Drawing.Size(48, 20)
+        Me.CodIvaTextEdit.TabIndex = 0
+        '
+        'DataNavImg
+        '
+        Me.DataNavImg.ImageStream = CType(resources.GetObject("DataNavImg.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.DataNavImg.TransparentColor = System.Drawing.Color.Transparent
+        Me.DataNavImg.Images.SetKeyName(0, "FirstS.png")
+        Me.DataNavImg.Images.SetKeyName(1, "LastS.png")
+        Me.DataNavImg.Images.SetKeyName(2, "NextS.png")
+        Me.DataNavImg.Images.SetKeyName(3, "PrevS.png")
+        '
+        'DataNav
+        '
+        Me.DataNav.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.DataNav.Appearance.BackColor = System.Drawing.Color.White
+        Me.DataNav.Appearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(21, Byte), Integer), CType(CType(175, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.DataNav.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DataNav.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.DataNav.Appearance.Options.UseBackColor = True
+        Me.DataNav.Appearance.Options.UseBorderColor = True
+        Me.DataNav.Appearance.Options.UseFont = True
+        Me.DataNav.Appearance.Options.UseForeColor = True
+        Me.DataNav.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.DataNav.Buttons.Append.Hint = "Nuovo record"
+        Me.DataNav.Buttons.Append.Visible = False
+        Me.DataNav.Buttons.CancelEdit.Visible = False
+        Me.DataNav.Buttons.EndEdit.Visible = False
+        Me.DataNav.Buttons.First.ImageIndex = 0
+        Me.DataNav.Buttons.ImageList = Me.DataNavImg
+        Me.DataNav.Buttons.Last.ImageIndex = 1
+        Me.DataNav.Buttons.Next.ImageIndex = 2
+        Me.DataNav.Buttons.NextPage.Visible = False
+        Me.DataNav.Buttons.Prev.ImageIndex = 3
+        Me.DataNav.Buttons.PrevPage.Visible = False
+        Me.DataNav.Buttons.Remove.Visible = False
+        Me.DataNav.DataSource = Me.BS
+        Me.DataNav.Location = New System.Drawing.Point(49, 511)
+        Me.DataNav.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.DataNav.Name = "DataNav"
+        Me.DataNav.Size = New System.Drawing.Size(183, 32)
+        Me.DataNav.TabIndex = 189
+        Me.DataNav.Text = "DataNavigator1"
+        Me.DataNav.TextLocation = DevExpress.XtraEditors.NavigatorButtonsTextLocation.[End]
+        Me.DataNav.TextStringFormat = "Rec. {0} di {1}"
+        '
+        'BarMng
+        '
+        Me.BarMng.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarMng.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.BarMng.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.BarMng.Image = Nothing
+        Me.BarMng.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.BarMng.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.BtnToggle, Me.ToolStripLabel2, Me.BtnEdit, Me.BtnNew, Me.BtnDel, Me.LbSpace, Me.BtnSave, Me.BtnUndo, Me.LbSpace1, Me.BtnPreview})
+        Me.BarMng.LauncherStyle = Syncfusion.Windows.Forms.Tools.LauncherStyle.Excel12
+        Me.BarMng.Location = New System.Drawing.Point(0, 44)
+        Me.BarMng.Name = "BarMng"
+        Me.BarMng.Office12Mode = False
+        Me.BarMng.ShowCaption = False
+        Me.BarMng.ShowLauncher = False
+        Me.BarMng.Size = New System.Drawing.Size(949, 47)
+        Me.BarMng.TabIndex = 190
+        Me.BarMng.Text = "TB"
+        Me.BarMng.VisualStyle = Syncfusion.Windows.Forms.Tools.ToolStripExStyle.Office2010
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.ToolStripLabel1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripLabel1.Enabled = False
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(16, 44)
+        Me.ToolStripLabel1.Text = "  "
+        '
+        'BtnToggle
+        '
+        Me.BtnToggle.Image = CType(resources.GetObject("BtnToggle.Image"), System.Drawing.Image)
+        Me.BtnToggle.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnToggle.Name = "BtnToggle"
+        Me.BtnToggle.Size = New System.Drawing.Size(63, 44)
+        Me.BtnToggle.Text = "Dettaglio"
+        Me.BtnToggle.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.ToolStripLabel2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripLabel2.Enabled = False
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Size = New System.Drawing.Size(16, 44)
+        Me.ToolStripLabel2.Text = "  "
+        '
+        'BtnEdit
+        '
+        Me.BtnEdit.Image = CType(resources.GetObject("BtnEdit.Image"), System.Drawing.Image)
+        Me.BtnEdit.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BtnEdit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnEdit.Name = "BtnEdit"
+        Me.BtnEdit.Size = New System.Drawing.Size(60, 44)
+        Me.BtnEdit.Text = "Modifica"
+        Me.BtnEdit.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'BtnNew
+        '
+        Me.BtnNew.Image = CType(resources.GetObject("BtnNew.Image"), System.Drawing.Image)
+        Me.BtnNew.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BtnNew.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnNew.Name = "BtnNew"
+        Me.BtnNew.Size = New System.Drawing.Size(71, 44)
+        Me.BtnNew.Text = "   Nuovo   "
+        Me.BtnNew.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'BtnDel
+        '
+        Me.BtnDel.Image = CType(resources.GetObject("BtnDel.Image"), System.Drawing.Image)
+        Me.BtnDel.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BtnDel.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnDel.Name = "BtnDel"
+        Me.BtnDel.Size = New System.Drawing.Size(55, 44)
+        Me.BtnDel.Text = "Elimina"
+        Me.BtnDel.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'LbSpace
+        '
+        Me.LbSpace.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.LbSpace.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.LbSpace.Enabled = False
+        Me.LbSpace.Name = "LbSpace"
+        Me.LbSpace.Size = New System.Drawing.Size(16, 44)
+        Me.LbSpace.Text = "  "
+        '
+        'BtnSave
+        '
+        Me.BtnSave.Image = CType(resources.GetObject("BtnSave.Image"), System.Drawing.Image)
+        Me.BtnSave.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.Size = New System.Drawing.Size(60, 44)
+        Me.BtnSave.Text = "Registra"
+        Me.BtnSave.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'BtnUndo
+        '
+        Me.BtnUndo.Image = CType(resources.GetObject("BtnUndo.Image"), System.Drawing.Image)
+        Me.BtnUndo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BtnUndo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnUndo.Name = "BtnUndo"
+        Me.BtnUndo.Size = New System.Drawing.Size(55, 44)
+        Me.BtnUndo.Text = "Annulla"
+        Me.BtnUndo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'LbSpace1
+        '
+        Me.LbSpace1.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.LbSpace1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.LbSpace1.Enabled = False
+        Me.LbSpace1.Name = "LbSpace1"
+        Me.LbSpace1.Size = New System.Drawing.Size(16, 44)
+        Me.LbSpace1.Text = "  "
+        '
+        'BtnPreview
+        '
+        Me.BtnPreview.Image = CType(resources.GetObject("BtnPreview.Image"), System.Drawing.Image)
+        Me.BtnPreview.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BtnPreview.Name = "BtnPreview"
+        Me.BtnPreview.Size = New System.Drawing.Size(71, 44)
+        Me.BtnPreview.Text = "Anteprima"
+        Me.BtnPreview.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'DataList
+        '
+        Me.DataList.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DataList.DataSource = Me.BS
+        Me.DataList.Location = New System.Drawing.Point(487, 131)
+        Me.DataList.MainView = Me.BandedGridView1
+        Me.DataList.Name = "DataList"
+        Me.DataList.Size = New System.Drawing.Size(354, 275)
+        Me.DataList.TabIndex = 191
+        Me.DataList.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.BandedGridView1})
+        '
+        'BandedGridView1
+        '
+        Me.BandedGridView1.Appearance.BandPanel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BandedGridView1.Appearance.BandPanel.ForeColor = System.Drawing.Color.Black
+        Me.BandedGridView1.Appearance.BandPanel.Options.UseFont = True
+        Me.BandedGridView1.Appearance.BandPanel.Options.UseForeColor = True
+        Me.BandedGridView1.Appearance.Empty.BackColor = System.Drawing.Color.Gainsboro
+        Me.BandedGridView1.Appearance.Empty.BorderColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.Empty.Options.UseBackColor = True
+        Me.BandedGridView1.Appearance.Empty.Options.UseBorderColor = True
+        Me.BandedGridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BandedGridView1.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(21, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(153, Byte), Integer))
+        Me.BandedGridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.BandedGridView1.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.BandedGridView1.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.BandedGridView1.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BandedGridView1.Appearance.HorzLine.BackColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.HorzLine.BorderColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.HorzLine.Options.UseBackColor = True
+        Me.BandedGridView1.Appearance.HorzLine.Options.UseBorderColor = True
+        Me.BandedGridView1.Appearance.Row.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.BandedGridView1.Appearance.Row.BorderColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.Row.Options.UseBackColor = True
+        Me.BandedGridView1.Appearance.VertLine.BackColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.VertLine.BorderColor = System.Drawing.Color.White
+        Me.BandedGridView1.Appearance.VertLine.Options.UseBackColor = True
+        Me.BandedGridView1.Appearance.VertLine.Options.UseBorderColor = True
+        Me.BandedGridView1.BandPanelRowHeight = 30
+        Me.BandedGridView1.Bands.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.GridBand() {Me.GridBand1})
+        Me.BandedGridView1.Columns.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn() {Me.colIDiva, Me.colCodIva, Me.colDescrIva, Me.colAliqIva})
+        Me.BandedGridView1.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.None
+        Me.BandedGridView1.GridControl = Me.DataList
+        Me.BandedGridView1.Name = "BandedGridView1"
+        Me.BandedGridView1.OptionsBehavior.AllowIncrementalSearch = True
+        Me.BandedGridView1.OptionsBehavior.Editable = False
+        Me.BandedGridView1.OptionsCustomization.AllowFilter = False
+        Me.BandedGridView1.OptionsFind.AllowFindPanel = False
+        Me.BandedGridView1.OptionsFind.ShowFindButton = False
+        Me.BandedGridView1.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.BandedGridView1.OptionsView.ShowBands = False
+        Me.BandedGridView1.OptionsView.ShowDetailButtons = False
+        Me.BandedGridView1.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
+        Me.BandedGridView1.OptionsView.ShowGroupPanel = False
+        Me.BandedGridView1.OptionsView.ShowHorizontalLines = DevExpress.Utils.DefaultBoolean.[True]
+        Me.BandedGridView1.OptionsView.ShowIndicator = False
+        Me.BandedGridView1.OptionsView.ShowVerticalLines = DevExpress.Utils.DefaultBoolean.[True]
+        '
+        'GridBand1
+        '
+        Me.GridBand1.Caption = "Elenco IVA"
+        Me.GridBand1.Columns.Add(Me.colIDiva)
+        Me.GridBand1.Columns.Add(Me.colCodIva)
+        Me.GridBand1.Columns.Add(Me.colDescrIva)
+        Me.GridBand1.Columns.Add(Me.colAliqIva)
+        Me.GridBand1.Name = "GridBand1"
+        Me.GridBand1.VisibleIndex = 0
+        Me.GridBand1.Width = 395
+        '
+        'colIDiva
+        '
+        Me.colIDiva.FieldName = "IDiva"
+        Me.colIDiva.Name = "colIDiva"
+        Me.colIDiva.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
+        Me.colIDiva.OptionsColumn.ReadOnly = True
+        '
+        'colCodIva
+        '
+        Me.colCodIva.AppearanceCell.Options.UseTextOptions = True
+        Me.colCodIva.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.colCodIva.Caption = "Codice"
+        Me.colCodIva.FieldName = "CodIva"
+        Me.colCodIva.Name = "colCodIva"
+        Me.colCodIva.OptionsColumn.FixedWidth = True
+        Me.colCodIva.Visible = True
+        '
+        'colDescrIva
+        '
+        Me.colDescrIva.Caption = "Descrizione"
+        Me.colDescrIva.FieldName = "DescrIva"
+        Me.colDescrIva.Name = "colDescrIva"
+        Me.colDescrIva.OptionsColumn.FixedWidth = True
+        Me.colDescrIva.Visible = True
+        Me.colDescrIva.Width = 300
+        '
+        'colAliqIva
+        '
+        Me.colAliqIva.AppearanceCell.Options.UseTextOptions = True
+        Me.colAliqIva.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.colAliqIva.Caption = "Aliquota (%)"
+        Me.colAliqIva.DisplayFormat.FormatString = "0.0"
+        Me.colAliqIva.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colAliqIva.FieldName = "AliqIva"
+        Me.colAliqIva.Name = "colAliqIva"
+        Me.colAliqIva.Visible = True
+        Me.colAliqIva.Width = 20
+        '
+        'IvaFRM
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(949, 576)
+        Me.Controls.Add(Me.DataList)
+        Me.Controls.Add(Me.BarMng)
+        Me.Controls.Add(Me.DataNav)
+        Me.Controls.Add(Me.DataPanel)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "IvaFRM"
+        Me.Text = "IvaFRM"
+        CType(Me.TbPanelImg, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BS, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.DataPanel.ResumeLayout(False)
+        Me.DataPanel.PerformLayout()
+        CType(Me.AliqIvaSpinEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DescrIvaTextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CodIvaTextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BarMng.ResumeLayout(False)
+        Me.BarMng.PerformLayout()
+        CType(Me.DataList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BandedGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents BtnClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnMin As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents DataPanel As System.Windows.Forms.Panel
+    Friend WithEvents AliqIvaSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents DescrIvaTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodIvaTextEdit As DevExpress.XtraEditors.TextEdit
+    Private WithEvents DataNavImg As System.Windows.Forms.ImageList
+    Friend WithEvents DataNav As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents BarMng As Syncfusion.Windows.Forms.Tools.ToolStripEx
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BtnToggle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BtnEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BtnNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BtnDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LbSpace As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BtnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BtnUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LbSpace1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BtnPreview As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DataList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+    Friend WithEvents GridBand1 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colIDiva As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colCodIva As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colDescrIva As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAliqIva As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Private WithEvents BS As System.Windows.Forms.BindingSource
+    Private WithEvents DS As IvaDS
+    Private WithEvents TbPanelImg As DevExpress.Utils.ImageCollection
+    Private WithEvents TA As FACTURAprj.IvaDSTableAdapters.IvaTableAdapter
+End Class
+End Namespace
