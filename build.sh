@@ -4,10 +4,12 @@ set -uo pipefail
 cd "$(dirname "$0")"
 export LANG=it_IT.UTF-8 MONO_IOMAP=all
 PROJECTS=(
+  001_FACTURAprj/src/App.vbproj
   001_FACTURAprj/FacturaLib/FacturaLib.csproj
 )
 TESTS=(
   tests/FacturaLib.Tests/FacturaLib.Tests.csproj
+  tests/FACTURAprj.Tests/FACTURAprj.Tests.vbproj
 )
 for p in "${PROJECTS[@]}" "${TESTS[@]}"; do
   dotnet build "$p" -c Release -nologo -v q --artifacts-path artifacts || { echo "build failed: $p"; exit 1; }

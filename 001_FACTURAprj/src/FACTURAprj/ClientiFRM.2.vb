@@ -4,7 +4,6 @@ Partial Public Class ClientiFRM
 
     Private WithEvents DS As ClientiDS
     Private WithEvents TA As ClientiDSTableAdapters.ClientiTableAdapter
-    Private Property BS As BindingSource
 
     Private WithEvents StatiEstDS As StatiEstDS
 

@@ -18,7 +18,7 @@ Public Class DataCommonHLP
     ''' </summary>
     Public Shared Function GetConnStr() As String
         Dim FacOpen As System.Configuration.Configuration
-        FacOpen = System.Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
+        FacOpen = System.Configuration.ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
         Return FacOpen.ConnectionStrings.ConnectionStrings("FACTURAprj.My.MySettings.FacturaCnStr").ConnectionString
     End Function
 
@@ -28,7 +28,7 @@ Public Class DataCommonHLP
     ''' </summary>
     Public Shared Sub SetNewConn(ByVal NewConnStr As String)
         Dim FacOpen As System.Configuration.Configuration
-        FacOpen = System.Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None)
+        FacOpen = System.Configuration.ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
         With FacOpen
             .ConnectionStrings.ConnectionStrings("FACTURAprj.My.MySettings.FacturaCnStr").ConnectionString = NewConnStr
             .Save(ConfigurationSaveMode.Modified)

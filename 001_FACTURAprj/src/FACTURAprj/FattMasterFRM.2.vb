@@ -106,7 +106,7 @@ Partial Public Class FattMasterFRM
         Catch ex As Exception
             ' Any exception is reported and the method returns False. Tables already written
             ' before the failure are not undone here.
-            CommonHLP.MsgHLP.DbErr(ex.Message) : RetVal = False
+            MsgHLP.DbErr(ex.Message) : RetVal = False
         End Try
         Return RetVal
     End Function

@@ -39,13 +39,13 @@ Partial Public Class FattMasterFRM
     ''' </summary>
     Private pAnnoF As String
     ''' <summary>
-    ''' These Integer fields start at 0 until assigned.
+    ''' pTipoDoc is 1, the invoices; pSede starts at 0 until assigned.
     ''' </summary>
-    Private pTipoDoc As Integer
+    Private pTipoDoc As Integer = 1
     Private pSede As Integer
-    Private pFiltTipoDoc As String
-    Private pFiltAnno As String
-    Private pFiltSede As String
+    Private pFiltTipoDoc As String = "TipoDoc =1"
+    Private pFiltAnno As String = " AND AnnoDoc = "
+    Private pFiltSede As String = " AND RifSede = "
     Private pFilterString As String
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.

@@ -29,7 +29,7 @@ Public Class PrNotaSrcFRM
   Private Sub PrNotaSrcFRM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Me.BancheTableAdapter.Fill(Me.BancheDS.Banche)
     With Me.SH
-      .FormPanel = Me.DataPanel
+      .FormPanel(0) = Me.DataPanel
       .SetSearchControls()
       .RefreshFilter()
     End With

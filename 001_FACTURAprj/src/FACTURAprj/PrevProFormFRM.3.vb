@@ -361,7 +361,7 @@ Partial Public Class PrevProFormFRM
         ' customer is selected; otherwise it keeps its previous value.
         ClientiFRM.Dispose()
         If Not IsDBNull(RifClienteLookUpEdit.EditValue) Then RequestRow = RifClienteLookUpEdit.EditValue
-        pForm = MainFRM.GetFormByName("ClientiFRM", Nothing)
+        MainFRM.GetFormByName("ClientiFRM", Nothing)
         ClientiTableAdapter.FillNew(Me.ClientiDS.Clienti)
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class PrevProFormFRM
         Dim pForm As System.Windows.Forms.Form
         BancheFRM.Dispose()
         If Not IsDBNull(BancheLookUp.EditValue) Then RequestRow = BancheLookUp.EditValue
-        pForm = MainFRM.GetFormByName("BancheFRM", Nothing)
+        MainFRM.GetFormByName("BancheFRM", Nothing)
         BancheTableAdapter.Fill(Me.BancheDS.Banche)
     End Sub
 

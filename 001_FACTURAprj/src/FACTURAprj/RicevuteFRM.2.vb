@@ -294,15 +294,15 @@ Partial Public Class RicevuteFRM
     End Sub
     Private Sub AddDetailItems(_IDX As Integer)
         With BandedGridView1
-            .SetFocusedRowCellValue("DescRiga", GlobalVar.LROWS.col2.Item(_IDX))
-            .SetFocusedRowCellValue("RifUms", GlobalVar.LROWS.col3.Item(_IDX))
-            .SetFocusedRowCellValue("Quant", GlobalVar.LROWS.col4.Item(_IDX))
-            .SetFocusedRowCellValue("ImpUn", GlobalVar.LROWS.col5.Item(_IDX))
-            .SetFocusedRowCellValue("InpNetto", GlobalVar.LROWS.col7.Item(_IDX))
-            .SetFocusedRowCellValue("RifIva", GlobalVar.LROWS.col8.Item(_IDX))
-            .SetFocusedRowCellValue("ImpIva", GlobalVar.LROWS.col9.Item(_IDX))
-            .SetFocusedRowCellValue("Totale", GlobalVar.LROWS.col10.Item(_IDX))
-            .SetFocusedRowCellValue("TRiga", GlobalVar.LROWS.col11.Item(_IDX))
+            .SetFocusedRowCellValue("DescRiga", GlobalVar.LROWS.col2(_IDX))
+            .SetFocusedRowCellValue("RifUms", GlobalVar.LROWS.col3(_IDX))
+            .SetFocusedRowCellValue("Quant", GlobalVar.LROWS.col4(_IDX))
+            .SetFocusedRowCellValue("ImpUn", GlobalVar.LROWS.col5(_IDX))
+            .SetFocusedRowCellValue("InpNetto", GlobalVar.LROWS.col7(_IDX))
+            .SetFocusedRowCellValue("RifIva", GlobalVar.LROWS.col8(_IDX))
+            .SetFocusedRowCellValue("ImpIva", GlobalVar.LROWS.col9(_IDX))
+            .SetFocusedRowCellValue("Totale", GlobalVar.LROWS.col10(_IDX))
+            .SetFocusedRowCellValue("TRiga", GlobalVar.LROWS.col11(_IDX))
         End With
 
         BandedGridView1.UpdateCurrentRow()
