@@ -18,5 +18,19 @@ namespace Syncfusion.Windows.Forms.Tools
         public bool ShowCaption { get; set; }
         public bool ShowLauncher { get; set; }
         public ToolStripExStyle VisualStyle { get; set; }
+
+        // As on .NET, an item's PerformClick reaches ItemClicked (Mono raises only the item's Click);
+        // a mouse click, which Mono already reports to ItemClicked before Click, is not reported twice.
+        ToolStripItem reported;
+        protected override void OnItemClicked(ToolStripItemClickedEventArgs e) { reported = e.ClickedItem; base.OnItemClicked(e); }
+        protected override void OnItemAdded(ToolStripItemEventArgs e)
+        {
+            base.OnItemAdded(e);
+            e.Item.Click += (s, a) =>
+            {
+                if (reported != s) OnItemClicked(new ToolStripItemClickedEventArgs((ToolStripItem)s));
+                reported = null;
+            };
+        }
     }
 }
