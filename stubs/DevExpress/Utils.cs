@@ -61,7 +61,7 @@ namespace DevExpress.Utils
         // Copies the colours and font set here onto a control.
         internal void ApplyTo(System.Windows.Forms.Control c)
         {
-            if (!backColor.IsEmpty) c.BackColor = backColor;
+            if (!backColor.IsEmpty) try { c.BackColor = backColor; } catch (ArgumentException) { } // a control without transparency keeps its colour
             if (!foreColor.IsEmpty) c.ForeColor = foreColor;
             if (font != null) c.Font = font;
         }

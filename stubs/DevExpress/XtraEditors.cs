@@ -133,6 +133,7 @@ namespace DevExpress.XtraEditors
             {
                 var p = Properties;
                 Box.ReadOnly = p.ReadOnly || !TextEditable;
+                Box.BackColor = p.ReadOnly ? SystemColors.Control : SystemColors.Window;
                 Box.MaxLength = p.MaxLength > 0 ? p.MaxLength : 32767;
                 Box.CharacterCasing = p.CharacterCasing;
                 bool editing = Box.Focused && TextEditable;
@@ -330,7 +331,7 @@ namespace DevExpress.XtraEditors
             list.SelectedIndex = SelectedIndex;
             EventHandler pick = (s, e) => { if (list.SelectedIndex >= 0) { SetUserValue(Properties.Items[list.SelectedIndex]); UpdateDisplay(); } ClosePopup(); };
             list.Click += pick;
-            list.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) pick(s, e); };
+            list.PreviewKeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) pick(s, e); };
             return list;
         }
     }
@@ -387,14 +388,14 @@ namespace DevExpress.XtraEditors
             if (cols == null || cols.Count == 0) cols = new[] { new LookUpColumnInfo(Properties.DisplayMember, "") }.ToList();
             var lv = new ListView { View = View.Details, FullRowSelect = true, MultiSelect = false, HideSelection = false, HeaderStyle = ShowHeader ? ColumnHeaderStyle.Nonclickable : ColumnHeaderStyle.None };
             int total = cols.Sum(c => c.Width);
-            foreach (var c in cols) lv.Columns.Add(c.Caption, Math.Max(30, Math.Max(Width, 160) * c.Width / Math.Max(1, total)), c.Alignment == HorzAlignment.Far ? HorizontalAlignment.Right : c.Alignment == HorzAlignment.Center ? HorizontalAlignment.Center : HorizontalAlignment.Left);
+            foreach (var c in cols) lv.Columns.Add(c.Caption, Math.Max(30, (Math.Max(Width, 160) - 4) * c.Width / Math.Max(1, total)), c.Alignment == HorzAlignment.Far ? HorizontalAlignment.Right : c.Alignment == HorzAlignment.Center ? HorizontalAlignment.Center : HorizontalAlignment.Left);
             foreach (var r in rows) lv.Items.Add(new ListViewItem(cols.Select(c => c.FormatInfo.Format(RepositoryItemLookUpEditBase.Field(r, c.FieldName))).ToArray()));
             lv.Size = new Size(Math.Max(Width, 160) + 22, Math.Min(rows.Count, Math.Max(Properties.DropDownRows, 1)) * 18 + (ShowHeader ? 26 : 6));
             int cur = ItemIndex;
             if (cur >= 0) { lv.Items[cur].Selected = true; lv.Items[cur].Focused = true; lv.EnsureVisible(cur); }
             EventHandler pick = (s, e) => { if (lv.SelectedIndices.Count > 0) SetKey(lv.SelectedIndices[0]); ClosePopup(); };
             lv.Click += pick;
-            lv.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) pick(s, e); };
+            lv.PreviewKeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) pick(s, e); };
             return lv;
         }
     }

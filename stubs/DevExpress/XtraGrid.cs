@@ -103,7 +103,6 @@ namespace DevExpress.XtraGrid
                 e.Control.KeyDown -= EditorKeyDown; e.Control.KeyDown += EditorKeyDown;
             };
             g.CurrentCellChanged += (s, e) => { if (!syncing && g.CurrentCell != null) FocusedRow = g.CurrentCell.RowIndex; };
-            g.DataError += (s, e) => e.ThrowException = false;
             g.DoubleClick += (s, e) => OnDoubleClick(e);
             g.Scroll += (s, e) => footer.Invalidate();
             g.ColumnWidthChanged += (s, e) => footer.Invalidate();

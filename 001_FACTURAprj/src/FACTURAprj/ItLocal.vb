@@ -7,6 +7,12 @@ Namespace FACTURAprj
 Public Class ItLocal
     Inherits Localizer
 
+    Public Overrides ReadOnly Property Language As String
+        Get
+            Return "Italiano"
+        End Get
+    End Property
+
     Public Overrides Function GetLocalizedString(ByVal id As StringId) As String
         Select Case id
             Case StringId.NavigatorFirstButtonHint : Return "Primo"

@@ -10,7 +10,7 @@ Module MsgHLP
 
     ' Domanda Si / No: il chiamante confronta il risultato con DialogResult.Yes / No
     Public Function RespQuestion(ByVal _Msg As String, ByVal _Icon As MessageBoxIcon) As DialogResult
-        Return MessageBox.Show(_Msg, Application.ProductName, MessageBoxButtons.YesNo, _Icon, MessageBoxDefaultButton.Button2)
+        Return MessageBox.Show(_Msg, Application.ProductName, MessageBoxButtons.YesNo, _Icon)
     End Function
 
     ' Errore della base dati (messaggio dell'eccezione)
