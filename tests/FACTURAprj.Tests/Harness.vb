@@ -6,7 +6,7 @@ Imports System.Data.SQLite
 ''' Runs the program as Program.Main does, on a UI thread of its own, on a fresh database, while a
 ''' script of steps acts on the windows it opens, as a user would.
 ''' </summary>
-Public Class Ui
+Partial Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to the next Yes/No question.</summary>
     Public Shared Answer As DialogResult = DialogResult.Yes
@@ -26,6 +26,7 @@ Public Class Ui
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        AppDomain.CurrentDomain.SetData("DataDirectory", f)
         Return f
     End Function
 
