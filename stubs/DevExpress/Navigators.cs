@@ -86,7 +86,7 @@ namespace DevExpress.XtraEditors
         NavigatorButtonsTextLocation textLocation = NavigatorButtonsTextLocation.Center;
         protected NavigatorBase() { SetStyle(ControlStyles.ResizeRedraw | ControlStyles.OptimizedDoubleBuffer, true); Size = new Size(200, 24); }
         internal abstract NavigatorButtonsBase ButtonsBase { get; }
-        public string TextStringFormat { get { return textFormat ?? Localizer.Active.GetLocalizedString(StringId.NavigatorTextStringFormat); } set { textFormat = value; Invalidate(); } }
+        public string TextStringFormat { get { return textFormat ?? Localizer.Active.GetLocalizedString(StringId.NavigatorTextStringFormat); } set { textFormat = value; RefreshButtons(); } }
         public NavigatorButtonsTextLocation TextLocation { get { return textLocation; } set { textLocation = value; RefreshButtons(); } }
         public BorderStyles ButtonStyle { get; set; }
         public bool ShowToolTips { get; set; } = true;
@@ -179,12 +179,7 @@ namespace DevExpress.XtraEditors
             if (cm != null) { cm.PositionChanged += Refresh; cm.ItemChanged += Refresh; }
             RefreshButtons();
         }
-        void Refresh(object sender, EventArgs e)
-        {
-            // Mono keeps a BindingSource's position past the end of a list that a filter shortened.
-            if (bs != null && bs.Count > 0 && bs.Position >= bs.Count) bs.Position = bs.Count - 1;
-            RefreshButtons();
-        }
+        void Refresh(object sender, EventArgs e) { RefreshButtons(); }
         protected override int Position { get { return bs != null ? bs.Position : cm == null ? -1 : cm.Position; } }
         protected override int RecordCount { get { return bs != null ? bs.Count : cm == null ? 0 : cm.Count; } }
         internal override void DoAction(NavigatorButtonType type)

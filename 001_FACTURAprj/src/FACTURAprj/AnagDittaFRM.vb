@@ -164,7 +164,7 @@ Public Class AnagDittaFRM
             StartPath = System.IO.Path.GetDirectoryName _
                          (System.Reflection.Assembly.GetExecutingAssembly.Location)
             ImgFile = System.IO.Path.GetFileName(ImgPath)
-            NewImg.Save(StartPath & "\" & ImgFile)
+            NewImg.Save(System.IO.Path.Combine(StartPath, ImgFile))
             Me.LogoPic.Image = NewImg
             Me.LogoPathTextEdit.EditValue = StartPath & "\" & ImgFile
         End If

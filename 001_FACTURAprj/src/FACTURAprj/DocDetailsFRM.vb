@@ -74,7 +74,7 @@ Public Class DocDetailsFRM
                     End If
                 End If
                 LROWS.ToUpdate = True
-                Me.Hide()
+                Me.DialogResult = DialogResult.OK
             Case "BtnCancel"
                 Azzera("tot")
             Case "BtnScIva"
