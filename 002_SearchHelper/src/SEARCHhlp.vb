@@ -169,7 +169,7 @@ Public Class SEARCHhlp
 
                         Case "LN", "LT"
                             Dim CMB_CTL As DevExpress.XtraEditors.LookUpEdit = DirectCast(vt, DevExpress.XtraEditors.LookUpEdit)
-                            If IsNothing(CMB_CTL.EditValue) Then Continue For
+                            If IsNothing(CMB_CTL.EditValue) OrElse IsDBNull(CMB_CTL.EditValue) Then Continue For
                             vFldVal = CMB_CTL.Properties.GetKeyValueByDisplayText(CMB_CTL.Text)
 
                         Case "R"

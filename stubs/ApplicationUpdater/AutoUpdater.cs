@@ -26,7 +26,7 @@ namespace ApplicationUpdater
         public UpdateReturnCode Update()
         {
             string address = ConfigurationManager.AppSettings["UpdateManifestUrl"] ?? "update.xml";
-            Uri uri = new Uri(new Uri(AppDomain.CurrentDomain.BaseDirectory), address);
+            Uri uri = new Uri(new Uri(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar) + Path.DirectorySeparatorChar), address);
             manifestFile = Path.GetTempFileName();
             using (WebClient client = new WebClient())
                 client.DownloadFile(uri, manifestFile);   // WebException when the address can't be reached
@@ -36,7 +36,7 @@ namespace ApplicationUpdater
             XmlNode node = manifest.SelectSingleNode("//version");
             if (node == null) return UpdateReturnCode.Unknown;
             Version latest = new Version(node.InnerText.Trim());
-            Version current = (Assembly.GetEntryAssembly() ?? Assembly.GetCallingAssembly()).GetName().Version;
+            Version current = Assembly.GetCallingAssembly().GetName().Version;   // the program that asks
             return latest > current ? UpdateReturnCode.UpdateAvailable : UpdateReturnCode.NoUpdate;
         }
 

@@ -90,6 +90,13 @@ namespace DevExpress.XtraEditors
                 if (p != null && !RepositoryItem.SameValue(p.GetValue(bm.Current), editValue)) try { b.WriteValue(); } catch (Exception) { }
             }
         }
+        // Bound to an empty list, .NET's Binding gives an Object property DBNull (Mono's gives nothing).
+        protected override void OnBindingContextChanged(EventArgs e)
+        {
+            base.OnBindingContextChanged(e);
+            foreach (Binding b in DataBindings)
+                if (b.PropertyName == "EditValue" && b.BindingManagerBase != null && b.BindingManagerBase.Count == 0 && editValue == null) EditValue = DBNull.Value;
+        }
         protected virtual void OnPropertiesChanged() { UpdateDisplay(); }
         protected internal virtual void UpdateDisplay() { Invalidate(); }
         public override string Text

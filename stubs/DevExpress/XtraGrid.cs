@@ -165,8 +165,13 @@ namespace DevExpress.XtraGrid
             if (ListMode || dataSource == null) return;
             if ((parent.Current as DataRowView)?.Row != parentRow || parentRow == null) SetList(ResolveList());
         }
-        void ParentListChanged(object sender, ListChangedEventArgs e) { if (e.ListChangedType == ListChangedType.Reset) ParentCurrentChanged(sender, e); }
-        void ParentPositionChanged(object sender, EventArgs e) { if (ListMode) SyncCurrentCell(); }
+        void ParentListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.ItemAdded) ParentCurrentChanged(sender, e);
+            // Mono's child view keeps the parent key it was made with: follow a key change (the id given on insert).
+            else if (e.ListChangedType == ListChangedType.ItemChanged && parentRow != null && parentRow.RowState != DataRowState.Detached && list != null && list.Count != parentRow.GetChildRows(dataMember).Length) SetList(ResolveList());
+        }
+        void ParentPositionChanged(object sender, EventArgs e) { if (ListMode) SyncCurrentCell(); else ParentCurrentChanged(sender, e); }
 
         void SetList(IList l)
         {

@@ -11,6 +11,7 @@ Partial Public Class Ui
     ''' <summary>The answer given to the next Yes/No question.</summary>
     Public Shared Answer As DialogResult = DialogResult.Yes
 
+    Private Shared BoxAt As DateTime
     Private Shared Steps As Queue(Of Tuple(Of Func(Of Boolean), Action))
 
     ''' <summary>A fresh database from the schema, where Program.Main looks for it.</summary>
@@ -55,6 +56,7 @@ Partial Public Class Ui
                                 AddHandler boxes.Tick, Sub() AnswerBoxes()
                                 AddHandler player.Tick, Sub()
                                                             If Steps.Count = 0 Then player.Stop() : Return
+                                                            If DateTime.Now - BoxAt < TimeSpan.FromMilliseconds(300) OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm") Then Return
                                                             If DateTime.Now - started > TimeSpan.FromSeconds(60) Then
                                                                 err = New TimeoutException("step " & script.Length - Steps.Count & " not reached; messages: " & String.Join(" | ", Messages))
                                                                 Steps.Clear()
@@ -83,16 +85,22 @@ Partial Public Class Ui
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(3)) Then t.Abort() : Throw New TimeoutException("the program did not close")
+        If Not t.Join(TimeSpan.FromMinutes(3)) Then t.Abort() : Throw New TimeoutException("the program did not close " & String.Join("|", Messages))
         If err IsNot Nothing Then Throw New Exception(err.ToString())
+    End Sub
+
+    ' Mono: a dialog left undisposed lays out its owner when finalized, after the owner is disposed; it leaves its owner on closing.
+    Private Shared Sub Unown(sender As Object, e As FormClosedEventArgs)
+        CType(sender, Form).Owner = Nothing
     End Sub
 
     Private Shared Sub AnswerBoxes()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            RemoveHandler f.FormClosed, AddressOf Unown : AddHandler f.FormClosed, AddressOf Unown
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes), Answer, DialogResult.OK)
-                f.Close()
+                f.DialogResult = If(f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().StartsWith("Yes"), Answer, DialogResult.OK)
+                f.Close() : BoxAt = DateTime.Now
             End If
         Next
     End Sub

@@ -1,5 +1,26 @@
 Imports FACTURAprj
 Imports DevExpress.XtraEditors
+Imports System.Drawing
+
+Partial Public Class Ui
+    ''' <summary>Clicks a DevExpress button of a form, as the mouse does.</summary>
+    Public Shared Sub Press(form As Control, name As String)
+        Ctl(Of Control)(form, name).Controls.OfType(Of Button).First().PerformClick()
+    End Sub
+
+    ''' <summary>Types values into editors: name, value, name, value...</summary>
+    Public Shared Sub Edit(form As Control, ParamArray pairs() As Object)
+        For i = 0 To pairs.Length - 1 Step 2
+            Ctl(Of BaseEdit)(form, CStr(pairs(i))).EditValue = pairs(i + 1)
+        Next
+    End Sub
+
+    ''' <summary>A step: once a form of the given type is open, do the action on it.</summary>
+    Public Shared Function OnForm(t As Type, act As Action(Of Form)) As Tuple(Of Func(Of Boolean), Action)
+        Dim find = Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.GetType() Is t)
+        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() find() IsNot Nothing, Sub() act(find()))
+    End Function
+End Class
 
 Public Class MasterDataTests
     Private Shared Sub Company()
@@ -20,5 +41,148 @@ Public Class MasterDataTests
                Ui.OnForm(Of BancheFRM)(Sub(f) f.Close()),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
         Assert.Equal("Banca Intesa", Ui.Sql("SELECT DesBanca FROM Banche WHERE CodABI = '03069'"))
+    End Sub
+
+    ' I.V.A., Voci documento (with a unit and a VAT rate to choose), Metodi di pagamento, Unità di misura, Sedi: a new record typed in and saved.
+    <Theory>
+    <InlineData("TileItem5", GetType(IvaFRM), "SELECT group_concat(CodIva || '/' || DescrIva || '/' || AliqIva) FROM Iva", "22/Ordinaria/22.0,10/Ridotta/10.0",
+                "CodIvaTextEdit", "10", "DescrIvaTextEdit", "Ridotta", "AliqIvaSpinEdit", 10)>
+    <InlineData("TileItem6", GetType(VociDocFRM), "SELECT DescrPrest || '/' || DefPrezzo || '/' || Segno || '/' || DesUm || '/' || DescrIva FROM Prestazioni JOIN UnMisura ON IDum = RifUm JOIN Iva ON IDiva = DefIvaRif",
+                "Sconto/12.5/-/ore/Ordinaria", "DescrPrestMemoEdit", "Sconto", "DefPrezzoSpinEdit", 12.5, "RadioGroup1", "-", "RifUmLookUpEdit", 1, "DefIvaRifLookUpEdit", 1)>
+    <InlineData("TileItem9", GetType(TipipagFRM), "SELECT CODpag || '/' || DESpag || '/' || CodRid FROM TipoPagamento", "3/Bonifico/BB",
+                "CODpagSpinEdit", 3, "DESpagTextEdit", "Bonifico", "CodRidTextEdit", "BB")>
+    <InlineData("TileItem15", GetType(UnMisFRM), "SELECT group_concat(DesUm) FROM UnMisura", "ore,kg",
+                "DesUmTextEdit", "kg")>
+    <InlineData("TileItem7", GetType(SediFRM), "SELECT CodSede || '/' || DescrSede FROM Sedi", "MI/Milano centro",
+                "CodSedeTextEdit", "MI", "TextEdit3", "Milano centro")>
+    Public Sub Archive_new_record_is_saved(tile As String, form As Type, check As String, expected As String, ParamArray values() As Object)
+        Company()
+        Ui.Sql("INSERT INTO UnMisura (DesUm) VALUES ('ore'); INSERT INTO Iva (CodIva, DescrIva, AliqIva) VALUES ('22', 'Ordinaria', 22)")
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, tile)),
+               Ui.OnForm(form, Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(form, Sub(f)
+                                   Ui.Edit(f, values)
+                                   Ui.Bar(f, "BarMng", "BtnSave")
+                               End Sub),
+               Ui.OnForm(form, Sub(f) f.Close()),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal(expected, Ui.Sql(check))
+    End Sub
+    <Fact>
+    Public Sub Clienti_new_client_and_its_contact_are_saved()
+        Company()
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f)
+                                            Ui.Edit(f, "RifTipoRadioGroup", True, "Descr1TextEdit", "Alfa Srl", "PIVATextEdit", "01234567890", "CodFisText", "01234567890")
+                                            Ui.Bar(f, "BarMng", "BtnSave")
+                                            Ui.Bar(f, "BarMng", "BtnContatti")
+                                        End Sub),
+               Ui.OnForm(Of ContattiCliFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(Of ContattiCliFRM)(Sub(f)
+                                                Ui.Edit(f, "NomRefTextEdit", "Anna Verdi", "TelRefTextEdit", "02 123456")
+                                                Ui.Bar(f, "BarMng", "BtnSave")
+                                                f.Close()
+                                            End Sub),
+               Ui.OnForm(Of ClientiFRM)(Sub(f) f.Close()),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("Alfa Srl/01234567890/Anna Verdi/02 123456", Ui.Sql("SELECT Descr1 || '/' || PIVA || '/' || NomRef || '/' || TelRef FROM Clienti JOIN ContattiCli ON RifCli = IDCliente"))
+    End Sub
+
+    ' Codes worked out by hand: consonants, vowels, X; the name's 1st, 3rd and 4th consonant when it has
+    ' more than three; month letter; day + 40 for women; town or state code; check letter over odd/even places.
+    <Theory>
+    <InlineData("Rossi", "Mario", "1980-01-01", "M", 0, "058091", "RSSMRA80A01H501U")>
+    <InlineData("D'Angelo", "Luca", "1990-12-10", "M", 0, "015146", "DNGLCU90T10F205B")>
+    <InlineData("Müller", "Francesca", "1975-03-15", "F", 1, 5, "MLLFNC75C55Z112G")>
+    Public Sub Codice_fiscale_of_a_client_born_in_Italy_or_abroad(cognome As String, nome As String, nato As String, sesso As String, estero As Integer, luogo As Object, expected As String)
+        Company()
+        Dim cf As Object = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f)
+                                            Ui.Edit(f, "Descr1TextEdit", cognome, "Descr2TextEdit", nome, "BrthDate", Date.Parse(nato, Globalization.CultureInfo.InvariantCulture),
+                                                    "SexRadioGroup", sesso, "StatoNasc", CShort(estero), If(estero = 0, "LookUpEdit1", "LookUpEdit2"), luogo)
+                                            Ui.Press(f, "btnCfis")
+                                            cf = Ui.Ctl(Of TextEdit)(f, "CodFisText").EditValue
+                                            Ui.Bar(f, "BarMng", "BtnUndo")
+                                            f.Close()
+                                        End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal(expected, cf)
+    End Sub
+
+    <Fact>
+    Public Sub Anagrafica_new_company_with_its_logo_is_saved()
+        Ui.FreshDb()
+        Dim img = IO.Path.Combine(IO.Path.GetTempPath(), "logo-test.png")
+        Using b As New Bitmap(300, 100) : b.Save(img, Imaging.ImageFormat.Png) : End Using
+        Dim exeDir = IO.Path.GetDirectoryName(GetType(MainFRM).Assembly.Location)
+        Dim box As Size
+        IO.File.Delete(IO.Path.Combine(exeDir, "logo-test.png"))
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem10")),
+               Ui.OnForm(Of AnagDittaFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(Of AnagDittaFRM)(Sub(f)
+                                              Ui.Edit(f, "TipoAzRadioGroup", CShort(0), "DescrAz1TextEdit", "Studio Bianchi", "CodFisAzTextEdit", "BNCLRA70A41F205X")
+                                              box = f.LogoPic.Size
+                                              Ui.Press(f, "LogoBtn")
+                                          End Sub),
+               Ui.When(Function() FileDialogForm() IsNot Nothing, Sub() ChooseFile(FileDialogForm(), img)),
+               Ui.When(Function() FileDialogForm() Is Nothing AndAlso Ui.Open(Of AnagDittaFRM)() IsNot Nothing,
+                       Sub()
+                           Ui.Bar(Ui.Open(Of AnagDittaFRM)(), "BarMng", "BtnSave")
+                           Ui.Open(Of AnagDittaFRM)().Close()
+                       End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("Studio Bianchi/BNCLRA70A41F205X/" & exeDir & "\logo-test.png/1", Ui.Sql("SELECT DescrAz1 || '/' || CodFisAz || '/' || LogoPath || '/' || (LENGTH(LogoAz) > 0) FROM AnagDitta"))
+        Using saved = Image.FromFile(IO.Path.Combine(exeDir, "logo-test.png"))
+            Assert.Equal(New Size(box.Height * 3, box.Height), saved.Size) ' 300x100 fitted into the picture box
+        End Using
+    End Sub
+
+    ' Deleting the 2025 counters with the documents of the ticked types (rows of TipiDoc: 0 Fatture ...
+    ' 4 Ricevute fiscali): those documents of 2025 go with their lines, and so do 2025's prime note and
+    ' counters; other types and 2026 stay.
+    <Theory>
+    <InlineData("0,4", "D4/2025,D1/2026,R5/2026,d4,P2026,C2026")>
+    <InlineData("0,1,2,3,4,5", "D1/2026,R5/2026,d4,P2026,C2026")>
+    Public Sub Contatori_deleting_a_year(ticked As String, left As String)
+        Company()
+        Ui.Sql("INSERT INTO Sedi (CodSede, DescrSede) VALUES ('SE', 'Sede');
+                INSERT INTO Contatori (AnnoCont, RIFsede, ContFatt, ContPrev, ContRicFis) VALUES ('2025', 1, 2, 1, 1), ('2026', 1, 1, 0, 1);
+                INSERT INTO DocTestata (TipoDoc, NrDoc, AnnoDoc, RifSede) VALUES (1, 1, 2025, 1), (1, 2, 2025, 1), (4, 1, 2025, 1), (1, 1, 2026, 1);
+                INSERT INTO DocDettaglio (RifDoc, DescRiga) VALUES (1, 'a'), (4, 'b');
+                INSERT INTO RfisTestata (TipoDoc, NrDoc, AnnoDoc, RifSede) VALUES (5, 1, 2025, 1), (5, 1, 2026, 1);
+                INSERT INTO PrimaNota (AnnoPN, DescrOp) VALUES (2025, 'a'), (2026, 'b')")
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem11")),
+               Ui.OnForm(Of ContatoriFRM)(Sub(f)
+                                              f.DataNav.Buttons.DoClick(f.DataNav.Buttons.Next)
+                                              Ui.Bar(f, "BarMng", "BtnDel")
+                                          End Sub),
+               Ui.When(Function() Ui.Open(Of ContatoriFRM)()?.DocListPanel.Visible,
+                       Sub()
+                           Dim f = Ui.Open(Of ContatoriFRM)()
+                           Dim g = f.DocList.Controls.OfType(Of DataGridView).First()
+                           For Each r In ticked.Split(","c).Select(AddressOf Integer.Parse)
+                               g.CurrentCell = g(0, r) : g.BeginEdit(False)
+                               CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True : g.NotifyCurrentCellDirty(True) : g.EndEdit()
+                           Next
+                           Ui.Press(f, "BtnOk")
+                       End Sub),
+               Ui.OnForm(Of ContatoriFRM)(Sub(f) f.Close()),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal(left, Ui.Sql("SELECT group_concat(x) FROM (SELECT 'D' || TipoDoc || '/' || AnnoDoc AS x FROM DocTestata UNION ALL SELECT 'R' || TipoDoc || '/' || AnnoDoc FROM RfisTestata
+                                   UNION ALL SELECT 'd' || RifDoc FROM DocDettaglio UNION ALL SELECT 'P' || AnnoPN FROM PrimaNota UNION ALL SELECT 'C' || AnnoCont FROM Contatori)"))
+    End Sub
+
+    ' Mono's file dialog is a form: the user types the file name and presses Open.
+    Private Shared Function FileDialogForm() As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.AcceptButton IsNot Nothing AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Namespace = "System.Windows.Forms")
+    End Function
+
+    Private Shared Sub ChooseFile(dlg As Form, file As String)
+        Dim names = Ui.AllControls(dlg).OfType(Of ComboBox).Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        names.First().Text = file
+        CType(dlg.AcceptButton, Button).PerformClick()
     End Sub
 End Class

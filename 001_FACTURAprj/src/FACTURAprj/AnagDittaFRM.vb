@@ -166,6 +166,8 @@ Public Class AnagDittaFRM
             ImgFile = System.IO.Path.GetFileName(ImgPath)
             NewImg.Save(System.IO.Path.Combine(StartPath, ImgFile))
             Me.LogoPic.Image = NewImg
+            ' The picture is written into LogoAz at once: Mono's EndEdit reads no control.
+            Me.LogoPic.DataBindings("Image").WriteValue()
             Me.LogoPathTextEdit.EditValue = StartPath & "\" & ImgFile
         End If
 
@@ -176,6 +178,7 @@ Public Class AnagDittaFRM
 
         If Not IsDBNull(PathStoredLogo) Then
             Me.LogoPic.Image = Nothing
+            Me.LogoPic.DataBindings("Image").WriteValue()
             Me.LogoPathTextEdit.EditValue = Nothing
         End If
 

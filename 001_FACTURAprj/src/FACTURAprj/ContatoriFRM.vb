@@ -179,13 +179,14 @@ Public Class ContatoriFRM
     End Sub
 
     Private Sub DeleteSelected()
+        Dim IdCont As Object = BS.Current("IDcont")
         DataCommonHLP.PartialDel(GridView1, AnnoContTextEdit.EditValue, RifSedeLookUpEdit.EditValue)
         TA.Fill(DS.Contatori)
+        BS.Position = BS.Find("IDcont", IdCont)
     End Sub
 
     Private Sub DeleteAll()
         DataCommonHLP.TotDel(AnnoContTextEdit.EditValue, RifSedeLookUpEdit.EditValue)
-        DataNav.Buttons.DoClick(DataNav.Buttons.Remove)
     End Sub
 
     Private Function TestSede() As Boolean

@@ -69,10 +69,10 @@ Class CommonCalc
         Return LROWS.col11(_IDX) <> ""
     End Function
 
-    ' Dopo la registrazione di una nota di credito: il suo importo (negativo) si accredita sulle
-    ' scadenze non saldate della fattura _IdDoc, dalla prima
+    ' Dopo la registrazione di una nota di credito: il suo importo (in valore assoluto) si accredita
+    ' sulle scadenze non saldate della fattura _IdDoc, dalla prima
     Public Shared Sub RicalPagamentiA(ByVal _IdDoc As Integer, ByVal _Importo As Decimal)
-        Dim Resto As Decimal = -_Importo, Dt As New DataTable
+        Dim Resto As Decimal = Math.Abs(_Importo), Dt As New DataTable
         Using Cn As New SQLiteConnection(DataCommonHLP.GetConnStr())
             Cn.Open()
             Using Da As New SQLiteDataAdapter("SELECT IDpag, COALESCE(ImpAccred,0) AS Acc, COALESCE(ImpResiduo,0) AS Res FROM Pagamenti WHERE RifDoc = @Doc AND COALESCE(ImpResiduo,0) > 0 ORDER BY DataScad", Cn)

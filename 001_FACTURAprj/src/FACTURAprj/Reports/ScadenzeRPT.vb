@@ -25,7 +25,7 @@ Partial Public Class ScadenzeRPT
         RepHLP.ListaStd(Me, "", _
             "SELECT C1, C2, C3, RS, R1, R2, R3, R4, R5 FROM Scadenzario ORDER BY C1, C3", _
             New String() {"Cliente|C1|279", "Documento|C2|90", "Data doc.|C3|80|{0:dd/MM/yyyy}", "Scaduto|RS|100|{0:n2}", "0 - 30 gg|R1|100|{0:n2}", _
-                          "31 - 60 gg|R2|100|{0:n2}", "61 - 90 gg|R3|100|{0:n2}", "91 - 120 gg|R4|100|{0:n2}", "Oltre 120 gg|R5|120|{0:n2}"}, PH, RF)
+                          "31 - 59 gg|R2|100|{0:n2}", "60 - 89 gg|R3|100|{0:n2}", "90 - 119 gg|R4|100|{0:n2}", "Da 120 gg|R5|120|{0:n2}"}, PH, RF)
     End Sub
 
 End Class
