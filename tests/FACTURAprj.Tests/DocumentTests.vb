@@ -1,0 +1,77 @@
+Imports FACTURAprj
+Imports DevExpress.XtraEditors
+
+Public Class DocumentTests
+    Private Shared ReadOnly Anno As Integer = Now.Year
+
+    ''' <summary>Company, branch, this year's counters, a client, a VAT rate, a unit and a payment method.</summary>
+    Private Shared Sub Setup()
+        Ui.FreshDb()
+        Ui.Sql("INSERT INTO AnagDitta (TipoAz, DescrAz1) VALUES (1, 'Studio Rossi');
+                INSERT INTO Sedi (CodSede, DescrSede) VALUES ('SE', 'Sede');
+                INSERT INTO Contatori (AnnoCont, RIFsede) VALUES (@p0, 1);
+                INSERT INTO Clienti (Descr1, RifTipo) VALUES ('Alfa Srl', 0), ('Beta Spa', 0);
+                INSERT INTO Iva (CodIva, DescrIva, AliqIva) VALUES ('22', 'Ordinaria', 22), ('E10', 'Esente art. 10', 0);
+                INSERT INTO UnMisura (DesUm) VALUES ('ore');
+                INSERT INTO TipoPagamento (CODpag, DESpag, CodRid) VALUES (1, 'Rimessa diretta', 'RD')", CStr(Anno))
+    End Sub
+
+    ' Prime Note: a bank payment of 150 lands in the outgoing bank column; the search for "Aff*" keeps it alone
+    ' (the empty bank lookup of the search dialog adds no criterion).
+    <Fact>
+    Public Sub PrimeNote_new_movement_is_split_and_found_by_the_search()
+        Setup()
+        Ui.Sql("INSERT INTO PrimaNota (DataPrNota, AnnoPN, Destinazione, TipoOp, Importo, DescrOp) VALUES (@p0, @p1, 'C', 'E', 20, 'Incasso')", Now.Date, Anno)
+        Dim shown As Integer, filter As String = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f)
+                                              Ui.Edit(f, "DataPrNotaDateEdit", Now.Date, "DestinazioneRadioGroup", "B", "TipoOpRadioGroup", "U", "Importo", 150D, "DescrOpMemoEdit", "Affitto")
+                                              Ui.Bar(f, "BarMng", "BtnSave")
+                                              Ui.Bar(f, "BarMng", "BtnFilter")
+                                          End Sub),
+               Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
+                                              Ui.Edit(s, "DescrOpMemoEdit", "Aff*")
+                                              Ui.Bar(s, "BarMng", "BtnApplyFilter")
+                                              filter = s.FilterString
+                                          End Sub),
+               Ui.When(Function() Ui.Open(Of PrNotaSrcFRM)() Is Nothing, Sub()
+                                                                             Dim f = Ui.Open(Of PrimeNoteFRM)()
+                                                                             shown = CType(f.DataList.DataSource, BindingSource).Count
+                                                                             Ui.Bar(f, "BarMng", "BtnFilterUndo")
+                                                                         End Sub),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) f.Close()),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("B/U/0/0/0/150/" & Anno, Ui.Sql("SELECT Destinazione || '/' || TipoOp || '/' || ImpECassa || '/' || ImUCassa || '/' || ImpEBanca || '/' || ImpUBanca || '/' || AnnoPN FROM PrimaNota WHERE DescrOp = 'Affitto'"))
+        Assert.Equal("[DescrOp] Like 'Aff%'", filter)
+        Assert.Equal(1, shown)
+    End Sub
+
+    ' SEARCHhlp's filter string as the Prime Note search dialog builds it: "|" gives an OR of equalities,
+    ' a leading "=" or "<" compares the text; the list keeps the rows it matches.
+    <Theory>
+    <InlineData("Incasso|Affitto", "[DescrOp]='Incasso' OR DescrOp='Affitto'", 2)>
+    <InlineData("=Incasso", "[DescrOp]='Incasso'", 1)>
+    <InlineData("<B", "[DescrOp]<'B'", 1)>
+    Public Sub Search_operators_make_the_filter(typed As String, expected As String, rows As Integer)
+        Setup()
+        Ui.Sql("INSERT INTO PrimaNota (DataPrNota, AnnoPN, Destinazione, TipoOp, Importo, DescrOp) VALUES (@p0, @p1, 'C', 'E', 20, 'Incasso'), (@p0, @p1, 'B', 'U', 150, 'Affitto'), (@p0, @p1, 'C', 'U', 5, 'Cancelleria')", Now.Date, Anno)
+        Dim shown As Integer, filter As String = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnFilter")),
+               Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
+                                              Ui.Edit(s, "DescrOpMemoEdit", typed)
+                                              Ui.Bar(s, "BarMng", "BtnApplyFilter")
+                                              filter = s.FilterString
+                                          End Sub),
+               Ui.When(Function() Ui.Open(Of PrNotaSrcFRM)() Is Nothing, Sub()
+                                                                             Dim f = Ui.Open(Of PrimeNoteFRM)()
+                                                                             shown = CType(f.DataList.DataSource, BindingSource).Count
+                                                                             Ui.Bar(f, "BarMng", "BtnFilterUndo")
+                                                                         End Sub),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) f.Close()),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal(expected, filter)
+        Assert.Equal(rows, shown)
+    End Sub
+End Class
