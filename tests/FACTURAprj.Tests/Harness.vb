@@ -105,9 +105,9 @@ Partial Public Class Ui
         Next
     End Sub
 
-    ''' <summary>A step: once a form of type T is open, do the action on it.</summary>
+    ''' <summary>A step: once a form of type T is the topmost window, do the action on it.</summary>
     Public Shared Function OnForm(Of T As Form)(act As Action(Of T)) As Tuple(Of Func(Of Boolean), Action)
-        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() Open(Of T)() IsNot Nothing, Sub() act(Open(Of T)()))
+        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() TypeOf Top() Is T, Sub() act(Open(Of T)()))
     End Function
 
     ''' <summary>A step: once the condition holds, do the action.</summary>
@@ -122,6 +122,11 @@ Partial Public Class Ui
 
     Public Shared Function Open(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>The topmost open window, the one a user can act on.</summary>
+    Public Shared Function Top() As Form
+        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not f.IsDisposed)
     End Function
 
     ''' <summary>Clicks a tile of MainFRM by its name, as the user does.</summary>

@@ -15,10 +15,10 @@ Partial Public Class Ui
         Next
     End Sub
 
-    ''' <summary>A step: once a form of the given type is open, do the action on it.</summary>
+    ''' <summary>A step: once a form of the given type is the topmost window, do the action on it.</summary>
     Public Shared Function OnForm(t As Type, act As Action(Of Form)) As Tuple(Of Func(Of Boolean), Action)
         Dim find = Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.GetType() Is t)
-        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() find() IsNot Nothing, Sub() act(find()))
+        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() Ui.Top() IsNot Nothing AndAlso Ui.Top().GetType() Is t, Sub() act(find()))
     End Function
 End Class
 
