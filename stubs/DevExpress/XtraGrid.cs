@@ -154,7 +154,7 @@ namespace DevExpress.XtraGrid
             if (dataSource == null) return null;
             if (string.IsNullOrEmpty(dataMember)) return parent ?? ListBindingHelper.GetList(dataSource) as IList;
             if (parent == null) return ListBindingHelper.GetList(dataSource, dataMember) as IList;
-            var drv = parent.Current as DataRowView;
+            var drv = ParentRowView;
             if (drv == null || !drv.Row.Table.ChildRelations.Contains(dataMember)) return null;
             parentRow = drv.Row;
             return drv.CreateChildView(dataMember);
@@ -163,8 +163,10 @@ namespace DevExpress.XtraGrid
         void ParentCurrentChanged(object sender, EventArgs e)
         {
             if (ListMode || dataSource == null) return;
-            if ((parent.Current as DataRowView)?.Row != parentRow || parentRow == null) SetList(ResolveList());
+            if (ParentRowView?.Row != parentRow || parentRow == null) SetList(ResolveList());
         }
+        // Mono's BindingSource.Current throws at position -1 while its list is being reset (.NET gives null).
+        DataRowView ParentRowView { get { return parent.Position >= 0 && parent.Position < parent.Count ? parent.Current as DataRowView : null; } }
         void ParentListChanged(object sender, ListChangedEventArgs e)
         {
             if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.ItemAdded) ParentCurrentChanged(sender, e);

@@ -141,7 +141,6 @@ Public Class InvoiceTests
                 INSERT INTO Pagamenti (RifDoc, DataScad, Importo, ImpResiduo) VALUES (1, @p0, 244, 244)", New Date(Y, 1, 10), Y)
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem1")),
                Ui.OnForm(Of FattMasterFRM)(Sub(f)
-                                               f.DataNav.Buttons.DoClick(f.DataNav.Buttons.First)
                                                Ui.Bar(f, "BarMng", "BtnPagam")
                                                Dim g = f.PagamList.Controls.OfType(Of DataGridView).First()
                                                Dim c = g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.Tag Is f.BandedGridView3.Columns("FlgPagato")).Index

@@ -99,4 +99,33 @@ Public Class ReceiptTests
         Assert.Equal({If(refused, docs, docs + 1), If(refused, 0, 1)}, {rows, If(editing, 1, 0)})
         Assert.Equal(CLng(docs), Ui.Sql("SELECT COUNT(*) FROM " & table))
     End Sub
+
+    ' A stored document opens on itself, alone in the list of its type, with its line in the detail
+    ' grid; an edit (the notes on the second page, "pagato" on a receipt) is saved.
+    <Theory>
+    <InlineData("TileItem3", 3, 1)>
+    <InlineData("TileItem2", 2, 4)>
+    <InlineData("TileItem13", 5, 6)>
+    Public Sub Stored_document_is_shown_and_an_edit_saved(tile As String, tipo As Integer, altroTipo As Integer)
+        Setup()
+        Dim t = If(tipo >= 5, "Rfis", "Doc")
+        Ui.Sql("INSERT INTO " & t & "Testata (TipoDoc, RifCliente, NrDoc, NrDocExt, DataDoc, AnnoDoc, RifSede, ImpTotale) VALUES (@p0, 1, 1, '1', @p2, @p3, 1, 244), (@p1, 1, 1, '1', @p2, @p3, 1, 50);
+                INSERT INTO " & t & "Dettaglio (RifDoc, DescRiga, Quant, ImpUn, InpNetto, RifIva, ImpIva, Totale, TRiga) VALUES (1, 'Visita', 2, 100, 200, 1, 44, 244, 'ST');
+                UPDATE DocTestata SET Cpag1 = 1, Cpag2 = '00', Cpag3 = 0, CodPag = '1000'; UPDATE RfisTestata SET RifTipoPag = 1", tipo, altroTipo, New Date(Y, 1, 10), Y)
+        Dim shown As String = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, tile)),
+               Ui.When(Function() Ui.Top() IsNot Nothing AndAlso Not TypeOf Ui.Top() Is MainFRM,
+                       Sub()
+                           Dim f = Ui.Top()
+                           shown = CType(Ui.Ctl(Of DevExpress.XtraGrid.GridControl)(f, "DataList").DataSource, BindingSource).Count & " " & CType(Ui.Ctl(Of DevExpress.XtraGrid.GridControl)(f, "DettList").MainView, DevExpress.XtraGrid.Views.Grid.GridView).DataRowCount &
+                                   " " & Ui.Ctl(Of BaseEdit)(f, "RifClienteLookUpEdit").Text & " " & Ui.Ctl(Of BaseEdit)(f, "DataDocDateEdit").Text
+                           Ui.Bar(f, "BarMng", "BtnEdit")
+                           If tipo >= 5 Then Ui.Edit(f, "ChkPagato", True) Else Ui.Ctl(Of DevExpress.XtraTab.XtraTabControl)(f, "TabDataPanel").SelectedTabPageIndex = 1 : Ui.Edit(f, "MemoEdit2", "Nota")
+                           Ui.Bar(f, "BarMng", "BtnSave")
+                           f.Close()
+                       End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("1 1 Alfa Srl 10/01/" & Y, shown)
+        Assert.Equal(If(tipo >= 5, "-/1", "Nota/0"), Ui.Sql("SELECT COALESCE(NoteAgg, '-') || '/' || " & If(tipo >= 5, "Pagato", "0") & " FROM " & t & "Testata WHERE IDdoc = 1"))
+    End Sub
 End Class

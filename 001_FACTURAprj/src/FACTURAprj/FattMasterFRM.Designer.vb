@@ -594,8 +594,9 @@ Partial Class FattMasterFRM
         '
         'PagamentiBindingSource
         '
-        Me.PagamentiBindingSource.DataMember = "FK_Pagamenti_0_0"
+        ' DataSource first: Mono's BindingSource drops a DataMember that its source, still initializing, does not list yet.
         Me.PagamentiBindingSource.DataSource = Me.BS
+        Me.PagamentiBindingSource.DataMember = "FK_Pagamenti_0_0"
         '
         'PagamentiTableAdapter
         '

@@ -388,8 +388,9 @@ Partial Class RicevuteFRM
         '
         'RfisDettaglioBindingSource
         '
-        Me.RfisDettaglioBindingSource.DataMember = "FK_RfisDettaglio_0_0"
+        ' DataSource first: Mono's BindingSource drops a DataMember that its source, still initializing, does not list yet.
         Me.RfisDettaglioBindingSource.DataSource = Me.BS
+        Me.RfisDettaglioBindingSource.DataMember = "FK_RfisDettaglio_0_0"
         '
         'IvaDS
         '
