@@ -140,6 +140,25 @@ Public Class MasterDataTests
         End Using
     End Sub
 
+    ' A stored company with no logo opens on its record; a changed name is saved.
+    <Fact>
+    Public Sub Anagrafica_stored_company_without_logo_is_edited()
+        Company()
+        Ui.Sql("UPDATE AnagDitta SET CodFisAz = 'RSSMRA80A01F205X'")
+        Dim shown As String = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem10")),
+               Ui.OnForm(Of AnagDittaFRM)(Sub(f)
+                                              shown = Ui.Ctl(Of TextEdit)(f, "DescrAz1TextEdit").Text
+                                              Ui.Bar(f, "BarMng", "BtnEdit")
+                                              Ui.Edit(f, "DescrAz1TextEdit", "Studio Bianchi")
+                                              Ui.Bar(f, "BarMng", "BtnSave")
+                                              f.Close()
+                                          End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("Studio Rossi", shown)
+        Assert.Equal("Studio Bianchi", Ui.Sql("SELECT DescrAz1 FROM AnagDitta"))
+    End Sub
+
     ' Deleting the 2025 counters with the documents of the ticked types (rows of TipiDoc: 0 Fatture ...
     ' 4 Ricevute fiscali): those documents of 2025 go with their lines, and so do 2025's prime note and
     ' counters; other types and 2026 stay.

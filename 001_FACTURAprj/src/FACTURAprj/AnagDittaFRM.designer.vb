@@ -783,7 +783,8 @@ Partial Class AnagDittaFRM
         'LogoPic
         '
         Me.LogoPic.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.LogoPic.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.BS, "LogoAz", True))
+        ' FormattingEnabled set again: Mono's Binding constructor drops it, and a company with no logo (DBNull) then fails to open.
+        Me.LogoPic.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.BS, "LogoAz", True) With {.FormattingEnabled = True})
         Me.LogoPic.Location = New System.Drawing.Point(482, 102)
         Me.LogoPic.Name = "LogoPic"
         Me.LogoPic.Size = New System.Drawing.Size(270, 56)
