@@ -16,35 +16,40 @@ Public Class DocumentTests
                 INSERT INTO TipoPagamento (CODpag, DESpag, CodRid) VALUES (1, 'Rimessa diretta', 'RD')", CStr(Anno))
     End Sub
 
+    Private Shared Filter As String, Shown As Integer
+
+    ''' <summary>Steps: the Prime Note search looks for the description typed; the filter and the rows the list keeps are noted, the filter undone, the program closed.</summary>
+    Private Shared Function Search(typed As String) As Tuple(Of Func(Of Boolean), Action)()
+        Return {Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
+                                               Ui.Edit(s, "DescrOpMemoEdit", typed)
+                                               Ui.Bar(s, "BarMng", "BtnApplyFilter")
+                                               Filter = s.FilterString
+                                           End Sub),
+                Ui.When(Function() Ui.Open(Of PrNotaSrcFRM)() Is Nothing, Sub()
+                                                                              Dim f = Ui.Open(Of PrimeNoteFRM)()
+                                                                              Shown = CType(f.DataList.DataSource, BindingSource).Count
+                                                                              Ui.Bar(f, "BarMng", "BtnFilterUndo")
+                                                                          End Sub),
+                Ui.OnForm(Of PrimeNoteFRM)(Sub(f) f.Close()),
+                Ui.OnForm(Of MainFRM)(Sub(m) m.Close())}
+    End Function
+
     ' Prime Note: a bank payment of 150 lands in the outgoing bank column; the search for "Aff*" keeps it alone
     ' (the empty bank lookup of the search dialog adds no criterion).
     <Fact>
     Public Sub PrimeNote_new_movement_is_split_and_found_by_the_search()
         Setup()
         Ui.Sql("INSERT INTO PrimaNota (DataPrNota, AnnoPN, Destinazione, TipoOp, Importo, DescrOp) VALUES (@p0, @p1, 'C', 'E', 20, 'Incasso')", Now.Date, Anno)
-        Dim shown As Integer, filter As String = Nothing
-        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
+        Ui.Run({Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
                Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnNew")),
                Ui.OnForm(Of PrimeNoteFRM)(Sub(f)
                                               Ui.Edit(f, "DataPrNotaDateEdit", Now.Date, "DestinazioneRadioGroup", "B", "TipoOpRadioGroup", "U", "Importo", 150D, "DescrOpMemoEdit", "Affitto")
                                               Ui.Bar(f, "BarMng", "BtnSave")
                                               Ui.Bar(f, "BarMng", "BtnFilter")
-                                          End Sub),
-               Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
-                                              Ui.Edit(s, "DescrOpMemoEdit", "Aff*")
-                                              Ui.Bar(s, "BarMng", "BtnApplyFilter")
-                                              filter = s.FilterString
-                                          End Sub),
-               Ui.When(Function() Ui.Open(Of PrNotaSrcFRM)() Is Nothing, Sub()
-                                                                             Dim f = Ui.Open(Of PrimeNoteFRM)()
-                                                                             shown = CType(f.DataList.DataSource, BindingSource).Count
-                                                                             Ui.Bar(f, "BarMng", "BtnFilterUndo")
-                                                                         End Sub),
-               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) f.Close()),
-               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+                                          End Sub)}.Concat(Search("Aff*")).ToArray())
         Assert.Equal("B/U/0/0/0/150/" & Anno, Ui.Sql("SELECT Destinazione || '/' || TipoOp || '/' || ImpECassa || '/' || ImUCassa || '/' || ImpEBanca || '/' || ImpUBanca || '/' || AnnoPN FROM PrimaNota WHERE DescrOp = 'Affitto'"))
-        Assert.Equal("[DescrOp] Like 'Aff%'", filter)
-        Assert.Equal(1, shown)
+        Assert.Equal("[DescrOp] Like 'Aff%'", Filter)
+        Assert.Equal(1, Shown)
     End Sub
 
     ' SEARCHhlp's filter string as the Prime Note search dialog builds it: "|" gives an OR of equalities,
@@ -56,22 +61,9 @@ Public Class DocumentTests
     Public Sub Search_operators_make_the_filter(typed As String, expected As String, rows As Integer)
         Setup()
         Ui.Sql("INSERT INTO PrimaNota (DataPrNota, AnnoPN, Destinazione, TipoOp, Importo, DescrOp) VALUES (@p0, @p1, 'C', 'E', 20, 'Incasso'), (@p0, @p1, 'B', 'U', 150, 'Affitto'), (@p0, @p1, 'C', 'U', 5, 'Cancelleria')", Now.Date, Anno)
-        Dim shown As Integer, filter As String = Nothing
-        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
-               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnFilter")),
-               Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
-                                              Ui.Edit(s, "DescrOpMemoEdit", typed)
-                                              Ui.Bar(s, "BarMng", "BtnApplyFilter")
-                                              filter = s.FilterString
-                                          End Sub),
-               Ui.When(Function() Ui.Open(Of PrNotaSrcFRM)() Is Nothing, Sub()
-                                                                             Dim f = Ui.Open(Of PrimeNoteFRM)()
-                                                                             shown = CType(f.DataList.DataSource, BindingSource).Count
-                                                                             Ui.Bar(f, "BarMng", "BtnFilterUndo")
-                                                                         End Sub),
-               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) f.Close()),
-               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
-        Assert.Equal(expected, filter)
-        Assert.Equal(rows, shown)
+        Ui.Run({Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnFilter"))}.Concat(Search(typed)).ToArray())
+        Assert.Equal(expected, Filter)
+        Assert.Equal(rows, Shown)
     End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class Ui
     ''' <summary>The answer given to the next Yes/No question.</summary>
     Public Shared Answer As DialogResult = DialogResult.Yes
 
-    Private Shared BoxAt As DateTime
+    Private Shared ReadOnly Seen As New HashSet(Of Form)
     Private Shared Steps As Queue(Of Tuple(Of Func(Of Boolean), Action))
 
     ''' <summary>A fresh database from the schema, where Program.Main looks for it.</summary>
@@ -46,7 +46,7 @@ Partial Public Class Ui
 
     ''' <summary>Starts the program with Program.Main and plays the steps; fails on a step not reached in time.</summary>
     Public Shared Sub Run(ParamArray script() As Tuple(Of Func(Of Boolean), Action))
-        Messages.Clear()
+        Messages.Clear() : Seen.Clear()
         Steps = New Queue(Of Tuple(Of Func(Of Boolean), Action))(script)
         Dim err As Exception = Nothing
         Dim t As New Thread(Sub()
@@ -56,13 +56,14 @@ Partial Public Class Ui
                                 AddHandler boxes.Tick, Sub() AnswerBoxes()
                                 AddHandler player.Tick, Sub()
                                                             If Steps.Count = 0 Then player.Stop() : Return
-                                                            If DateTime.Now - BoxAt < TimeSpan.FromMilliseconds(300) OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm") Then Return
                                                             If DateTime.Now - started > TimeSpan.FromSeconds(60) Then
                                                                 err = New TimeoutException("step " & script.Length - Steps.Count & " not reached; messages: " & String.Join(" | ", Messages))
-                                                                Steps.Clear()
-                                                                For Each f In Application.OpenForms.Cast(Of Form).Reverse().ToList() : f.Close() : Next
+                                                                ' Closes the open forms top first, each as a step of its own.
+                                                                Steps = New Queue(Of Tuple(Of Func(Of Boolean), Action))(Application.OpenForms.Cast(Of Form).Reverse().Select(Function(f) [When](Function() True, AddressOf f.Close)))
+                                                                started = DateTime.Now
                                                                 Return
                                                             End If
+                                                            If Busy() Then Return
                                                             Dim s = Steps.Peek()
                                                             If s.Item1.Invoke() Then
                                                                 Steps.Dequeue()
@@ -94,13 +95,23 @@ Partial Public Class Ui
         CType(sender, Form).Owner = Nothing
     End Sub
 
+    ''' <summary>
+    ''' True while a message box is open or a closed dialog's message loop has not ended yet. Mono runs a
+    ''' posted step inside that loop until a message shows it the dialog hidden, and a main form closed
+    ''' there leaves Application.Run waiting for ever (on a busy machine that message comes late).
+    ''' </summary>
+    Private Shared Function Busy() As Boolean
+        Seen.UnionWith(Application.OpenForms.Cast(Of Form))
+        Return Seen.Any(Function(f) f.Modal AndAlso Not f.Visible) OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")
+    End Function
+
     Private Shared Sub AnswerBoxes()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            RemoveHandler f.FormClosed, AddressOf Unown : AddHandler f.FormClosed, AddressOf Unown
+            RemoveHandler f.FormClosed, AddressOf Unown : AddHandler f.FormClosed, AddressOf Unown : Seen.Add(f)
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().StartsWith("Yes"), Answer, DialogResult.OK)
-                f.Close() : BoxAt = DateTime.Now
+                f.Close()
             End If
         Next
     End Sub

@@ -127,8 +127,8 @@ Public Class MasterDataTests
                                               box = f.LogoPic.Size
                                               Ui.Press(f, "LogoBtn")
                                           End Sub),
-               Ui.When(Function() FileDialogForm() IsNot Nothing, Sub() ChooseFile(FileDialogForm(), img)),
-               Ui.When(Function() FileDialogForm() Is Nothing AndAlso Ui.Open(Of AnagDittaFRM)() IsNot Nothing,
+               Ui.When(Function() Ui.FileDialogForm() IsNot Nothing, Sub() Ui.ChooseFile(Ui.FileDialogForm(), img)),
+               Ui.When(Function() Ui.FileDialogForm() Is Nothing AndAlso Ui.Open(Of AnagDittaFRM)() IsNot Nothing,
                        Sub()
                            Ui.Bar(Ui.Open(Of AnagDittaFRM)(), "BarMng", "BtnSave")
                            Ui.Open(Of AnagDittaFRM)().Close()
@@ -192,16 +192,5 @@ Public Class MasterDataTests
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
         Assert.Equal(left, Ui.Sql("SELECT group_concat(x) FROM (SELECT 'D' || TipoDoc || '/' || AnnoDoc AS x FROM DocTestata UNION ALL SELECT 'R' || TipoDoc || '/' || AnnoDoc FROM RfisTestata
                                    UNION ALL SELECT 'd' || RifDoc FROM DocDettaglio UNION ALL SELECT 'P' || AnnoPN FROM PrimaNota UNION ALL SELECT 'C' || AnnoCont FROM Contatori)"))
-    End Sub
-
-    ' Mono's file dialog is a form: the user types the file name and presses Open.
-    Private Shared Function FileDialogForm() As Form
-        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.AcceptButton IsNot Nothing AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Namespace = "System.Windows.Forms")
-    End Function
-
-    Private Shared Sub ChooseFile(dlg As Form, file As String)
-        Dim names = Ui.AllControls(dlg).OfType(Of ComboBox).Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-        names.First().Text = file
-        CType(dlg.AcceptButton, Button).PerformClick()
     End Sub
 End Class

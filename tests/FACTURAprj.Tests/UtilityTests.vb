@@ -25,10 +25,15 @@ Partial Public Class Ui
         Return all.Select(Function(w) TryCast(w.Target, ToolStripDropDown)).LastOrDefault(Function(d) d IsNot Nothing AndAlso d.Visible)
     End Function
 
-    ''' <summary>Types a path into an open file dialog and presses its Open button.</summary>
-    Public Shared Sub ChooseFile(dlg As FileDialog, file As String)
-        CType(GetType(FileDialog).GetField("fileNameComboBox", Any).GetValue(dlg), ComboBox).Text = file
-        CType(GetType(FileDialog).GetField("openSaveButton", Any).GetValue(dlg), Button).PerformClick()
+    ''' <summary>Mono's open file dialog, a form of its own, if one is open.</summary>
+    Public Shared Function FileDialogForm() As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.AcceptButton IsNot Nothing AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Namespace = "System.Windows.Forms")
+    End Function
+
+    ''' <summary>Types a path into the file dialog and presses its Open button.</summary>
+    Public Shared Sub ChooseFile(dlg As Form, file As String)
+        AllControls(dlg).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        CType(dlg.AcceptButton, Button).PerformClick()
     End Sub
 End Class
 
@@ -143,8 +148,7 @@ Public Class UtilityTests
                                       Ui.Press(Ui.Open(Of BkRstFrm), "DropDownButton2")
                                   End Sub),
                Ui.When(Function() Ui.Menu() IsNot Nothing, Sub() Ui.Menu().Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "Dalla posizione di default").PerformClick()),
-               Ui.When(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm"),
-                       Sub() Ui.ChooseFile(Ui.Open(Of BkRstFrm).OpenFileDialog1, copia)),
+               Ui.When(Function() Ui.FileDialogForm() IsNot Nothing, Sub() Ui.ChooseFile(Ui.FileDialogForm(), copia)),
                Ui.AfterMessage(2, Sub() Ui.Open(Of BkRstFrm).Close()),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
         Assert.Equal({"Salvataggio effettuato correttamente", "Ripristino effettuato correttamente"}, Ui.Messages)
