@@ -27,6 +27,15 @@ namespace DevExpress.XtraEditors
     {
         public IStyleController StyleController { get; set; }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        // Mono disables a form's controls around every modal dialog and raises EnabledChanged on each; .NET does not.
+        bool enabledShown = true;
+        public new event EventHandler EnabledChanged;
+        protected override void OnEnabledChanged(EventArgs e)
+        {
+            base.OnEnabledChanged(e);
+            var f = FindForm();
+            if ((f == null || f.Enabled) && Enabled != enabledShown) { enabledShown = Enabled; EnabledChanged?.Invoke(this, e); }
+        }
     }
 
     public partial class BaseStyleControl : BaseControl
@@ -38,7 +47,7 @@ namespace DevExpress.XtraEditors
 
     public abstract partial class BaseEdit : BaseControl
     {
-        object editValue;
+        object editValue, shownRow;
         readonly RepositoryItem properties;
         protected bool fromUser, updating;
         public event EventHandler EditValueChanged;
@@ -49,7 +58,9 @@ namespace DevExpress.XtraEditors
             properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
             properties.Appearance.Changed += (s, e) => properties.Appearance.ApplyTo(this);
             Size = new Size(100, 20);
+            DataBindings.CollectionChanged += (s, e) => { var b = e.Element as Binding; if (b != null && e.Action == CollectionChangeAction.Add) b.Format += (o, a) => shownRow = RowOf(b.BindingManagerBase.Current); };
         }
+        static object RowOf(object item) { return (item as DataRowView)?.Row ?? item; }
         protected abstract RepositoryItem CreateProperties();
         public RepositoryItem Properties { get { return properties; } }
         public bool ReadOnly { get { return properties.ReadOnly; } set { properties.ReadOnly = value; } }
@@ -80,12 +91,15 @@ namespace DevExpress.XtraEditors
             try { EditValue = value; } finally { fromUser = false; }
         }
         // Writes a changed EditValue into the bound field at once (Mono's CurrencyManager.EndCurrentEdit reads no control).
+        // A value the program sets before the binding has brought in the current row (shownRow, from its Format) is left
+        // out: that push replaces it, as on .NET.
         void WriteBindings()
         {
             foreach (Binding b in DataBindings)
             {
                 var bm = b.BindingManagerBase;
                 if (b.PropertyName != "EditValue" || b.DataSourceUpdateMode == DataSourceUpdateMode.Never || bm == null || bm.Position < 0 || bm.Position >= bm.Count) continue;
+                if (!fromUser && shownRow != null && shownRow != RowOf(bm.Current)) continue;
                 var p = TypeDescriptor.GetProperties(bm.Current).Find(b.BindingMemberInfo.BindingField, true);
                 if (p != null && !RepositoryItem.SameValue(p.GetValue(bm.Current), editValue)) try { b.WriteValue(); } catch (Exception) { }
             }

@@ -112,6 +112,41 @@ Public Class MasterDataTests
         Assert.Equal(expected, cf)
     End Sub
 
+    ' Browsing, editing, a warning and a delete leave every client's codice fiscale and birthplace as stored.
+    <Fact>
+    Public Sub Clienti_stored_clients_keep_their_data_through_edit_warning_and_delete()
+        Company()
+        Ui.Sql("INSERT INTO Clienti (Descr1, Descr2, RifTipo, CodFis, PIVA) VALUES ('Alfa Costruzioni', 'SpA', 1, '01234567890', '01234567890');
+                INSERT INTO Clienti (Descr1, Descr2, RifTipo, Sex, BirthDate, LuogoNasc, ComuneNasc, CodFis) VALUES ('Bianchi', 'Giulia', 0, 'F', @p0, 0, '015146', 'BNCGLI85L55F205B');
+                INSERT INTO Clienti (Descr1, Descr2, RifTipo, Sex, BirthDate, LuogoNasc, StatoEstNasc, CodFis) VALUES ('Verdi', 'Luca', 0, 'M', @p1, 1, 5, 'VRDLCU70A01Z112X')", New Date(1985, 7, 15), New Date(1970, 1, 1))
+        Dim shown As String = Nothing, typed As String = Nothing
+        Dim pick = Sub(f As ClientiFRM, row As Integer)
+                       Dim g = f.DataList.Controls.OfType(Of DataGridView).First()
+                       g.CurrentCell = g(g.CurrentCell.ColumnIndex, row)
+                   End Sub
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f)
+                                            pick(f, 1)
+                                            shown = Ui.Ctl(Of TextEdit)(f, "CodFisText").Text & "/" & Ui.Ctl(Of TextEdit)(f, "LookUpEdit1").Text
+                                            Ui.Bar(f, "BarMng", "BtnEdit")
+                                            Ui.Edit(f, "IndirizzoTextEdit", "Via Roma 1")
+                                            Ui.Bar(f, "BarMng", "BtnSave")
+                                            Ui.Bar(f, "BarMng", "BtnToggle") : pick(f, 0)
+                                            Ui.Bar(f, "BarMng", "BtnEdit")
+                                            Ui.Edit(f, "PIVATextEdit", "", "CodFisText", "09876543210")
+                                            Ui.Bar(f, "BarMng", "BtnSave")
+                                            typed = Ui.Ctl(Of TextEdit)(f, "CodFisText").Text
+                                            Ui.Bar(f, "BarMng", "BtnUndo")
+                                            Ui.Bar(f, "BarMng", "BtnToggle") : pick(f, 2)
+                                            Ui.Bar(f, "BarMng", "BtnDel")
+                                            f.Close()
+                                        End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal({"BNCGLI85L55F205B/Milano", "09876543210", "Occorre inserire la partita IVA e il codice fiscale del cliente.|Confermi l'eliminazione di questo record ?",
+                      "Alfa Costruzioni/01234567890/01234567890/-/-|Bianchi/BNCGLI85L55F205B/-/015146/Via Roma 1"},
+                     {shown, typed, String.Join("|", Ui.Messages), Ui.Sql("SELECT group_concat(Descr1 || '/' || COALESCE(CodFis, '-') || '/' || COALESCE(PIVA, '-') || '/' || COALESCE(ComuneNasc, '-') || '/' || COALESCE(Indirizzo, '-'), '|') FROM (SELECT * FROM Clienti ORDER BY Descr1)")})
+    End Sub
+
     <Fact>
     Public Sub Anagrafica_new_company_with_its_logo_is_saved()
         Ui.FreshDb()
@@ -159,6 +194,41 @@ Public Class MasterDataTests
         Assert.Equal("Studio Bianchi", Ui.Sql("SELECT DescrAz1 FROM AnagDitta"))
     End Sub
 
+    ' In the list of document types that "Elimina" shows, ticks the given rows and presses OK.
+    Private Shared Sub TickAndConfirm(f As ContatoriFRM, rows As IEnumerable(Of Integer))
+        Dim g = f.DocList.Controls.OfType(Of DataGridView).First()
+        For Each r In rows
+            g.CurrentCell = g(0, r) : g.BeginEdit(False)
+            CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True : g.NotifyCurrentCellDirty(True) : g.EndEdit()
+        Next
+        Ui.Press(f, "BtnOk")
+    End Sub
+
+    ' A year's counters created, then changed, then deleted without closing the form.
+    <Fact>
+    Public Sub Contatori_new_year_is_changed_and_deleted_in_one_opening()
+        Company()
+        Ui.Sql("INSERT INTO Sedi (CodSede, DescrSede) VALUES ('BO1', 'Bologna')")
+        Dim changed As Object = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem11")),
+               Ui.OnForm(Of ContatoriFRM)(Sub(f)
+                                              Ui.Bar(f, "BarMng", "BtnNew")
+                                              Ui.Edit(f, "AnnoContTextEdit", "2025", "RifSedeLookUpEdit", 1)
+                                              Ui.Bar(f, "BarMng", "BtnSave")
+                                              Ui.Bar(f, "BarMng", "BtnEdit")
+                                              Ui.Edit(f, "ProgrFatt", 7)
+                                              Ui.Bar(f, "BarMng", "BtnSave")
+                                              changed = Ui.Sql("SELECT group_concat(AnnoCont || '/' || RIFsede || '/' || ContFatt) FROM Contatori")
+                                              Ui.Bar(f, "BarMng", "BtnDel")
+                                              TickAndConfirm(f, Enumerable.Range(0, f.DocList.Controls.OfType(Of DataGridView).First().RowCount))
+                                              f.Close()
+                                          End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("2025/1/7", changed)
+        Assert.Equal(2, Ui.Messages.Count) ' the two questions of "Elimina", no database error
+        Assert.Equal(0L, Ui.Sql("SELECT COUNT(*) FROM Contatori"))
+    End Sub
+
     ' Deleting the 2025 counters with the documents of the ticked types (rows of TipiDoc: 0 Fatture ...
     ' 4 Ricevute fiscali): those documents of 2025 go with their lines, and so do 2025's prime note and
     ' counters; other types and 2026 stay.
@@ -178,16 +248,7 @@ Public Class MasterDataTests
                                               f.DataNav.Buttons.DoClick(f.DataNav.Buttons.Next)
                                               Ui.Bar(f, "BarMng", "BtnDel")
                                           End Sub),
-               Ui.When(Function() Ui.Open(Of ContatoriFRM)()?.DocListPanel.Visible,
-                       Sub()
-                           Dim f = Ui.Open(Of ContatoriFRM)()
-                           Dim g = f.DocList.Controls.OfType(Of DataGridView).First()
-                           For Each r In ticked.Split(","c).Select(AddressOf Integer.Parse)
-                               g.CurrentCell = g(0, r) : g.BeginEdit(False)
-                               CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True : g.NotifyCurrentCellDirty(True) : g.EndEdit()
-                           Next
-                           Ui.Press(f, "BtnOk")
-                       End Sub),
+               Ui.When(Function() Ui.Open(Of ContatoriFRM)()?.DocListPanel.Visible, Sub() TickAndConfirm(Ui.Open(Of ContatoriFRM)(), ticked.Split(","c).Select(AddressOf Integer.Parse))),
                Ui.OnForm(Of ContatoriFRM)(Sub(f) f.Close()),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
         Assert.Equal(left, Ui.Sql("SELECT group_concat(x) FROM (SELECT 'D' || TipoDoc || '/' || AnnoDoc AS x FROM DocTestata UNION ALL SELECT 'R' || TipoDoc || '/' || AnnoDoc FROM RfisTestata

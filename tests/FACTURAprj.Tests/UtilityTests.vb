@@ -134,6 +134,7 @@ Public Class UtilityTests
         File.Delete(pdf)
     End Sub
 
+    ' The copy is restored on a database left without company and clients (the tile opens without a company).
     <Fact>
     Public Sub Backup_di_default_e_ripristino_della_copia()
         Company()
@@ -144,16 +145,18 @@ Public Class UtilityTests
                Ui.OnForm(Of BkRstFrm)(Sub(f) Ui.Press(f, "DropDownButton1")),
                Ui.When(Function() Ui.Menu() IsNot Nothing, Sub() Ui.Menu().Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "Nella posizione di default").PerformClick()),
                Ui.AfterMessage(1, Sub()
-                                      Ui.Sql("DELETE FROM Clienti")
-                                      Ui.Press(Ui.Open(Of BkRstFrm), "DropDownButton2")
+                                      Ui.Sql("DELETE FROM Clienti; DELETE FROM AnagDitta")
+                                      Ui.Open(Of BkRstFrm).Close()
                                   End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "BkRest")),
+               Ui.OnForm(Of BkRstFrm)(Sub(f) Ui.Press(f, "DropDownButton2")),
                Ui.When(Function() Ui.Menu() IsNot Nothing, Sub() Ui.Menu().Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "Dalla posizione di default").PerformClick()),
                Ui.When(Function() Ui.FileDialogForm() IsNot Nothing, Sub() Ui.ChooseFile(Ui.FileDialogForm(), copia)),
                Ui.AfterMessage(2, Sub() Ui.Open(Of BkRstFrm).Close()),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
         Assert.Equal({"Salvataggio effettuato correttamente", "Ripristino effettuato correttamente"}, Ui.Messages)
         Data.SQLite.SQLiteConnection.ClearAllPools()
-        Assert.Equal("Verdi", Ui.Sql("SELECT Descr1 FROM Clienti"))
+        Assert.Equal("Verdi/Studio Rossi", Ui.Sql("SELECT Descr1 || '/' || DescrAz1 FROM Clienti, AnagDitta"))
     End Sub
 
     <Fact>

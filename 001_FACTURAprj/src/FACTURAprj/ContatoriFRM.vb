@@ -17,6 +17,8 @@ Public Class ContatoriFRM
         End With
 
         TA.Fill(DS.Contatori)
+        ' A new row gets the IDcont the database gives it, so it can be changed and deleted before reopening.
+        TA.InitEvents()
 
         SediTableAdapter.FillBy(SediDS.Sedi)
 

@@ -601,7 +601,7 @@ Partial Class MainFRM
         Me.BkRest.AppearanceItem.Normal.Options.UseBackColor = True
         Me.BkRest.AppearanceItem.Normal.Options.UseBorderColor = True
         TileItemElement18.ImageIndex = 8
-        TileItemElement18.Text = "Backup / Ripristino"
+        TileItemElement18.Text = "Backup / Restore dati"
         TileItemElement18.TextAlignment = DevExpress.XtraEditors.TileItemContentAlignment.MiddleCenter
         Me.BkRest.Elements.Add(TileItemElement18)
         Me.BkRest.Id = 47

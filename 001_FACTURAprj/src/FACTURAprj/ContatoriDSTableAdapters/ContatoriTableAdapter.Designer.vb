@@ -363,6 +363,14 @@ Namespace FACTURAprj.ContatoriDSTableAdapters
             Return Me.Adapter.Update(dataSet, "Contatori")
         End Function
         
+        Public Sub InitEvents()
+            AddHandler _adapter.RowUpdated, AddressOf _adapter_RowUpdated
+        End Sub
+        
+        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.Common.RowUpdatedEventArgs)
+            SQLiteIDHelper.SetPrimaryKey(_transaction, e)
+        End Sub
+        
     End Class
     
 End Namespace
