@@ -96,7 +96,8 @@ Public Class InvoiceTests
     End Sub
 
     ' A credit note of 100 + 22 % VAT on invoice 1 (instalments of 100: the first paid, two open) is
-    ' credited on the open ones from the first: 100 and 22; deleting the note gives them back.
+    ' credited on the open ones from the first: 100 and 22, its line showing the VAT rate; its notes
+    ' edited and saved again, it keeps one payment row; deleting the note gives the credit back.
     <Fact>
     Public Sub Note_di_credito_adjust_and_restore_the_payments_of_the_invoice()
         Setup(contatori:=", ContFatt) VALUES (@p0, 1, 1")
@@ -104,7 +105,7 @@ Public Class InvoiceTests
                 INSERT INTO Pagamenti (RifDoc, DataScad, Importo, FlgPagato, ImpPagato, ImpResiduo) VALUES
                   (1, @p2, 100, 1, 100, 0), (1, @p3, 100, 0, 0, 100), (1, @p4, 100, 0, 0, 100)",
                New Date(Y, 1, 10), Y, New Date(Y, 2, 10), New Date(Y, 3, 10), New Date(Y, 4, 10))
-        Dim saved As String = Nothing
+        Dim saved As String = Nothing, aliquota As Object = Nothing
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem3")),
                Ui.OnForm(Of NotaCredFRM)(Sub(f)
                                              Ui.Bar(f, "BarMng", "BtnNew")
@@ -117,14 +118,40 @@ Public Class InvoiceTests
                                            End Sub),
                Ui.OnForm(Of NotaCredFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnSave")),
                Ui.OnForm(Of NotaCredFRM)(Sub(f)
+                                             Dim g = f.DettList.Controls.OfType(Of DataGridView).First()
+                                             aliquota = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.HeaderText = "Aliq. IVA").Index, 0).Value
+                                             Ui.Bar(f, "BarMng", "BtnEdit")
+                                             Ui.Ctl(Of DevExpress.XtraTab.XtraTabControl)(f, "TabDataPanel").SelectedTabPageIndex = 1 : Ui.Edit(f, "MemoEdit2", "Nota")
+                                             Ui.Bar(f, "BarMng", "BtnSave")
                                              saved = Ui.Sql("SELECT NrDocExt || '/' || ImpTotale || '/' || RifNota FROM DocTestata WHERE TipoDoc = 3") & " " & Accrediti()
                                              Ui.Bar(f, "BarMng", "BtnDel")
                                              f.Close()
                                          End Sub),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
-        Assert.Equal("1/-122/1 del 10/01/" & Y & " 100/-/0 100/100/0 100/22/78 -122/-/-", saved)
+        Assert.Equal("22 1/-122/1 del 10/01/" & Y & " 100/-/0 100/100/0 100/22/78 -122/-/-", aliquota & " " & saved)
         Assert.Equal("100/0/0 100/0/100 100/0/100", Accrediti())
         Assert.Equal(0L, Ui.Sql("SELECT COUNT(*) FROM DocTestata WHERE TipoDoc = 3"))
+    End Sub
+
+    ' An invoice of 300 with 100 paid and 122 credited by a note: the list's paid / credited amount and
+    ' the print's "Residuo da pagare" count both.
+    <Fact>
+    Public Sub Fatture_paid_and_credited_in_the_list_and_the_print()
+        Setup(contatori:=", ContFatt) VALUES (@p0, 1, 1")
+        Ui.Sql("INSERT INTO DocTestata (TipoDoc, RifCliente, NrDoc, NrDocExt, DataDoc, AnnoDoc, RifSede, ImpTotale, Cpag1, Cpag2, Cpag3, CodPag) VALUES (1, 1, 1, '1', @p0, @p1, 1, 300, 1, '21', 0, '1210');
+                INSERT INTO Pagamenti (RifDoc, DataScad, Importo, FlgPagato, ImpPagato, ImpAccred, ImpResiduo) VALUES (1, @p0, 100, 1, 100, NULL, 0), (1, @p0, 100, 0, 0, 100, 0), (1, @p0, 100, 0, 0, 22, 78)", New Date(Y, 1, 10), Y)
+        Dim pagato As Object = Nothing, stampa As String = Nothing
+        Ui.Run({Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem1")),
+                Ui.OnForm(Of FattMasterFRM)(Sub(f)
+                                                pagato = f.BandedGridView2.GetRowCellValue(0, "TotPag")
+                                                Ui.Bar(f, "BarMng", "BtnPreview")
+                                            End Sub),
+                Ui.OnForm(Of PreviewFRM)(Sub(p)
+                                             stampa = Ui.PageText(p)
+                                             p.Close()
+                                         End Sub)}.Concat(CloseAll()).ToArray())
+        Assert.Equal(222D, Convert.ToDecimal(pagato))
+        Assert.Matches("Residuo da pagare\n[^\n]*78,00", stampa)
     End Sub
 
     Private Shared Function Accrediti() As String

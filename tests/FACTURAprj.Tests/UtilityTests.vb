@@ -170,6 +170,7 @@ Public Class UtilityTests
 
     <Theory>
     <InlineData("<update><version>{0}</version></update>", "Il software è aggiornato.")>
+    <InlineData("<update><version>9.9.9.9</version></update>", "È disponibile la versione 9.9.9.9 del software.")>
     <InlineData(Nothing, "Connessione Internet non disponibile.")>
     <InlineData("<update><version>1.0", "Errore durante lo scaricamento del file di aggiornamento.")>
     Public Sub Aggiornamento_software(manifest As String, atteso As String)

@@ -140,7 +140,7 @@ Partial Public Class FattREP
             "SELECT CASE T.TipoDoc WHEN 2 THEN 'FATTURA PRO FORMA' WHEN 3 THEN 'NOTA DI CREDITO' WHEN 4 THEN 'PREVENTIVO' ELSE 'FATTURA' END AS TitoloDoc, " & _
             "T.NrDocExt, T.DataDoc, CASE WHEN COALESCE(T.RifNota, '') = '' THEN '' ELSE 'Rif. documento: ' || T.RifNota END AS RifNota, T.NoteAgg, T.DesPag, " & _
             "TRIM(COALESCE(B.DesBanca, '') || COALESCE('   IBAN ' || B.IBAN, '')) AS Banca, CAST(COALESCE(T.ImpTotale, 0) AS REAL) AS ImpTotale, " & _
-            "CAST(COALESCE((SELECT SUM(ImpPagato) FROM Pagamenti WHERE RifDoc = T.IDdoc), 0) AS REAL) AS TotPagato, A.DescrAz1, A.DescrAz2, " & _
+            "CAST(COALESCE((SELECT SUM(COALESCE(ImpPagato, 0) + COALESCE(ImpAccred, 0)) FROM Pagamenti WHERE RifDoc = T.IDdoc), 0) AS REAL) AS TotPagato, A.DescrAz1, A.DescrAz2, " & _
             "TRIM(COALESCE(A.IndirizzoAz, '') || '  ' || COALESCE(A.CAPAz, '') || ' ' || COALESCE(A.ComuneAz, '') || COALESCE(' (' || A.ProvAz || ')', '')) AS IndirAz, " & _
             "TRIM(COALESCE('P. IVA ' || A.PivaAz, '') || COALESCE('   C.F. ' || A.CodFisAz, '')) AS FiscAz, " & _
             "TRIM(COALESCE(C.Titolo, '') || ' ' || COALESCE(C.Descr1, '') || ' ' || COALESCE(C.Descr2, '')) AS Cliente, C.Indirizzo, " & _

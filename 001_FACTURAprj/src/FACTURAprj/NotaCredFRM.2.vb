@@ -268,9 +268,11 @@ Partial Public Class NotaCredFRM
         BS.Current("RifSede") = RifSedeLookUpEdit.EditValue
         BS.Current("ImpTotale") = BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
         DocDettaglioBindingSource.Current("Sconto") = 0
-        ' Every save appends one payment row due now for the full document total.
-        PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.Append)
-        BandedGridView3.SetFocusedRowCellValue("DataScad", Now)
+        ' The note has one payment row, due on its first save, holding the document total.
+        If BandedGridView3.DataRowCount = 0 Then
+            PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.Append)
+            BandedGridView3.SetFocusedRowCellValue("DataScad", Now)
+        End If
         BandedGridView3.SetFocusedRowCellValue("Importo", BandedGridView1.Columns("Totale").SummaryItem.SummaryValue)
         BandedGridView3.UpdateCurrentRow()
         Res = DataSetSave()

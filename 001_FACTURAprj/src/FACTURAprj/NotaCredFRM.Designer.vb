@@ -736,6 +736,7 @@ Partial Class NotaCredFRM
     Me.RepositoryItemLookUpEdit1.AutoHeight = False
     Me.RepositoryItemLookUpEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
     Me.RepositoryItemLookUpEdit1.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("IDiva", "IDiva", 48, DevExpress.Utils.FormatType.None, "", False, DevExpress.Utils.HorzAlignment.Near), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("CodIva", "Cod Iva", 48, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DescrIva", "Descr Iva", 56, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("AliqIva", "Aliq Iva", 46, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
+    Me.RepositoryItemLookUpEdit1.DataSource = Me.IvaBindingSource
     Me.RepositoryItemLookUpEdit1.DisplayMember = "AliqIva"
     Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
     Me.RepositoryItemLookUpEdit1.NullText = ""

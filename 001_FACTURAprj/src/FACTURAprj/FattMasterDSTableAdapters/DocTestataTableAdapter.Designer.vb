@@ -310,7 +310,7 @@ Namespace FACTURAprj.FattMasterDSTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT [IDdoc], [TipoDoc], [RifCliente], [NrDoc], [NrDocExt], [DataDoc], [AnnoDo"& _ 
                 "c], [RifSede], [ImpTotale], [NoteAgg], [RifBanca], [Cpag1], [Cpag2], [Cpag3], [D"& _ 
-                "esPag], [CodPag], [RifNota], [Definitivo], (SELECT SUM([ImpPagato]) FROM [Pagame"& _ 
+                "esPag], [CodPag], [RifNota], [Definitivo], (SELECT SUM(COALESCE([ImpPagato], 0) + COALESCE([ImpAccred], 0)) FROM [Pagame"& _ 
                 "nti] WHERE [Pagamenti].[RifDoc] = [DocTestata].[IDdoc]) AS [TotPag], (SELECT SUM"& _ 
                 "([ImpResiduo]) FROM [Pagamenti] WHERE [Pagamenti].[RifDoc] = [DocTestata].[IDdoc"& _ 
                 "]) AS [TotRes] FROM [DocTestata] ORDER BY [DataDoc], [NrDoc]"
@@ -319,7 +319,7 @@ Namespace FACTURAprj.FattMasterDSTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT [IDdoc], [TipoDoc], [RifCliente], [NrDoc], [NrDocExt], [DataDoc], [AnnoDo"& _ 
                 "c], [RifSede], [ImpTotale], [NoteAgg], [RifBanca], [Cpag1], [Cpag2], [Cpag3], [D"& _ 
-                "esPag], [CodPag], [RifNota], [Definitivo], (SELECT SUM([ImpPagato]) FROM [Pagame"& _ 
+                "esPag], [CodPag], [RifNota], [Definitivo], (SELECT SUM(COALESCE([ImpPagato], 0) + COALESCE([ImpAccred], 0)) FROM [Pagame"& _ 
                 "nti] WHERE [Pagamenti].[RifDoc] = [DocTestata].[IDdoc]) AS [TotPag], (SELECT SUM"& _ 
                 "([ImpResiduo]) FROM [Pagamenti] WHERE [Pagamenti].[RifDoc] = [DocTestata].[IDdoc"& _ 
                 "] AND COALESCE([ImpResiduo], 0) > 0 AND [DataScad] < date('now', 'localtime')) A"& _ 
