@@ -221,4 +221,43 @@ Public Class InvoiceTests
         Ui.Run(s.ToArray())
         Assert.Equal(expected, Ui.Sql("SELECT group_concat(DescRiga || '=' || InpNetto || '+' || ImpIva || '=' || Totale, ' | ') FROM DocDettaglio WHERE TRiga = 'RT'") & " / " & Ui.Sql("SELECT ImpTotale || '' FROM DocTestata"))
     End Sub
+
+    <Runtime.InteropServices.DllImport("gdiplus.dll")>
+    Private Shared Function GdipGetPostScriptGraphicsContext(file As String, w As Integer, h As Integer, dpiX As Double, dpiY As Double, ByRef g As IntPtr) As Integer
+    End Function
+
+    ' "Stampa" of the preview on the PostScript page in points that Mono gives a printer (made here
+    ' without one): each text starts inside its box of the preview, at its font's size in points.
+    <Fact>
+    Public Sub Fatture_stampa_come_in_anteprima()
+        Setup()
+        Const NP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim ps = IO.Path.GetTempFileName(), boxes As New List(Of Tuple(Of Single, Drawing.RectangleF))
+        Dim s = NewInvoice(New Date(Y, 1, 10), "21", False, {"Consulenza", 2, 100, 1}, {"Diritti", 1, 12.5, 2})
+        s.Add(Ui.OnForm(Of FattMasterFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnPreview")))
+        s.Add(Ui.OnForm(Of PreviewFRM)(Sub(p)
+                                           Dim pg = CType(p.DocView.DocumentSource.GetType().GetField("Pages", NP).GetValue(p.DocView.DocumentSource), IList)(0)
+                                           boxes.AddRange(From it In CType(pg.GetType().GetField("Items").GetValue(pg), IEnumerable) Let f = TryCast(it.GetType().GetField("Font").GetValue(it), Drawing.Font)
+                                                          Where f IsNot Nothing Select Tuple.Create(f.SizeInPoints, Drawing.RectangleF.Inflate(it.GetType().GetField("R").GetValue(it), 1, 1)))
+                                           Ui.Bar(p, "BarMng", "BtnPrint")
+                                       End Sub))
+        s.Add(Ui.When(Function() Ui.FileDialogForm() IsNot Nothing, Sub()
+                                                                      Dim d = Ui.FileDialogForm(), h As IntPtr
+                                                                      Dim doc = CType(d.GetType().GetField("owner", NP).GetValue(d), PrintDialog).Document
+                                                                      GdipGetPostScriptGraphicsContext(ps, 595, 842, 300, 300, h)
+                                                                      Using g = Drawing.Graphics.FromHdc(h)
+                                                                          GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", NP).Invoke(doc, {New Drawing.Printing.PrintPageEventArgs(g, Nothing, Nothing, doc.DefaultPageSettings)})
+                                                                      End Using
+                                                                      CType(d.CancelButton, Button).PerformClick()
+                                                                  End Sub))
+        s.Add(Ui.OnForm(Of PreviewFRM)(Sub(p) p.Close()))
+        s.AddRange(CloseAll())
+        Ui.Run(s.ToArray())
+        ' cairo starts a text run as "size 0 0 -size x y Tm", in points
+        Dim tm = Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(ps), "([\d.]+) 0 0 -[\d.]+ ([\d.]+) ([\d.]+) Tm").Cast(Of Text.RegularExpressions.Match).
+            Select(Function(m) {1, 2, 3}.Select(Function(i) Single.Parse(m.Groups(i).Value, Globalization.CultureInfo.InvariantCulture)).ToArray()).ToList()
+        IO.File.Delete(ps)
+        Assert.NotEmpty(tm)
+        Assert.All(tm, Sub(t) Assert.True(boxes.Any(Function(b) Math.Abs(b.Item1 - t(0)) < 0.05 AndAlso b.Item2.Contains(t(1) / 0.72F, t(2) / 0.72F)), String.Join(" ", t)))
+    End Sub
 End Class
