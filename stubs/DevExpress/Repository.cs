@@ -71,7 +71,11 @@ namespace DevExpress.XtraEditors.Repository
         {
             if (editValue == null || editValue is DBNull) return NullText;
             if (Mask.UseMaskAsDisplayFormat && Mask.MaskType != MaskType.None && !string.IsNullOrEmpty(Mask.EditMask) && editValue is IFormattable)
-                return ((IFormattable)editValue).ToString(Mask.EditMask, CultureInfo.CurrentCulture);
+            {
+                // A numeric "P" mask shows the value as it is with the percent sign; only "p" multiplies it by 100 (.NET's P always does).
+                var v = Mask.MaskType == MaskType.Numeric && Mask.EditMask[0] == 'P' ? Convert.ToDecimal(editValue) / 100 : editValue;
+                return ((IFormattable)v).ToString(Mask.EditMask, CultureInfo.CurrentCulture);
+            }
             return base.GetDisplayText(editValue);
         }
     }
@@ -114,6 +118,7 @@ namespace DevExpress.XtraEditors.Repository
 
     public partial class RepositoryItemSpinEdit : RepositoryItemButtonEdit
     {
+        public RepositoryItemSpinEdit() { Mask.MaskType = MaskType.Numeric; }   // a spin editor's mask is numeric
         public decimal Increment { get; set; } = 1;
         public bool IsFloatValue { get; set; } = true;
         public decimal MaxValue { get; set; }

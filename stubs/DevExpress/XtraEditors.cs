@@ -8,6 +8,7 @@ using System.Diagnostics;
 using System.Drawing;
 using System.Globalization;
 using System.Linq;
+using System.Reflection;
 using System.Windows.Forms;
 using DevExpress.LookAndFeel;
 using DevExpress.Utils;
@@ -251,7 +252,8 @@ namespace DevExpress.XtraEditors
             if (c == null) return;
             popup = new ToolStripDropDown { Padding = Padding.Empty };
             popup.Items.Add(new ToolStripControlHost(c) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = c.Size });
-            popup.Closed += (s, e) => { popup = null; Box.Focus(); Closed?.Invoke(this, new ClosedEventArgs()); };
+            // Mono's drop-down keeps the keyboard after Close (only a click elsewhere gave it back): release it, as its dismissal does.
+            popup.Closed += (s, e) => { typeof(ToolStrip).GetProperty("KeyboardActive", BindingFlags.NonPublic | BindingFlags.Instance)?.SetValue(s, false); popup = null; Box.Focus(); Closed?.Invoke(this, new ClosedEventArgs()); };
             popup.Show(this, new Point(0, Height));
             c.Focus();
         }
@@ -486,6 +488,8 @@ namespace DevExpress.XtraEditors
             get { return Properties.GetIndex(EditValue); }
             set { EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null; }
         }
+        // As in DevExpress: the selected item's Value as text; setting it has no effect.
+        public override string Text { get { int i = SelectedIndex; return i < 0 ? "" : Convert.ToString(Properties.Items[i].Value, CultureInfo.CurrentCulture); } set { } }
         void Rebuild()
         {
             panel.Controls.Clear();

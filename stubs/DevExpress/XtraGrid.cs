@@ -83,7 +83,7 @@ namespace DevExpress.XtraGrid
         readonly Panel footer = new Panel { Dock = DockStyle.Bottom, Height = 22, Visible = false };
         object dataSource; string dataMember; BaseView mainView;
         BindingSource parent; DataRow parentRow; IList list;
-        int focused = -1, initCount; bool syncing; object editStart;
+        int focused = -1, initCount; bool syncing; object editStart; string searchText = "";
         internal readonly HashSet<int> Checked = new HashSet<int>();
 
         public GridControl()
@@ -102,7 +102,8 @@ namespace DevExpress.XtraGrid
                 e.Control.TextChanged -= EditorTextChanged; e.Control.TextChanged += EditorTextChanged;
                 e.Control.KeyDown -= EditorKeyDown; e.Control.KeyDown += EditorKeyDown;
             };
-            g.CurrentCellChanged += (s, e) => { if (!syncing && g.CurrentCell != null) FocusedRow = g.CurrentCell.RowIndex; };
+            g.CurrentCellChanged += (s, e) => { if (!syncing && g.CurrentCell != null) { FocusedRow = g.CurrentCell.RowIndex; searchText = ""; } };
+            g.KeyPress += (s, e) => e.Handled = IncrementalSearch(e.KeyChar);
             g.DoubleClick += (s, e) => OnDoubleClick(e);
             g.Scroll += (s, e) => footer.Invalidate();
             g.ColumnWidthChanged += (s, e) => footer.Invalidate();
@@ -288,6 +289,18 @@ namespace DevExpress.XtraGrid
             var c = Cells.Columns[col].Tag as GridColumn;
             if (c == null) return true;
             return View.OptionsBehavior.Editable && c.OptionsColumn.AllowEdit && c.OptionsColumn.AllowFocus && !c.OptionsColumn.ReadOnly && !(c.ColumnEdit?.ReadOnly ?? false);
+        }
+
+        // AllowIncrementalSearch: the characters typed locate, from the focused row on, the first row whose text in the
+        // focused column starts with them; moving the focus ends the search.
+        bool IncrementalSearch(char ch)
+        {
+            var c = Cells.CurrentCell?.OwningColumn.Tag as GridColumn;
+            if (View == null || !View.OptionsBehavior.AllowIncrementalSearch || c == null || Cells.IsCurrentCellInEditMode || char.IsControl(ch)) return false;
+            var text = searchText + ch;
+            for (int i = Math.Max(FocusedRow, 0); i < RowCount; i++)
+                if (View.GetDisplayText(c, View.GetRowCellValue(i, c)).StartsWith(text, StringComparison.CurrentCultureIgnoreCase)) { searchText = text; FocusedRow = i; break; }
+            return true;
         }
 
         void EditorKeyDown(object sender, KeyEventArgs e) { if (e.KeyCode == Keys.Enter) Cells.EndEdit(); }

@@ -133,6 +133,31 @@ Public Class InvoiceTests
         Assert.Equal(0L, Ui.Sql("SELECT COUNT(*) FROM DocTestata WHERE TipoDoc = 3"))
     End Sub
 
+    ' A stored line with a 10 % discount shows "10%" in the lines grid; modified through the line
+    ' form (its price changed) it is saved with the discount still 10.
+    <Fact>
+    Public Sub Fatture_line_modified_keeps_its_discount()
+        Setup(contatori:=", ContFatt) VALUES (@p0, 1, 1")
+        Ui.Sql("INSERT INTO DocTestata (TipoDoc, RifCliente, NrDoc, NrDocExt, DataDoc, AnnoDoc, RifSede, ImpTotale, Cpag1, Cpag2, Cpag3, CodPag) VALUES (1, 1, 1, '1', @p0, @p1, 1, 219.6, 1, '00', 0, '1000');
+                INSERT INTO DocDettaglio (RifDoc, DescRiga, Quant, ImpUn, Sconto, InpNetto, RifIva, ImpIva, Totale, TRiga) VALUES (1, 'Consulenza', 2, 100, 10, 180, 1, 39.6, 219.6, 'ST');
+                INSERT INTO Pagamenti (RifDoc, DataScad, Importo, ImpResiduo) VALUES (1, @p0, 219.6, 219.6)", New Date(Y, 1, 10), Y)
+        Dim shown As Object = Nothing
+        Ui.Run({Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem1")),
+                Ui.OnForm(Of FattMasterFRM)(Sub(f)
+                                                Dim g = f.DettList.Controls.OfType(Of DataGridView).First()
+                                                shown = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.HeaderText = "Sconto").Index, 0).Value
+                                                Ui.Bar(f, "BarMng", "BtnEdit")
+                                                Ui.Bar(f, "BarMng3", "BtnModItem")
+                                            End Sub),
+                Ui.OnForm(Of DocDetailsFRM)(Sub(d)
+                                                Ui.Edit(d, "IMPU", 120)
+                                                Ui.Bar(d, "BarMng", "BtnUpdate")
+                                            End Sub),
+                Ui.OnForm(Of FattMasterFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnSave"))}.Concat(CloseAll()).ToArray())
+        Assert.Equal("10%", shown)
+        Assert.Equal("120/10/216", Ui.Sql("SELECT ImpUn || '/' || Sconto || '/' || InpNetto FROM DocDettaglio"))
+    End Sub
+
     ' An invoice of 300 with 100 paid and 122 credited by a note: the list's paid / credited amount and
     ' the print's "Residuo da pagare" count both.
     <Fact>

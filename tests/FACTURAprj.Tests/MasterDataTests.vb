@@ -8,6 +8,14 @@ Partial Public Class Ui
         Ctl(Of Control)(form, name).Controls.OfType(Of Button).First().PerformClick()
     End Sub
 
+    ''' <summary>Types text into a control's window through the message loop, as keys arrive (Mono's WM_CHAR).</summary>
+    Public Shared Sub Type(c As Control, text As String)
+        Dim x = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI"), m = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        For Each ch In text
+            x.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), m, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {c.Handle, [Enum].ToObject(m, &H102), New IntPtr(AscW(ch)), IntPtr.Zero})
+        Next
+    End Sub
+
     ''' <summary>Types values into editors: name, value, name, value...</summary>
     Public Shared Sub Edit(form As Control, ParamArray pairs() As Object)
         For i = 0 To pairs.Length - 1 Step 2
@@ -112,7 +120,8 @@ Public Class MasterDataTests
         Assert.Equal(expected, cf)
     End Sub
 
-    ' Browsing, editing, a warning and a delete leave every client's codice fiscale and birthplace as stored.
+    ' Browsing (Bianchi found by typing "bi" in the list), editing, a warning and a delete leave every client's
+    ' codice fiscale and birthplace as stored.
     <Fact>
     Public Sub Clienti_stored_clients_keep_their_data_through_edit_warning_and_delete()
         Company()
@@ -125,8 +134,8 @@ Public Class MasterDataTests
                        g.CurrentCell = g(g.CurrentCell.ColumnIndex, row)
                    End Sub
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f) Ui.Type(f.DataList.Controls.OfType(Of DataGridView).First(), "bi")),
                Ui.OnForm(Of ClientiFRM)(Sub(f)
-                                            pick(f, 1)
                                             shown = Ui.Ctl(Of TextEdit)(f, "CodFisText").Text & "/" & Ui.Ctl(Of TextEdit)(f, "LookUpEdit1").Text
                                             Ui.Bar(f, "BarMng", "BtnEdit")
                                             Ui.Edit(f, "IndirizzoTextEdit", "Via Roma 1")
@@ -145,6 +154,33 @@ Public Class MasterDataTests
         Assert.Equal({"BNCGLI85L55F205B/Milano", "09876543210", "Occorre inserire la partita IVA e il codice fiscale del cliente.|Confermi l'eliminazione di questo record ?",
                       "Alfa Costruzioni/01234567890/01234567890/-/-|Bianchi/BNCGLI85L55F205B/-/015146/Via Roma 1"},
                      {shown, typed, String.Join("|", Ui.Messages), Ui.Sql("SELECT group_concat(Descr1 || '/' || COALESCE(CodFis, '-') || '/' || COALESCE(PIVA, '-') || '/' || COALESCE(ComuneNasc, '-') || '/' || COALESCE(Indirizzo, '-'), '|') FROM (SELECT * FROM Clienti ORDER BY Descr1)")})
+    End Sub
+
+    ' A Comune chosen from its drop-down list fills CAP and province; what is typed next lands in the editor clicked.
+    <Fact>
+    Public Sub Clienti_typing_after_choosing_a_comune()
+        Company()
+        Dim typed As String = Nothing
+        Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
+               Ui.OnForm(Of ClientiFRM)(Sub(f)
+                                            Ui.Bar(f, "BarMng", "BtnNew")
+                                            Ui.Press(f, "RifComuneLookUpEdit")
+                                        End Sub),
+               Ui.When(Function() Ui.Menu() IsNot Nothing, Sub()
+                                                              Dim lv = CType(CType(Ui.Menu().Items(0), ToolStripControlHost).Control, ListView)
+                                                              lv.Items(0).Selected = True
+                                                              GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
+                                                              Dim box = Ui.Ctl(Of TextEdit)(Ui.Open(Of ClientiFRM)(), "IndirizzoTextEdit").Controls.OfType(Of TextBox).First()
+                                                              box.Focus()
+                                                              Ui.Type(box, "Via Roma")
+                                                          End Sub),
+               Ui.OnForm(Of ClientiFRM)(Sub(f)
+                                            typed = Ui.Ctl(Of TextEdit)(f, "IndirizzoTextEdit").Text & "/" & Ui.Ctl(Of TextEdit)(f, "CAPAzTextEdit").Text
+                                            Ui.Bar(f, "BarMng", "BtnUndo")
+                                            f.Close()
+                                        End Sub),
+               Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
+        Assert.Equal("Via Roma/" & Ui.Sql("SELECT CAP FROM ComuniIT ORDER BY Comune LIMIT 1"), typed)
     End Sub
 
     <Fact>

@@ -115,18 +115,22 @@ Public Class UtilityTests
         Assert.Equal("40.5|0|0|0|0|0;0|0|100|0|0|0;0|0|0|0|0|7", Ui.Sql("SELECT group_concat(RS||'|'||R1||'|'||R2||'|'||R3||'|'||R4||'|'||R5, ';') FROM (SELECT * FROM Scadenzario ORDER BY C3, RS DESC, R2 DESC)"))
     End Sub
 
+    ' The preview opens on the whole page: a zoom button enlarges it, the next one brings it back.
     <Fact>
     Public Sub Stampe_elenco_clienti_in_anteprima_esportato_in_PDF()
         Company()
+        Dim zoom As New List(Of Single)
         Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "CLIENTI del " & Format(Now, "dd-MM-yyyy") & ".pdf")
         File.Delete(pdf)
         Stampe(3, Ui.OnForm(Of SelRepFRM)(Sub(f) Ui.Tile(f, "TileItem2")),
                Ui.OnForm(Of PreviewFRM)(Sub(p)
                                             Txt = Ui.PageText(p)
+                                            zoom.Add(p.DocView.Zoom) : Ui.Bar(p, "BarMng", "BtnZoomIn") : zoom.Add(p.DocView.Zoom) : Ui.Bar(p, "BarMng", "BtnZoomOut") : zoom.Add(p.DocView.Zoom)
                                             Ui.Bar(p, "BarMng", "BtnExport")
                                             p.Close()
                                         End Sub))
         Assert.Contains("anna@verdi.it", Txt)
+        Assert.True(zoom(1) > zoom(0) AndAlso zoom(2) = zoom(0), String.Join(" ", zoom))
         Dim doc = PdfSharp.Pdf.IO.PdfReader.Open(pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
         Dim content = Text.Encoding.GetEncoding(28591).GetString(doc.Pages(0).Contents.CreateSingleContent().Stream.UnfilteredValue)
         Assert.Contains("ELENCO CLIENTI", content)

@@ -289,7 +289,10 @@ Public Class PrimeNoteFRM
             Case ""
                 Exit Sub
             Case Else
-                ' The search filter replaces the year filter instead of combining with it.
+                ' The search filter replaces the year filter instead of combining with it. The list is
+                ' searched from its first row (under Mono a filter that leaves the current row past the
+                ' end of the list stops the bound controls from following it).
+                BS.Position = 0
                 BS.Filter = pFilterString
                 DataNav.TextStringFormat = "Rec. {0} di {1} (" & "FILTRATI" & ")"
                 DataNav.ForeColor = Color.Firebrick
