@@ -64,8 +64,7 @@ Public Class DocumentTests
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
                Ui.OnForm(Of PrimeNoteFRM)(Sub(f)
                                               Ui.Bar(f, "BarMng", "BtnToggle") : Ui.Bar(f, "BarMng", "BtnToggle")
-                                              Dim g = f.DataList.Controls.OfType(Of DataGridView).First()
-                                              g.CurrentCell = g(g.CurrentCell.ColumnIndex, 3)
+                                              Ui.Pick(f.DataList, 3)
                                               Ui.Bar(f, "BarMng", "BtnFilter")
                                           End Sub),
                Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)

@@ -8,11 +8,18 @@ Partial Public Class Ui
         Ctl(Of Control)(form, name).Controls.OfType(Of Button).First().PerformClick()
     End Sub
 
+    ''' <summary>Clicks a row of a grid's list, as the mouse does.</summary>
+    Public Shared Sub Pick(grid As Control, row As Integer)
+        Dim g = grid.Controls.OfType(Of DataGridView).First()
+        g.CurrentCell = g(g.CurrentCell.ColumnIndex, row)
+    End Sub
+
     ''' <summary>Types text into a control's window through the message loop, as keys arrive (Mono's WM_CHAR).</summary>
     Public Shared Sub Type(c As Control, text As String)
-        Dim x = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI"), m = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        Dim m = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), m, GetType(IntPtr), GetType(IntPtr)}, Nothing)
         For Each ch In text
-            x.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), m, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {c.Handle, [Enum].ToObject(m, &H102), New IntPtr(AscW(ch)), IntPtr.Zero})
+            post.Invoke(Nothing, {c.Handle, [Enum].ToObject(m, &H102), New IntPtr(AscW(ch)), IntPtr.Zero})
         Next
     End Sub
 
@@ -129,10 +136,6 @@ Public Class MasterDataTests
                 INSERT INTO Clienti (Descr1, Descr2, RifTipo, Sex, BirthDate, LuogoNasc, ComuneNasc, CodFis) VALUES ('Bianchi', 'Giulia', 0, 'F', @p0, 0, '015146', 'BNCGLI85L55F205B');
                 INSERT INTO Clienti (Descr1, Descr2, RifTipo, Sex, BirthDate, LuogoNasc, StatoEstNasc, CodFis) VALUES ('Verdi', 'Luca', 0, 'M', @p1, 1, 5, 'VRDLCU70A01Z112X')", New Date(1985, 7, 15), New Date(1970, 1, 1))
         Dim shown As String = Nothing, typed As String = Nothing
-        Dim pick = Sub(f As ClientiFRM, row As Integer)
-                       Dim g = f.DataList.Controls.OfType(Of DataGridView).First()
-                       g.CurrentCell = g(g.CurrentCell.ColumnIndex, row)
-                   End Sub
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem16")),
                Ui.OnForm(Of ClientiFRM)(Sub(f) Ui.Type(f.DataList.Controls.OfType(Of DataGridView).First(), "bi")),
                Ui.OnForm(Of ClientiFRM)(Sub(f)
@@ -140,13 +143,13 @@ Public Class MasterDataTests
                                             Ui.Bar(f, "BarMng", "BtnEdit")
                                             Ui.Edit(f, "IndirizzoTextEdit", "Via Roma 1")
                                             Ui.Bar(f, "BarMng", "BtnSave")
-                                            Ui.Bar(f, "BarMng", "BtnToggle") : pick(f, 0)
+                                            Ui.Bar(f, "BarMng", "BtnToggle") : Ui.Pick(f.DataList, 0)
                                             Ui.Bar(f, "BarMng", "BtnEdit")
                                             Ui.Edit(f, "PIVATextEdit", "", "CodFisText", "09876543210")
                                             Ui.Bar(f, "BarMng", "BtnSave")
                                             typed = Ui.Ctl(Of TextEdit)(f, "CodFisText").Text
                                             Ui.Bar(f, "BarMng", "BtnUndo")
-                                            Ui.Bar(f, "BarMng", "BtnToggle") : pick(f, 2)
+                                            Ui.Bar(f, "BarMng", "BtnToggle") : Ui.Pick(f.DataList, 2)
                                             Ui.Bar(f, "BarMng", "BtnDel")
                                             f.Close()
                                         End Sub),
