@@ -253,7 +253,8 @@ namespace DevExpress.XtraEditors
             popup = new ToolStripDropDown { Padding = Padding.Empty };
             popup.Items.Add(new ToolStripControlHost(c) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = c.Size });
             // Mono's drop-down keeps the keyboard after Close (only a click elsewhere gave it back): release it, as its dismissal does.
-            popup.Closed += (s, e) => { typeof(ToolStrip).GetProperty("KeyboardActive", BindingFlags.NonPublic | BindingFlags.Instance)?.SetValue(s, false); popup = null; Box.Focus(); Closed?.Invoke(this, new ClosedEventArgs()); };
+            // A closed drop-down is disposed, with the list it hosts (each opening makes a new one).
+            popup.Closed += (s, e) => { typeof(ToolStrip).GetProperty("KeyboardActive", BindingFlags.NonPublic | BindingFlags.Instance)?.SetValue(s, false); popup = null; Box.Focus(); Closed?.Invoke(this, new ClosedEventArgs()); BeginInvoke(new Action(((ToolStripDropDown)s).Dispose)); };
             popup.Show(this, new Point(0, Height));
             c.Focus();
         }

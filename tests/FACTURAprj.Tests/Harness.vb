@@ -83,6 +83,9 @@ Partial Public Class Ui
                                 Catch ex As Exception
                                     If err Is Nothing Then err = ex
                                 End Try
+                                ' The program leaves its dialogs undisposed; Mono finalizes them when the test domain unloads, in any
+                                ' order, and a toolstrip's hosted control disposed there after its own buffer throws. Disposed here.
+                                For Each f In Seen.Union(Application.OpenForms.Cast(Of Form)).ToList() : f.Dispose() : Next
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
