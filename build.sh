@@ -17,10 +17,13 @@ done
 [ "${1:-}" = test ] || exit 0
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe 2>/dev/null | head -1)
 passed=0; failed=0; rc=0
+# The tests run with a home folder of their own, made fresh for the run (Mono keeps the file dialog's
+# last folder in ~/.mono/mwf_config; exported PDFs land in the home folder): the user's stays as it is.
+home=$(mktemp -d); trap 'rm -rf "$home"' EXIT
 for t in "${TESTS[@]}"; do
   name=$(basename "$t" | sed 's/\.[a-z]*proj$//')
   dll=artifacts/bin/$name/release/$name.dll
-  out=$(cd "$(dirname "$dll")" && xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow -parallel none 2>&1); r=$?
+  out=$(cd "$(dirname "$dll")" && env -u XDG_CONFIG_HOME -u XDG_DATA_HOME HOME="$home" xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow -parallel none 2>&1); r=$?
   echo "$out"
   line=$(echo "$out" | grep -E 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+' | tail -1)
   tot=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); err=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
