@@ -116,9 +116,8 @@ namespace Factura
             conexion.Open();
 
             SqlCommand comando = new SqlCommand();
-            // On an empty table MAX returns NULL, so the value read is an empty string and the
-            // Convert.ToInt32 in guardarAsiento fails.
-            comando.CommandText = "Select Max(Asiento_numero)+1  as nAsiento FROM Asientos";
+            // On an empty table MAX returns NULL, so ISNULL makes the first number 1.
+            comando.CommandText = "Select ISNULL(Max(Asiento_numero),0)+1  as nAsiento FROM Asientos";
             comando.Connection = conexion;
 
             SqlDataReader dr = comando.ExecuteReader();
@@ -142,27 +141,31 @@ namespace Factura
         /// </summary>
         public string guardarAsiento(string accion)
         {
+            SqlConnection conexion = null;
             try
             {
+                conexion = new SqlConnection(Settings.Default.nordarioCn);
+                conexion.Open();
+                SqlTransaction transaccion = conexion.BeginTransaction();
+
+                SqlCommand comando = new SqlCommand();
+                comando.Connection = conexion;
+                comando.Transaction = transaccion;
+
                 //Si el asiento ya ha sido guardado hay que eliminarlo
                 if (accion.ToUpper() != "NUEVO")
                 {
-                    // The delete runs on its own connection before the inserts; if an insert fails
-                    // afterwards, the old rows are already gone.
-                    this.EliminarAsiento(this.AsientoNumero);
+                    // The delete runs in the same transaction as the inserts, so a failed insert
+                    // leaves the old rows in place.
+                    comando.CommandText = "DELETE [dbo].[Asientos] WHERE Asiento_numero=@numero";
+                    comando.Parameters.AddWithValue("@numero", this.AsientoNumero);
+                    comando.ExecuteNonQuery();
                 }
                 else
                 {
                     // Two callers reading the maximum at the same time get the same next number.
                     AsientoNumero = Convert.ToInt32(CalcularNumAsiento());
                 }
-                
-                
-                SqlConnection conexion = new SqlConnection(Settings.Default.nordarioCn);
-                conexion.Open();
-                
-                SqlCommand comando = new SqlCommand();
-                comando.Connection = conexion;
 
                 if (this.dtMovimientos.Rows.Count > 0)
                 {
@@ -177,8 +180,8 @@ namespace Factura
                         comando.Parameters.AddWithValue("@fecha", this.AsientoFecha.Date);
                         comando.Parameters.AddWithValue("@cuenta", dr["Cuenta"].ToString());
                         comando.Parameters.AddWithValue("@descripcion", dr["Descripcion"].ToString());
-                        comando.Parameters.AddWithValue("@debito", dr["Debito"].ToString());
-                        comando.Parameters.AddWithValue("@credito", dr["Credito"].ToString());
+                        comando.Parameters.AddWithValue("@debito", Convert.ToDecimal(dr["Debito"], this.dtMovimientos.Locale));
+                        comando.Parameters.AddWithValue("@credito", Convert.ToDecimal(dr["Credito"], this.dtMovimientos.Locale));
                         comando.Parameters.AddWithValue("@almacen", this.Almacen);
 
                         comando.ExecuteNonQuery();
@@ -186,6 +189,7 @@ namespace Factura
                     }
                 }
 
+                transaccion.Commit();
                 conexion.Close();
 
 
@@ -197,6 +201,11 @@ namespace Factura
             }
             catch
             {
+                // Closing the connection rolls back any pending transaction.
+                if (conexion != null)
+                {
+                    conexion.Close();
+                }
                 return "0";
             }
 
