@@ -334,7 +334,7 @@ namespace Factura
                         numero = linea.Substring(0, linea.IndexOf("♠"));
                         // facturaPendiente walks dtFacturas again for every line, so the cost
                         // grows with lines × pending invoices.
-                        if (excepcion.Contains(numero) || facturaPendiente(numero))
+                        if ((" " + excepcion).Contains(" " + numero + " ") || facturaPendiente(numero))
                         {
                             sc.WriteLine(linea);
                         }
@@ -352,7 +352,7 @@ namespace Factura
                     while (linea != null)
                     {
                         numero = linea.Substring(0, linea.IndexOf("♠"));
-                        if (excepcion.Contains(numero) || facturaPendiente(numero))
+                        if ((" " + excepcion).Contains(" " + numero + " ") || facturaPendiente(numero))
                         {
                             sc.WriteLine(linea);
                         }
@@ -988,6 +988,7 @@ namespace Factura
                 SonidoError();
                 MessageBox.Show("Error al buscar el producto localmente!");
             }
+            desProductos.Close();
             return Producto;
         }
         /// <summary>
