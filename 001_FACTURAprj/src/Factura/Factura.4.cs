@@ -109,8 +109,8 @@ namespace Factura
                     // A partial record saved from earlier lines is trimmed and put in front, so a
                     // record split over two lines is read as one line with ten pipes.
                     linea = acumulado.Trim() + linea;
-                    // A line with more than ten pipes is also treated as partial and keeps
-                    // growing, so from then on no later record in the file is matched.
+                    // A line with more than ten pipes cannot become a record and is dropped, so
+                    // later records in the file are still matched.
                     if (contarCaracter(linea, '|') == 10)
                     {
                         acumulado = "";
@@ -129,7 +129,7 @@ namespace Factura
                     }
                     else
                     {
-                        acumulado = linea;
+                        acumulado = contarCaracter(linea, '|') > 10 ? "" : linea;
                     }
                     linea = listado.ReadLine();
                 }
@@ -169,11 +169,11 @@ namespace Factura
                 {
                     if (linea.Trim() != "")
                     {
-                        // Each non-blank line must start with a number followed by the separator;
-                        // a line without the separator, or without a number, throws and ends up in
-                        // the catch.
-                        int numact = Convert.ToInt32(linea.Substring(0, linea.IndexOf("♠")));
-                        if (numact > vlr)
+                        // Each non-blank line should start with a number followed by the separator;
+                        // a line without the separator, or without a number, is skipped.
+                        int numact;
+                        int sep = linea.IndexOf("♠");
+                        if (sep >= 0 && int.TryParse(linea.Substring(0, sep), out numact) && numact > vlr)
                         {
                             vlr = numact;
                         }
@@ -362,14 +362,15 @@ namespace Factura
         /// </summary>
         private void copiarEmpleados()
         {
+            SqlConnection cn = null;
             try
             {
-                // The writer opens with append false, so the old file is emptied before the query
-                // runs; if the connection fails, the local list is left empty.
-                StreamWriter escribir = new StreamWriter(Path.Combine(Application.StartupPath, "Archivos/Empleados.txt"), false);
+                // The list is built in memory and the old file is replaced only after the query
+                // runs; if the connection fails, the local list is left as it was.
+                StringWriter escribir = new StringWriter();
 
                 string consulta;
-                SqlConnection cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
+                cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
                 cn.Open();
 
                 SqlCommand cmd = new SqlCommand("SELECT 0 As Numero_empleado, 'Ninguno' As Nombre UNION ALL SELECT [Numero_empleado],[Nombre_empleado]+' '+[Apellido_empleado] As Nombre FROM [nordario].[dbo].[Maestro de Empleados] WHERE Estatus='A' and Comision_venta=1", cn);
@@ -382,12 +383,14 @@ namespace Factura
                 }
                 rs.Close();
 
+                File.WriteAllText(Path.Combine(Application.StartupPath, "Archivos/Empleados.txt"), escribir.ToString());
                 escribir.Close();
                 cn.Close();
                 return;
             }
             catch
             {
+                if (cn != null) cn.Close();
 
                 SonidoError();
                 MessageBox.Show("No se pudo copiar el listado de empleados localmente!");
@@ -401,12 +404,13 @@ namespace Factura
         /// </summary>
         private void copiarClientes()
         {
+            SqlConnection cn = null;
             try
             {
-                StreamWriter escribir = new StreamWriter(Path.Combine(Application.StartupPath, "Archivos/Clientes.txt"), false);
+                StringWriter escribir = new StringWriter();
 
                 string consulta;
-                SqlConnection cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
+                cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
                 cn.Open();
 
                 SqlCommand cmd = new SqlCommand("SELECT [Codigo_cuenta], [Nombre_cliente], [Apellido_cliente],[Cedula],[Telefono1],[Direccion] FROM [nordario].[dbo].[Clientela]", cn);
@@ -420,12 +424,14 @@ namespace Factura
                 }
                 rs.Close();
 
+                File.WriteAllText(Path.Combine(Application.StartupPath, "Archivos/Clientes.txt"), escribir.ToString());
                 escribir.Close();
                 cn.Close();
                 return;
             }
             catch
             {
+                if (cn != null) cn.Close();
 
                 SonidoError();
                 MessageBox.Show("No se pudo copiar el listado de clientes localmente!");
@@ -437,12 +443,13 @@ namespace Factura
         /// </summary>
         private void copiarSucursales()
         {
+            SqlConnection cn = null;
             try
             {
-                StreamWriter escribir = new StreamWriter(Path.Combine(Application.StartupPath, "Archivos/Sucursales.txt"), false);
+                StringWriter escribir = new StringWriter();
 
                 string consulta;
-                SqlConnection cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
+                cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
                 cn.Open();
 
                 SqlCommand cmd = new SqlCommand("SELECT [id_almacen] As id,[Ubicacion] As Nombre FROM [nordario].[dbo].[Almacenes] WHERE Decomiso=0", cn);
@@ -456,12 +463,14 @@ namespace Factura
                 }
                 rs.Close();
 
+                File.WriteAllText(Path.Combine(Application.StartupPath, "Archivos/Sucursales.txt"), escribir.ToString());
                 escribir.Close();
                 cn.Close();
                 return;
             }
             catch
             {
+                if (cn != null) cn.Close();
 
                 SonidoError();
                 MessageBox.Show("No se pudo copiar el listado de sucursales localmente, cierra la aplicacion y vuelve a intentarlo!");
@@ -477,10 +486,11 @@ namespace Factura
         /// </summary>
         private void copiarProductos()
         {
+            SqlConnection cn = null;
             try
             {
                 DataTable dt = new DataTable();
-                SqlConnection cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
+                cn = new SqlConnection(Properties.Settings.Default.nordarioCn);
                 cn.Open();
                 SqlCommand cmd = new SqlCommand("SELECT [Codigo_articulo],[Descripcion],[Marca],[Unidad],[Existencia],[Precio_Venta],[Precio_compra],[Existencia_minima],[Departamento],[Cod_Barra],[Entrada],[Salida],[Opening_balance], [Precio_PEPS] ,[Precio_UEPS] ,[Precio_Promedio] ,[Ubicacion] ,[Cantidad_pedir] ,[Foto] ,[Categoria] ,[Tipo] ,[paga_ITBIS] ,[PrecioB] ,[PrecioC] ,[PrecioCreditoA] ,[PrecioCreditoB] ,[PrecioCreditoC] ,[Porciento_venta] ,[Cuenta_asiento] ,[Lleva_serial] ,[CodigoBarra_opcional] ,[Cantidad_PorMayor] ,[Precio_PorMayor] ,[Precio_PorMayorB] ,[Precio_PorMayorC] ,[Medida_PorMayor] ,[Comision] ,[Existencia_fisica] ,[Existencia_fisicaMayor] ,[ImagenPrevia] ,[Foto2] ,[Foto3] ,[Oferta] ,[Estilo] ,[Size] ,[Suplidor1] ,[Suplidor2] ,[Suplidor3] ,[Porciento_ventaB] ,[Porciento_ventaC] ,[Porciento_creditoA] ,[Porciento_creditoB] ,[Porciento_creditoC] ,[Alias] ,[Comision_porDefecto] ,[Con_receta] FROM MAESTRO", cn);
 
@@ -488,16 +498,18 @@ namespace Factura
                 dt.Load(cmd.ExecuteReader());
                 cn.Close();
 
-                StreamWriter escribir = new StreamWriter(Path.Combine(Application.StartupPath, "Archivos/Productos.txt"), false);
+                StringWriter escribir = new StringWriter();
 
                 foreach (DataRow row in dt.Rows)
                 {
                     escribir.WriteLine(row["Codigo_articulo"].ToString() + "♠" + row["Cod_barra"].ToString() + "♠" + row["Descripcion"].ToString() + "♠" + Convert.ToDouble(row["Precio_venta"].ToString()).ToString("###,##0.00") + "♠" + row["Tipo"].ToString() + "♠" + (row["Comision"].ToString() == "" ? "0" : row["Comision"].ToString()) + "♠" + (row["Comision_porDefecto"].ToString() == "" ? "0" : row["Comision_porDefecto"].ToString()) + "♠" + row["paga_ITBIS"].ToString() + "♠" + (row["Oferta"].ToString() == "no" ? "0" : row["Oferta"].ToString()));
                 }
+                File.WriteAllText(Path.Combine(Application.StartupPath, "Archivos/Productos.txt"), escribir.ToString());
                 escribir.Close();
             }
             catch
             {
+                if (cn != null) cn.Close();
                 SonidoError();
                 MessageBox.Show("Ha ocurrido un error guardando el listado de productos!");
             }
