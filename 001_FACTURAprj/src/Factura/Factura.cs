@@ -622,10 +622,9 @@ namespace Factura
 
                 if (ckOferta.Checked)
                 {
-                    // Oferta is read as a decimal fraction by prefixing "0.". For example, price
-                    // 200 with offer 15 gives 200 × (1 − 0.15) = 170.00. An offer of 5 becomes
-                    // 0.5, not 0.05.
-                    lbOferta.Text = (Convert.ToDouble(sLProducto[3].Trim()) * (1 - (Convert.ToDouble("0." + sLProducto[8].Trim())))).ToString("N");
+                    // Oferta is a percentage. For example, price 200 with offer 15 gives
+                    // 200 × (1 − 0.15) = 170.00. An offer of 5 becomes 0.05.
+                    lbOferta.Text = (Convert.ToDouble(sLProducto[3].Trim()) * (1 - (Convert.ToDouble(sLProducto[8].Trim()) / 100))).ToString("N");
                     ckOferta.Enabled = true;
                     tbPrecio.Enabled = false;
                     tbDescuentoProducto.Enabled = false;
@@ -958,9 +957,9 @@ namespace Factura
                 Rowp["Fecha_vencimiento"] = "";
                 Rowp["Marca"] = "";
 
-                // The match is a substring match on a text of numbers joined by spaces. Invoice
-                // "12" is therefore also skipped when "112" is in excepcion.
-                if (!excepcion.Contains(Rowp["Numero_factura"].ToString())) dtProductos.Rows.Add(Rowp);
+                // The match is a whole-number match on a text of numbers joined by spaces. Invoice
+                // "12" is not skipped when only "112" is in excepcion.
+                if (!(" " + excepcion).Contains(" " + Rowp["Numero_factura"].ToString() + " ")) dtProductos.Rows.Add(Rowp);
 
                 sLinea = srProductos.ReadLine();
             }
