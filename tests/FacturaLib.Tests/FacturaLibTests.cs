@@ -83,12 +83,12 @@ public class FacturaXmlBuilderTests
     }
 
     [Fact]
-    public void CrearXml_SinRncCompradorYConComaEnCulturaItaliana()
+    public void CrearXml_SinRncCompradorYConPuntoEnCulturaItaliana()
     {
         var root = Crear(Ejemplo(2), "it-IT").DocumentElement;
         var comprador = Hijos(Hijos(root)[0])[5];
         Assert.Equal("RazonSocialComprador,TipoCliente", Nombres(comprador));
         Assert.Equal("Cliente SA|2", Valores(comprador));
-        Assert.Equal("331,10", Hijos(Hijos(root)[2])[5].InnerText);
+        Assert.Equal("331.10", Hijos(Hijos(root)[2])[5].InnerText);
     }
 }

@@ -1,4 +1,5 @@
 using System;
+using System.Globalization;
 using System.IO;
 using System.Text;
 using System.Xml;
@@ -79,23 +80,23 @@ using System.Xml;
                             writer.WriteElementString("NumeroLinea", item.Linea.ToString());
                             writer.WriteElementString("CodigoItem", item.Codigo);
                             writer.WriteElementString("NombreItem", item.Nombre);
-                            // ToString("0.00") uses the current culture, so on a machine whose
-                            // decimal separator is a comma the XML will carry values like "12,50".
-                            writer.WriteElementString("Cantidad", item.Cantidad.ToString("0.00"));
-                            writer.WriteElementString("PrecioUnitario", item.Precio.ToString("0.00"));
+                            // Amounts are formatted with the invariant culture, so the XML always
+                            // carries a period as the decimal separator, e.g. "12.50".
+                            writer.WriteElementString("Cantidad", item.Cantidad.ToString("0.00", CultureInfo.InvariantCulture));
+                            writer.WriteElementString("PrecioUnitario", item.Precio.ToString("0.00", CultureInfo.InvariantCulture));
 
                             // Descuento and ITBIS are per-unit amounts here; the line amount is
                             // unit value times quantity, e.g. 15.00 × 3 = "45.00".
                             writer.WriteElementString("MontoDescuento",
-                                (item.Descuento * item.Cantidad).ToString("0.00"));
+                                (item.Descuento * item.Cantidad).ToString("0.00", CultureInfo.InvariantCulture));
 
-                            writer.WriteElementString("TasaITBIS", item.TasaITBIS.ToString("0.00"));
+                            writer.WriteElementString("TasaITBIS", item.TasaITBIS.ToString("0.00", CultureInfo.InvariantCulture));
                             writer.WriteElementString("MontoITBIS",
-                                (item.ITBIS * item.Cantidad).ToString("0.00"));
+                                (item.ITBIS * item.Cantidad).ToString("0.00", CultureInfo.InvariantCulture));
 
                             // MontoItem comes straight from item.Total and is not recomputed from
                             // the amounts above, so the two can disagree.
-                            writer.WriteElementString("MontoItem", item.Total.ToString("0.00"));
+                            writer.WriteElementString("MontoItem", item.Total.ToString("0.00", CultureInfo.InvariantCulture));
 
                             writer.WriteEndElement(); // Item
                         }
@@ -104,12 +105,12 @@ using System.Xml;
 
                         // TOTALES
                         writer.WriteStartElement("Totales");
-                        writer.WriteElementString("SubTotal", factura.SubTotal.ToString("0.00"));
-                        writer.WriteElementString("TotalGravado", factura.TotalGravado.ToString("0.00"));
-                        writer.WriteElementString("TotalExento", factura.TotalExento.ToString("0.00"));
-                        writer.WriteElementString("TotalITBIS", factura.ITBIS.ToString("0.00"));
-                        writer.WriteElementString("TotalDescuentos", factura.Descuento.ToString("0.00"));
-                        writer.WriteElementString("MontoTotal", factura.Total.ToString("0.00"));
+                        writer.WriteElementString("SubTotal", factura.SubTotal.ToString("0.00", CultureInfo.InvariantCulture));
+                        writer.WriteElementString("TotalGravado", factura.TotalGravado.ToString("0.00", CultureInfo.InvariantCulture));
+                        writer.WriteElementString("TotalExento", factura.TotalExento.ToString("0.00", CultureInfo.InvariantCulture));
+                        writer.WriteElementString("TotalITBIS", factura.ITBIS.ToString("0.00", CultureInfo.InvariantCulture));
+                        writer.WriteElementString("TotalDescuentos", factura.Descuento.ToString("0.00", CultureInfo.InvariantCulture));
+                        writer.WriteElementString("MontoTotal", factura.Total.ToString("0.00", CultureInfo.InvariantCulture));
                         writer.WriteEndElement();
 
                         // ADICIONAL
