@@ -33,7 +33,8 @@ namespace Factura
             // includes after the early return below.
             button1.Enabled = false;
 
-            if (tbComentario.Text == "" | tbRecibe.Text == "" | Convert.ToDouble(tbMonto.Text) == 0 )
+            double monto;
+            if (tbComentario.Text == "" || tbRecibe.Text == "" || !double.TryParse(tbMonto.Text, out monto) || monto == 0 )
             {
                 System.Windows.Forms.MessageBox.Show("Faltan datos que son requeridos, llene todos los campos!");
                 return;
