@@ -192,8 +192,24 @@ using System.Xml;
                 signedXml.LoadXml(
                     (XmlElement)nodes[0]);
 
-                // Checks against the key embedded in KeyInfo; certificate trust is not checked.
-                return signedXml.CheckSignature();
+                // Checks against the certificate embedded in KeyInfo, including its chain of trust.
+                X509Certificate2 cert = null;
+
+                foreach (KeyInfoClause clause in signedXml.KeyInfo)
+                {
+                    KeyInfoX509Data data = clause as KeyInfoX509Data;
+
+                    if (data != null && data.Certificates != null && data.Certificates.Count > 0)
+                    {
+                        cert = data.Certificates[0] as X509Certificate2;
+                        break;
+                    }
+                }
+
+                if (cert == null)
+                    return false;
+
+                return signedXml.CheckSignature(cert, false);
             }
 
             private XmlDocument LoadXml(string xmlString)
