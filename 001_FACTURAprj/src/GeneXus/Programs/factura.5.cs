@@ -58,12 +58,13 @@ namespace GeneXus.Programs {
 			AssignAttri("", false, "A498Factura_FacturaEditar", StringUtil.LTrim( StringUtil.NToC( (decimal)(A498Factura_FacturaEditar), 1, 0, ".", "")));
 			AssignAttri("", false, "A499Factura_FacturaError", StringUtil.LTrim( StringUtil.NToC( (decimal)(A499Factura_FacturaError), 1, 0, ".", "")));
 			// The blob is sent as a relative URL the browser can fetch rather than as a server
-			// path. Its file type is sent just below so the control can render it.
+			// path. Its file type and file name are sent just below so the control can render it.
 			AssignAttri("", false, "A500Factura_FacturaArchivoBlob", context.PathToRelativeUrl( A500Factura_FacturaArchivoBlob));
 			AssignAttri("", false, "A501Factura_FacturaCodigoHES", A501Factura_FacturaCodigoHES);
 			AssignAttri("", false, "A502Factura_FacturaGlosa", A502Factura_FacturaGlosa);
 			AssignAttri("", false, "A503Factura_FacturaEstadoSII", StringUtil.LTrim( StringUtil.NToC( (decimal)(A503Factura_FacturaEstadoSII), 9, 0, ".", "")));
 			AssignProp("", false, edtFactura_FacturaArchivoBlob_Internalname, "Filetype", edtFactura_FacturaArchivoBlob_Filetype, true);
+			AssignProp("", false, edtFactura_FacturaArchivoBlob_Internalname, "Filename", edtFactura_FacturaArchivoBlob_Filename, true);
 			// The mode goes back with the values so the page knows which operation the loaded
 			// record is in.
 			AssignAttri("", false, "Gx_mode", StringUtil.RTrim( Gx_mode));
