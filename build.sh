@@ -4,8 +4,8 @@ set -uo pipefail
 cd "$(dirname "$0")"
 export LANG=it_IT.UTF-8 MONO_IOMAP=all
 PROJECTS=(
-  001_FACTURAprj/src/App.vbproj
-  001_FACTURAprj/FacturaLib/FacturaLib.csproj
+  FACTURAprj/src/App.vbproj
+  FACTURAprj/FacturaLib/FacturaLib.csproj
 )
 TESTS=(
   tests/FacturaLib.Tests/FacturaLib.Tests.csproj

@@ -1,5 +1,5 @@
 // Stand-in for System.Management (WMI), which Mono does not implement: only the queries that
-// 003_license/src/License.cs makes, answered from what Linux shows of this machine's disks
+// license/src/License.cs makes, answered from what Linux shows of this machine's disks
 // (/sys/block, /proc/mounts). A query it does not know gives no objects.
 using System.Collections;
 using System.Collections.Generic;
