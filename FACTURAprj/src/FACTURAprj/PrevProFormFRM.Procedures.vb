@@ -296,8 +296,8 @@ Partial Public Class PrevProFormFRM
         ' A client must be selected. Its RifTipo flag decides which extra charges AddExtraItems
         ' applies.
         Dim pTipoCliente As Boolean = CType(Me.RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(Me.RifClienteLookUpEdit.EditValue)("RifTipo"), Boolean)
-        Dim CrCosCommDT As DataTable = CommonCalc.GetCalcParm
-        CommonCalc.AddExtraItems(BandedGridView1, pTipoCliente, CrCosCommDT) 'Aggiunge costi extra Spese ecc..
+        Dim DtCalc As DataTable = CommonCalc.GetCalcParm
+        CommonCalc.AddExtraItems(BandedGridView1, pTipoCliente, DtCalc) 'Aggiunge costi extra Spese ecc..
         ' Only the two extra-charge slots, 0 and 1, are checked. A detail row is appended only for
         ' a slot that TestDocItems accepts.
         For i As Integer = 0 To 1

@@ -162,11 +162,11 @@ Public Class PrimeNoteFRM
             If pNew Then
                 '-- GetLastIncr legge l'id del record che è stato inserito e poi esegue 
                 '-- la query
-                Dim pos As Integer = SqlHLP.GetLastIncr(BS.DataMember)
+                Dim LastIncr As Integer = SqlHLP.GetLastIncr(BS.DataMember)
                 GetMasterDatasets()
                 ' The search runs on the refilled and year-filtered list. The new row can only be
                 ' found if its AnnoPN equals the selected year.
-                BS.Position = BS.Find("IDprnota", pos)
+                BS.Position = BS.Find("IDprnota", LastIncr)
             End If
             pNew = False
         Catch ex As Exception

@@ -670,7 +670,7 @@ namespace Factura
                 if (deltaLinea != decimal.Zero)
                 {
                     decimal bestItbis = itbisDescUnit;
-                    decimal bestITBIS = itbisUnitFinal;
+                    decimal bestItbisU = itbisUnitFinal;
                     decimal bestMonto = montoLinea;
                     decimal bestDelta = deltaLinea;
                     for (int tryOffset = -3; tryOffset <= 3; tryOffset++)
@@ -688,14 +688,14 @@ namespace Factura
                         if (System.Math.Abs(candDelta) < System.Math.Abs(bestDelta))
                         {
                             bestItbis = candItbis;
-                            bestITBIS = candItbisU;
+                            bestItbisU = candItbisU;
                             bestMonto = candMonto;
                             bestDelta = candDelta;
                             if (bestDelta == decimal.Zero) break;
                         }
                     }
                     itbisDescUnit = bestItbis;
-                    itbisUnitFinal = bestITBIS;
+                    itbisUnitFinal = bestItbisU;
                     montoLinea = bestMonto;
                 }
                 string vendUsado = "0";
@@ -953,7 +953,7 @@ namespace Factura
                 itbis = default(decimal),
                 montofactura = default(decimal),
                 descuentoPR = default(decimal);
-            decimal ebb = System.Convert.ToDecimal(tbParteEfectivo.Text);
+            decimal parteEfectivo = System.Convert.ToDecimal(tbParteEfectivo.Text);
 
             foreach (System.Windows.Forms.DataGridViewRow row in dataGridView1.Rows)
             {
@@ -968,10 +968,10 @@ namespace Factura
             tbSubTotal.Text = subtotal.ToString("N");
             tbDescuento.Text = descuento.ToString("N");
             tbItbis.Text = itbis.ToString("N");
-            tbTotalNeto.Text = (montofactura - ebb).ToString("N");
+            tbTotalNeto.Text = (montofactura - parteEfectivo).ToString("N");
             if (btNC.Text != "Usar NC") { descuentoPR = System.Convert.ToDecimal(btNC.Text); }
             lbPantalla.Text = "Total";
-            btPagar.Text = (montofactura - ebb - descuentoPR).ToString("N");
+            btPagar.Text = (montofactura - parteEfectivo - descuentoPR).ToString("N");
             tbPago.Text = "";
         }
 

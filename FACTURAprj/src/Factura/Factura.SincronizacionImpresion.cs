@@ -298,9 +298,9 @@ namespace Factura
                     // One call carries every pending invoice, so the timeout is 120 seconds
                     // instead of the default 30.
                     cmd.CommandTimeout = 120;
-                    var pf1p = cmd.Parameters.Add("@tvpFacturas", SqlDbType.Structured);
-                    pf1p.TypeName = "dbo.vptFacturas";
-                    pf1p.Value = tvp;
+                    var pFacturas = cmd.Parameters.Add("@tvpFacturas", SqlDbType.Structured);
+                    pFacturas.TypeName = "dbo.vptFacturas";
+                    pFacturas.Value = tvp;
                     var pp = cmd.Parameters.Add("@tvpProductos", SqlDbType.Structured);
                     pp.TypeName = "dbo.vptProductos_facturados";
                     pp.Value = tvpProd;
