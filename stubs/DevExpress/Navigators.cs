@@ -107,7 +107,6 @@ namespace DevExpress.XtraEditors
                 {
                     b = new Button { FlatStyle = FlatStyle.Flat, TabStop = false, Size = new Size(22, 20), ImageAlign = ContentAlignment.MiddleCenter };
                     b.FlatAppearance.BorderSize = 0;
-                    var t = nb.ButtonType;
                     b.Click += (s, e) => bs.DoClick(nb);
                     shown[nb] = b;
                     Controls.Add(b);

@@ -482,8 +482,7 @@ Public Class CommonHLP
     ''' time part is dropped.
     ''' </summary>
     Shared Function cvDateToDB(ByVal D As Object) As String
-        Dim tmp As Date = CDate(D)
-        Return Chr(39) & Format(tmp, "yyyy-MM-dd") & Chr(39)
+        Return Chr(39) & Format(CDate(D), "yyyy-MM-dd") & Chr(39)
     End Function
 #End Region
 

@@ -192,7 +192,7 @@ Public Class DocDetailsFRM
         Dim row As DataRowView
         Dim segno As String = ""
         'Popola i dati sul dettaglio della prestazione cliccata.
-        row = CType(lku.Properties.GetDataSourceRowByKeyValue(CType(lku, DevExpress.XtraEditors.BaseEdit).EditValue), DataRowView)
+        row = CType(lku.Properties.GetDataSourceRowByKeyValue(lku.EditValue), DataRowView)
         If IsNothing(row) Then
         Else
             Dim ImPu As Decimal
@@ -224,7 +224,7 @@ Public Class DocDetailsFRM
         Dim lku As DevExpress.XtraEditors.LookUpEdit = DescrIvaLookUpEdit
         Dim row As DataRowView
         'Aggiorna il valore della variabile _alliva la variabile stessa viene utilizzata per ricalcolare il dettaglio della riga.
-        row = CType(lku.Properties.GetDataSourceRowByKeyValue(CType(lku, DevExpress.XtraEditors.BaseEdit).EditValue), DataRowView)
+        row = CType(lku.Properties.GetDataSourceRowByKeyValue(lku.EditValue), DataRowView)
         If IsNothing(row) Then
         Else
             ' CInt rounds the rate to a whole number before it is stored.

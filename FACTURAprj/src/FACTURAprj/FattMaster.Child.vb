@@ -193,8 +193,7 @@ Partial Public Class FattMasterFRM
                 TabDataPanel.TabPages(1).PageEnabled = False
             Case "BtnDel"
                 'Test consistenza eliminazione (No rotture sequenza)
-                Dim testr As Boolean = DataCommonHLP.TestLastDoc(pTipoDoc, BS.Current("NrDoc"), pAnnoF, pSede)
-                If testr = False Then Exit Sub
+                If DataCommonHLP.TestLastDoc(pTipoDoc, BS.Current("NrDoc"), pAnnoF, pSede) = False Then Exit Sub
                 If MsgHLP.RespQuestion("Confermi l'eliminazione di questo record ?", MessageBoxIcon.Question) = DialogResult.Yes Then
                     DataNav.Buttons.DoClick(DataNav.Buttons.Remove)
                     'Cancella anche eventuale secondo ds

@@ -315,7 +315,7 @@ Partial Public Class FattMasterFRM
     End Sub
 
     Private Sub AnniCombo_EditValueChanged(sender As Object, e As EventArgs) Handles AnniCombo.EditValueChanged
-        Dim Fty As DevExpress.XtraEditors.ComboBoxEdit = sender, Resp = Fty.EditValue : pAnnoF = Resp.ToString() : BS.Filter = pFiltTipoDoc & pFiltAnno & pAnnoF & pFiltSede & pSede : CH.SetDataNav("STD")
+        Dim AnniEdit As DevExpress.XtraEditors.ComboBoxEdit = sender : pAnnoF = AnniEdit.EditValue.ToString() : BS.Filter = pFiltTipoDoc & pFiltAnno & pAnnoF & pFiltSede & pSede : CH.SetDataNav("STD")
     End Sub
 
 End Class

@@ -101,7 +101,7 @@ Partial Public Class FattREP
     Private Sub XrTableCell27_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell27.BeforePrint
         ' In Visual Basic, comparing a string with Nothing is also true for an empty string, so
         ' both empty and ",0" print as "0".
-        If CStr(XrTableCell27.Text) = Nothing Or CStr(XrTableCell27.Text) = ",0" Then XrTableCell27.Text = "0"
+        If XrTableCell27.Text = Nothing Or XrTableCell27.Text = ",0" Then XrTableCell27.Text = "0"
         SetCellPos(Me.XrTableCell27)
     End Sub
 

@@ -367,8 +367,7 @@ Partial Public Class NotaCredFRM
 
     Private Sub AnniCombo_EditValueChanged(sender As Object, e As EventArgs) Handles AnniCombo.EditValueChanged
         Dim Combo As ComboBoxEdit = CType(sender, ComboBoxEdit)
-        Dim SelValue As Object = Combo.EditValue
-        pAnnoF = SelValue.ToString()
+        pAnnoF = Combo.EditValue.ToString()
         BS.Filter = pFiltTipoDoc & pFiltAnno & pAnnoF & pFiltSede & pSede
         CH.SetDataNav("STD")
     End Sub

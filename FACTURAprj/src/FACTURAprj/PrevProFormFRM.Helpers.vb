@@ -87,11 +87,10 @@ Partial Public Class PrevProFormFRM
         ' The constructor must run before that read, or the previous calculation's schedule is
         ' used.
         Dim CalcoloScad As New Documenti.Scadenze(CType(pDataDoc, Date), pCodPagam, pImporto)
-        Dim pArrScad As String = Documenti.Scadenze.pArrScad
 
         ' Split always returns at least one element (an empty string gives one empty entry), so
         ' the loop below runs at least once.
-        Dim matScad() As String = Split(pArrScad, "|")
+        Dim matScad() As String = Split(Documenti.Scadenze.pArrScad, "|")
         nScad = matScad.Count
 
         BandedGridView3.MoveFirst()
@@ -125,8 +124,7 @@ Partial Public Class PrevProFormFRM
         ' does not come from the rows in PagamList.
         Dim Scad As New Documenti.Scadenze(CType(pDataDoc, Date), pCodPagam, pImporto)
 
-        Dim pArrScad As String = Documenti.Scadenze.pArrScad
-        Dim matScad() As String = Split(pArrScad, "|")
+        Dim matScad() As String = Split(Documenti.Scadenze.pArrScad, "|")
         Dim nScad As Integer = matScad.Count
 
 
@@ -228,8 +226,7 @@ Partial Public Class PrevProFormFRM
 
     Private Sub AnniCombo_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AnniCombo.EditValueChanged
         Dim AnniEdit As DevExpress.XtraEditors.ComboBoxEdit = sender
-        Dim CurrEditValue As Object = AnniEdit.EditValue
-        pAnnoF = CurrEditValue.ToString
+        pAnnoF = AnniEdit.EditValue.ToString
         ' The whole filter is rebuilt from the current year and branch each time, so changing
         ' either one keeps the other.
         BS.Filter = pFiltTipoDoc & pFiltAnno & pAnnoF & pFiltSede & (pSede)

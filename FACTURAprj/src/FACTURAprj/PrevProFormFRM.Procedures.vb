@@ -77,7 +77,7 @@ Partial Public Class PrevProFormFRM
                 TitleLbl.Text = "Preventivi"
         End Select
         pTipoDoc = parmTipoDoc
-        pFiltTipoDoc = "TipoDoc =" & CStr(pTipoDoc)
+        pFiltTipoDoc = "TipoDoc =" & pTipoDoc
         ' Add any initialization after the InitializeComponent() call.
     End Sub
 

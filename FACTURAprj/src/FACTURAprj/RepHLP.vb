@@ -35,7 +35,7 @@ Public Class RepHLP
     End Function
 
     Public Shared Function ConvertFromPixelsToReportUnit(ByVal _Px As Integer, ByVal _Rep As XtraReport) As Single
-        Return CSng(_Px * _Rep.Dpi / ScreenDpi())
+        Return _Px * _Rep.Dpi / ScreenDpi()
     End Function
 
 #Region "Costruzione report"

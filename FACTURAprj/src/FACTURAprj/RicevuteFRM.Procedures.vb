@@ -511,8 +511,7 @@ Partial Public Class RicevuteFRM
     End Sub
     Private Sub AnniCombo_EditValueChanged(sender As Object, e As EventArgs) Handles AnniCombo.EditValueChanged
         Dim EditedCombo As DevExpress.XtraEditors.ComboBoxEdit = CType(sender, DevExpress.XtraEditors.ComboBoxEdit)
-        Dim selectedValue As Object = EditedCombo.EditValue
-        pAnnoF = selectedValue.ToString
+        pAnnoF = EditedCombo.EditValue.ToString
         BS.Filter = pFiltTipoDoc & pFiltAnno & pAnnoF & pFiltSede & pSede
         CH.SetDataNav("STD")
     End Sub

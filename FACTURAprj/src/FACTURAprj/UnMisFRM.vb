@@ -36,9 +36,6 @@ Public Class UnMisFRM
         Me.WindowState = FormWindowState.Minimized
     End Sub
     Private Sub BarMng_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles BarMng.ItemClicked
-        Dim strMsg As String
-        Dim Res As DialogResult
-
         CH.SetDataNav(e.ClickedItem.Name)
 
         Select Case e.ClickedItem.Name
@@ -63,9 +60,7 @@ Public Class UnMisFRM
                 If ExeUpdate() Then CH.SetDataNav("STD")
 
             Case "BtnDel"
-                strMsg = "Confermi l'eliminazione di questo record ?"
-                Res = MsgHLP.RespQuestion(strMsg, MessageBoxIcon.Question)
-                If Res = Windows.Forms.DialogResult.Yes Then
+                If MsgHLP.RespQuestion("Confermi l'eliminazione di questo record ?", MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Me.DataNav.Buttons.DoClick(DataNav.Buttons.Remove)
                     ' A failed delete is rolled back in memory, restoring the removed row and
                     ' discarding any other unsaved changes.

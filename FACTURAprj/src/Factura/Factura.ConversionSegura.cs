@@ -27,7 +27,7 @@ namespace Factura
         }
         internal static short CortoSeguro(object v)
         {
-            if (v == null || v == DBNull.Value) return (short)0;
+            if (v == null || v == DBNull.Value) return 0;
             return Convert.ToInt16(v);
         }
         internal static string TextoSeguro(object v)

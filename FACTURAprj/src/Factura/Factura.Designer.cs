@@ -623,7 +623,7 @@ namespace Factura
                 int i = 0;
                 foreach (System.Windows.Forms.DataGridViewRow row in dataGridView1.Rows)
                 {
-                    if (((System.Windows.Forms.DataGridViewRow)row).Cells[0].Value.ToString() == tbCodigoProducto.Text)
+                    if (row.Cells[0].Value.ToString() == tbCodigoProducto.Text)
                     {
                         tbPrecio.Text = ((System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["Precio"].Value.ToString()) + System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["ITBIS"].Value.ToString()) - System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["Descuento"].Value.ToString())) / (decimal.One - (System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["Descuento"].Value.ToString()) / System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["Precio"].Value.ToString())))).ToString();
                         tbCantidad.Text = (System.Convert.ToDecimal(dataGridView1.Rows[i].Cells["Cantidad"].Value.ToString()) + System.Convert.ToDecimal(tbCantidad.Text)).ToString();

@@ -49,8 +49,7 @@ namespace Factura
   FROM [Nordario].[dbo].[Abonos]
   WHERE [Numero_factura] = @num", cnn);
                 cmdAbono.Parameters.AddWithValue("@num", numeroFactura);
-                var oresult = cmdAbono.ExecuteScalar();
-                abono = oresult.ToString();
+                abono = cmdAbono.ExecuteScalar().ToString();
                 cnn.Close();
             }
             catch
@@ -244,7 +243,7 @@ namespace Factura
                 nr["Descripcion"] = ToStringOrEmpty(r["Descripcion"]);
                 nr["Precio_unitario"] = ToDecimalOrZero(r["Precio_unitario"]);
                 // Cantidad_cred may be absent from the local table. In that case it is sent as 0.
-                nr["Cantidad_cred"] = ToDecimalOrZero(r.Table.Columns.Contains("Cantidad_cred") ? r["Cantidad_cred"] : (object)0m);
+                nr["Cantidad_cred"] = ToDecimalOrZero(r.Table.Columns.Contains("Cantidad_cred") ? r["Cantidad_cred"] : 0m);
                 nr["Fecha_factura"] = ToDateTimeOrNull(r["Fecha_factura"]) ?? DateTime.Now;
                 nr["Unidad"] = ToStringOrEmpty(r["Unidad"]);
                 nr["Cod_barra"] = ToIntOrDefault(r["Cod_barra"]);

@@ -546,7 +546,7 @@ namespace Factura
                             "SELECT Codigo_articulo, Descripcion, Existencia = ISNULL((SELECT [Existencia] FROM [nordario].[dbo].[Existencia por Almacen] Where codigo_articulo=Maestro.Codigo_articulo and id_almacen=@almacen),0), Precio_venta, Tipo, ISNULL(Comision,0) As Comision, ISNULL(Comision_porDefecto,0) As Comision_porDefecto, paga_ITBIS, (Case When Oferta='no' Then 0 Else Oferta End) as Oferta " +
                             "FROM Maestro " +
                             "WHERE Codigo_articulo = @codigo OR Cod_barra = @codigo", vs);
-                        sqlComProducto.Parameters.AddWithValue("@almacen", cbAlmacen.SelectedValue ?? (object)DBNull.Value);
+                        sqlComProducto.Parameters.AddWithValue("@almacen", cbAlmacen.SelectedValue ?? DBNull.Value);
                         sqlComProducto.Parameters.AddWithValue("@codigo", strProducto.Trim());
 
                         SqlDataReader drProducto = sqlComProducto.ExecuteReader();
