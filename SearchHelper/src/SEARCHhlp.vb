@@ -197,7 +197,7 @@ Public Class SEARCHhlp
             vCriVal = vFldVal
         Else
             Select Case vCriteria1
-                Case "=", ">", "<"
+                Case opEqual, opGreater, opLess
                     vCriteria1 = Left(vVal, 2)
 
                     If vCriteria1 = opGrEq1 Or vCriteria1 = opGrEq2 Or vCriteria1 = opLessEq1 Or vCriteria1 = opLessEq2 Then
@@ -212,7 +212,7 @@ Public Class SEARCHhlp
                     p = InStr(1, vVal, opOr)                                        'Checks whether there is an OR sign in the criteria object.
                     If p > 1 Then
                         vCriVal = ""
-                        vSign = "="
+                        vSign = opEqual
                         Dim vParts() As String
                         vParts = Split(vVal, opOr)
                         For y = 0 To vParts.Length - 1
@@ -226,7 +226,7 @@ Public Class SEARCHhlp
                     Else                                                            'No OR sign in the criteria object
                         p = InStr(1, vVal, opLike)
                         If p > 0 Then                                               'Asterisk found in criteria string, searching like
-                            vVal = Replace(vVal, "*", "%")                          'Replace asterisk with percent sign
+                            vVal = Replace(vVal, opLike, "%")                          'Replace asterisk with percent sign
                             vSign = " Like "
                         End If
                         vCriVal = mConvertValue(vTag, vVal)

@@ -606,11 +606,11 @@ namespace Factura
                 return;
             // Enter (13) moves to the name. Escape (27) resets the NCF type to the first one and
             // calls button1_Click.
-            if (e.KeyChar == 13)
+            if (e.KeyChar == (char)Keys.Enter)
             {
                 this.ActiveControl = tbClienteNombre;
             }
-            if (e.KeyChar == 27)
+            if (e.KeyChar == (char)Keys.Escape)
             {
                 cbTipoNCF.SelectedIndex = 0;
                 button1_Click(sender, e);
@@ -692,7 +692,7 @@ namespace Factura
         /// <param name="e">Argumentos del evento</param>
         private void tbPrecio_KeyPress(object sender, KeyPressEventArgs e)
         {
-            if (e.KeyChar == 13)
+            if (e.KeyChar == (char)Keys.Enter)
             {
                 if (esNumero(tbPrecio.Text))
                 {

@@ -569,7 +569,7 @@ namespace Factura
         /// </summary>
         private void tbFactura_KeyPress(object sender, System.Windows.Forms.KeyPressEventArgs e)
         {
-            if (e.KeyChar == (char)13)
+            if (e.KeyChar == (char)System.Windows.Forms.Keys.Enter)
             {
                 if (!int.TryParse(tbFactura.Text, out int f))
                 {
@@ -903,7 +903,7 @@ namespace Factura
         /// </summary>
         private void tbCodigoProducto_KeyPress(object sender, System.Windows.Forms.KeyPressEventArgs e)
         {
-            if (e.KeyChar == (char)13)
+            if (e.KeyChar == (char)System.Windows.Forms.Keys.Enter)
             {
                 tbCantidad.SelectAll();
                 this.ActiveControl = tbCantidad;
@@ -916,7 +916,7 @@ namespace Factura
         /// </summary>
         private void tbCantidad_KeyPress(object sender, System.Windows.Forms.KeyPressEventArgs e)
         {
-            if (e.KeyChar == (char)13)
+            if (e.KeyChar == (char)System.Windows.Forms.Keys.Enter)
             {
                 if (this.esNumero(tbCantidad.Text))
                 {

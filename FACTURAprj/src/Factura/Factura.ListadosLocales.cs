@@ -535,7 +535,7 @@ namespace Factura
         /// </summary>
         private void tbDescuentoGlobal_KeyPress(object sender, KeyPressEventArgs e)
         {
-            if (e.KeyChar == 13)
+            if (e.KeyChar == (char)Keys.Enter)
             {
                 Double num = new Double();
                 if (!Double.TryParse(tbDescuentoGlobal.Text, out num))
@@ -1015,7 +1015,7 @@ namespace Factura
         }
         private void tbClienteCodigo_KeyUp(object sender, KeyEventArgs e)
         {
-            if (e.KeyValue == 13)
+            if (e.KeyValue == (int)Keys.Enter)
                 this.ActiveControl = tbCodigoProducto;
         }
         private void tbClienteNombre_KeyUp(object sender, KeyEventArgs e)
@@ -1023,7 +1023,7 @@ namespace Factura
             if (tbFactura.Text.Substring(0, 1) != "9")
                 return;
 
-            if (e.KeyValue == 13 & tbClienteNombre.Text != "")
+            if (e.KeyValue == (int)Keys.Enter & tbClienteNombre.Text != "")
                 this.ActiveControl = tbClienteCodigo;
         }
         /// <summary>
@@ -1069,7 +1069,7 @@ namespace Factura
         }
         private void tbDescuentoManual_KeyPress(object sender, KeyPressEventArgs e)
         {
-            if (e.KeyChar == 13)
+            if (e.KeyChar == (char)Keys.Enter)
             {
                 ActiveControl = tbCodigoProducto;
             }
