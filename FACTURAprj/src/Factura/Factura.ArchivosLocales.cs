@@ -623,8 +623,8 @@ namespace Factura
         /// <param name="e">Argumentos del evento</param>
         private void btAbrirCaja_Click(object sender, EventArgs e)
         {
-            // Only printer names containing "POS-80C" trigger the drawer. The check on line 553 is
-            // always true inside this branch.
+            // Only printer names containing "POS-80C" trigger the drawer. The empty-name check
+            // below is always true inside this branch.
             if (cbImpresora.Text.Contains("POS-80C"))
             {
                 ImprimirPunto objrep = new ImprimirPunto();
@@ -740,7 +740,7 @@ namespace Factura
                             encontrado = true;
                             Campos = linea.Split('♠');
                             // After the number is removed, Campos[10] is the 11th remaining field,
-                            // which is the user field read later at line 696. Invoices owned by
+                            // which is the user field later read into tbUsuario. Invoices owned by
                             // another user are refused.
                             vendedorsis = Campos[10].ToString();
                             if (vendedorsis.Trim().ToUpper() == tbUsuario.Text.Trim().ToUpper())
