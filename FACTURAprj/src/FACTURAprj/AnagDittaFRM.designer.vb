@@ -503,7 +503,7 @@ Partial Class AnagDittaFRM
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = "Files immagini ((*.jpg, *.bmp, *.png,)|*.jpg;*.bmp;*.png;|All Files (*.*)|*.*)"
+        Me.OpenFileDialog1.Filter = "Files immagini ((*.jpg, *.bmp, *.png,)|*.jpg;*.bmp;*.png;|All Files (*.*)|*.*"
         '
         'Panel1
         '
