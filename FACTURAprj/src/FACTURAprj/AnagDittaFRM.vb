@@ -108,6 +108,7 @@ Public Class AnagDittaFRM
                 If MsgHLP.RespQuestion("Confermi l'eliminazione di questo record ?", MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Me.DataNav.Buttons.DoClick(DataNav.Buttons.Remove)
                     Me.ExeUpdate()
+                    RecExistTest()
                     CH.SetDataNav("STD")
                 End If
 
@@ -157,9 +158,11 @@ Public Class AnagDittaFRM
             ImgPath = Me.OpenFileDialog1.FileName
             ' The image is scaled to the picture box size. A copy is saved beside the executable
             ' under its original file name, and that full path goes into LogoPath.
-            NewImg = CH.ScaleImage(System.Drawing.Image.FromFile(ImgPath) _
+            Dim SrcImg As Image = System.Drawing.Image.FromFile(ImgPath)
+            NewImg = CH.ScaleImage(SrcImg _
                     , Me.LogoPic.Height _
                     , Me.LogoPic.Width)
+            SrcImg.Dispose()
 
             StartPath = System.IO.Path.GetDirectoryName _
                          (System.Reflection.Assembly.GetExecutingAssembly.Location)
@@ -191,6 +194,8 @@ Public Class AnagDittaFRM
         ' Once a record exists, adding is switched off, so only one firm record is kept.
         If RecCount > 0 Then
             CH.HasAdd = False
+        Else
+            CH.HasAdd = True
         End If
 
     End Sub
