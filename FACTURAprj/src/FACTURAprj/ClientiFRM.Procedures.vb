@@ -138,6 +138,7 @@ Partial Public Class ClientiFRM
                 ' Discards every unsaved change in the whole dataset, not only the current row.
                 ' The rows go back to their state at the last Fill or Update.
                 DS.RejectChanges()
+                pNew = False
                 CH.SetDataNav("STD")
                 BarMng.Items("BtnContatti").Enabled = True
                 btnCfis.Enabled = False
@@ -151,9 +152,11 @@ Partial Public Class ClientiFRM
                 ' it stays in edit mode so the user can correct the data.
                 If ExeUpdate() Then
                     CH.SetDataNav("STD")
+                    BarMng.Items("BtnContatti").Enabled = True
+                    btnCfis.Enabled = False
+                Else
+                    BarMng.Items("BtnSave").Enabled = True
                 End If
-                BarMng.Items("BtnContatti").Enabled = True
-                btnCfis.Enabled = False
                 '***************************************************
 
             Case "BtnDel"
@@ -249,7 +252,7 @@ Partial Public Class ClientiFRM
 
     Private Sub RifComuneLookUpEdit_Closed(sender As Object, e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles RifComuneLookUpEdit.Closed
         'estraggo valori associati da mostrare nelle textedit=cap e prov
-        If Not IsDBNull(RifComuneLookUpEdit.EditValue) Then
+        If Not IsDBNull(RifComuneLookUpEdit.EditValue) AndAlso RifComuneLookUpEdit.EditValue IsNot Nothing Then
             ' Copies postcode and province from the chosen town's lookup row into the address
             ' fields.
             Dim row As DataRowView = CType(RifComuneLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifComuneLookUpEdit.EditValue), DataRowView)
@@ -374,7 +377,7 @@ Partial Public Class ClientiFRM
         If DataList.Visible = False And BarMng.Items("BtnSave").Enabled Then ResetCfis()
     End Sub
 
-    Private Sub BrthDate_EnabledChanged(sender As Object, e As EventArgs) Handles BrthDate.EnabledChanged
+    Private Sub BrthDate_EditValueChanged(sender As Object, e As EventArgs) Handles BrthDate.EditValueChanged
         'RESET codfis, attivato se datasrvs in builde e se il control del pulsantev è stato popolato
         If DataList.Visible = False And BarMng.Items("BtnSave").Enabled Then ResetCfis()
     End Sub
