@@ -77,6 +77,7 @@ Public Class ContattiCliFRM
                 ' current row.
                 DS.RejectChanges()
                 CH.SetDataNav("STD")
+                pNew = False
             Case "BtnSave"
                 drr = CType(BS.Current, DataRowView)
                 ' Rows appended through the navigator carry no customer key, so it is set here;
