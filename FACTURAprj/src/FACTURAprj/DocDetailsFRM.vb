@@ -82,20 +82,22 @@ Public Class DocDetailsFRM
         End Select
     End Sub
     Private Sub FromDoc()
+        Dim segno As Short = 1
+        If TDoc = 3 Then segno = -1
         ' Cleared first so the stored DescRiga, which may already hold the article name, goes to
         ' the memo.
         Me.DescrPrestLookUpEdit.EditValue = Nothing
         Me.MemoEdit1.Text = DetGrid.GetFocusedRowCellValue("DescRiga")
         Me.RifUmLookUpEdit.EditValue = DetGrid.GetFocusedRowCellValue("RifUms")
         Me.QT.EditValue = DetGrid.GetFocusedRowCellValue("Quant")
-        Me.IMPU.EditValue = DetGrid.GetFocusedRowCellValue("ImpUn")
+        Me.IMPU.EditValue = DetGrid.GetFocusedRowCellValue("ImpUn") * segno
         If TDoc < 5 Then Me.SCN.EditValue = DetGrid.GetFocusedRowCellValue("Sconto")
-        Me.IMPN.EditValue = DetGrid.GetFocusedRowCellValue("InpNetto")
+        Me.IMPN.EditValue = DetGrid.GetFocusedRowCellValue("InpNetto") * segno
         ' Setting the rate runs CalcolaRiga, so IMPIVA and TOT are read after it and keep the
         ' grid's values.
         Me.DescrIvaLookUpEdit.EditValue = DetGrid.GetFocusedRowCellValue("RifIva")
-        Me.IMPIVA.EditValue = DetGrid.GetFocusedRowCellValue("ImpIva")
-        Me.TOT.EditValue = DetGrid.GetFocusedRowCellValue("Totale")
+        Me.IMPIVA.EditValue = DetGrid.GetFocusedRowCellValue("ImpIva") * segno
+        Me.TOT.EditValue = DetGrid.GetFocusedRowCellValue("Totale") * segno
         Me.TipoRiga.EditValue = DetGrid.GetFocusedRowCellValue("TRiga")
     End Sub
     Public Sub ToDoc()
@@ -176,7 +178,7 @@ Public Class DocDetailsFRM
         CoeffIva = (100 + _AliqIva) / 100
         ' Treats the current net as VAT-inclusive. Example: IMPN 122 at rate 22 gives 122 / 1.22 =
         ' 100.0000.
-        ScInIva = Math.Round(Me.IMPN.Value / CoeffIva, 4)
+        ScInIva = Math.Round(Me.IMPN.Value * OpSegno / CoeffIva, 4)
         ' Grosses the base back up before the discount, so a discount of 100 cannot be used here.
         ' Example: 100 with SCN 20 becomes 125.
         If Me.SCN.Value > 0 Then
