@@ -26,7 +26,7 @@ Partial Public Class FattMasterFRM
             End If
 
             BS.Current("TipoDoc") = pTipoDoc : BS.Current("AnnoDoc") = Year(CDate(DataDocDateEdit.EditValue)) : BS.Current("RifSede") = RifSedeLookUpEdit.EditValue
-            BS.Current("ImpTotale") = BandedGridView1.Columns("Totale").SummaryItem.SummaryValue : CompletaDoc()
+            CompletaDoc() : BS.Current("ImpTotale") = BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
         End If
         RetVal = DataSetSave()
         If RetVal Then
@@ -134,7 +134,7 @@ Partial Public Class FattMasterFRM
         ' The DocPagam constructor fills the shared pStrPagam as description|code, so it must be
         ' built before that value is read.
         Dim pag As New Documenti.DocPagam(TiPagLookUp, ScadLookUp, ChkFineMese), pagstr As String = Documenti.DocPagam.pStrPagam
-        arr = Split(pagstr, "|") : FopaDes.EditValue = arr(0) : PagCod.EditValue = arr(1)
+        arr = Split(pagstr, "|") : FopaDes.EditValue = arr(0) : If arr.Length > 1 Then PagCod.EditValue = arr(1)
         If BandedGridView1.Columns("Totale").SummaryItem.SummaryValue > 0 Then
             ' Existing due rows are removed before new ones are created, so the schedule is never
             ' duplicated.
@@ -150,7 +150,7 @@ Partial Public Class FattMasterFRM
         ' Each Remove deletes the focused row and the next one takes focus. Starting from First
         ' and repeating RowCount times empties the grid.
         For I = 0 To BandedGridView3.RowCount - 1
-            PagamList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.EndEdit)
+            PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.EndEdit)
             PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.Remove)
         Next : BandedGridView3.UpdateTotalSummary()
     End Sub
