@@ -42,7 +42,7 @@ Partial Public Class FattMasterFRM
         ScadLookUp.ReadOnly = _enab
         ChkFineMese.ReadOnly = _enab
         BancheLookUp.ReadOnly = _enab
-        LinkBankBtn.Enabled = _enab
+        LinkBankBtn.Enabled = Not _enab
     End Sub
     ''' <summary>
     ''' Both link buttons follow the save button's enabled state.
@@ -81,8 +81,9 @@ Partial Public Class FattMasterFRM
             Dim _TRiga As String = BandedGridView1.GetFocusedRowCellValue("TRiga")
             If _TRiga <> "ST" Then
                 DettList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.Remove)
+            Else
+                BandedGridView1.MoveNext()
             End If
-            BandedGridView1.MoveNext()
         Next
     End Sub
 
