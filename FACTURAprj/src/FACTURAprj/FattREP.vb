@@ -48,8 +48,7 @@ Partial Public Class FattREP
     Friend WithEvents XrTableCell24 As DevExpress.XtraReports.UI.XRTableCell
 
     Private Sub FattREP_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
-        ' This must run before any cell handler, because SetCellPos reads the height measured
-        ' here.
+        ' SetCellPos measures the current row again before it uses the height.
         GetTextMis()
     End Sub
 
@@ -80,6 +79,7 @@ Partial Public Class FattREP
         ' Top is half the description height minus half this cell's height, so the cell sits
         ' centred on the text beside it. Example: a 60-unit description and a 20-unit cell give Y
         ' = 30 - 10 = 20. A cell taller than the description gets a negative Y.
+        GetTextMis()
         _xrCell.LocationF = New PointF(_xrCell.LocationF.X, neighborCellHeightReportUnits / 2 - _xrCell.SizeF.Height / 2)
     End Sub
     Private Sub XrTableCell24_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell24.BeforePrint
