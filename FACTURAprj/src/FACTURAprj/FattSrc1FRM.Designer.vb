@@ -255,7 +255,7 @@ Partial Class FattSrc1FRM
         Me.TextEdit1.Properties.Appearance.Options.UseBorderColor = True
         Me.TextEdit1.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
         Me.TextEdit1.Properties.Mask.EditMask = "d"
-        Me.TextEdit1.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
+        Me.TextEdit1.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.TextEdit1.Size = New System.Drawing.Size(131, 20)
         Me.TextEdit1.TabIndex = 2
         '
