@@ -68,6 +68,7 @@ Public Class IvaFRM
                 ' CancelEdit drops only the open row edit. RejectChanges also reverts rows already
                 ' committed to DS but not yet saved.
                 DS.RejectChanges()
+                Me.pNew = False
                 CH.SetDataNav("STD")
 
             Case "BtnSave"
