@@ -110,6 +110,7 @@ Public Class MainFRM
             Me.Cursor = Cursors.Default
             Dim BkRestFRM As New BkRstFrm
             BkRestFRM.ShowDialog()
+            BkRestFRM.Dispose()
 
         Else
             ' ShowDialog blocks, so the cursor is restored only after the opened form closes,
@@ -144,6 +145,7 @@ Public Class MainFRM
 
         SetFormStyle(MyForm, Me.DefStyleController, True)
         MyForm.ShowDialog()
+        MyForm.Dispose()
 
         Return True
     End Function
