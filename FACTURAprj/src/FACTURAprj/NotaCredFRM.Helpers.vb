@@ -27,7 +27,7 @@ Partial Public Class NotaCredFRM
             UpdTest = DataCommonHLP.TestDataDoc(pTipoDoc, _
                                                  DataDocDateEdit.EditValue, RifSedeLookUpEdit.EditValue)
             ' A rejected date is cleared, so the user has to enter it again before saving.
-            If Not UpdTest Then DataDocDateEdit.EditValue = vbNull
+            If Not UpdTest Then DataDocDateEdit.EditValue = DBNull.Value
             Return UpdTest
         End If
         Return UpdTest
@@ -79,6 +79,8 @@ Partial Public Class NotaCredFRM
         myREP.CreateDocument()
         myPreview.DocView.DocumentSource = myREP
         myPreview.ShowDialog()
+        myPreview.Dispose()
+        myREP.Dispose()
     End Sub
 
 End Class
