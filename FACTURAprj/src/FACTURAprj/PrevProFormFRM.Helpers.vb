@@ -39,7 +39,7 @@ Partial Public Class PrevProFormFRM
         ' pStrPagam is "description|code"; index 1 exists only when the string contains a "|".
         Dim matPagam() As String = Split(pStrPagam, "|")
         FopaDes.EditValue = matPagam(0)
-        PagCod.EditValue = matPagam(1)
+        If matPagam.Length > 1 Then PagCod.EditValue = matPagam(1)
 
 
         ' The old due-date rows are removed before new ones are appended, so a recalculation
@@ -64,7 +64,7 @@ Partial Public Class PrevProFormFRM
         ' RowCount is read once when the loop starts, so one Remove is clicked per row that
         ' existed before deleting began.
         For i As Integer = 0 To BandedGridView3.RowCount - 1
-            PagamList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.EndEdit)
+            PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.EndEdit)
             PagamList.EmbeddedNavigator.Buttons.DoClick(PagamList.EmbeddedNavigator.Buttons.Remove)
         Next i
         BandedGridView3.UpdateTotalSummary()
@@ -166,6 +166,8 @@ Partial Public Class PrevProFormFRM
         R.CreateDocument()
         Prev.DocView.DocumentSource = R
         Prev.ShowDialog()
+        Prev.Dispose()
+        R.Dispose()
 
     End Sub
 
@@ -305,8 +307,7 @@ Partial Public Class PrevProFormFRM
             ' Only detail rows whose TRiga is "ST" are kept; a null TRiga compares unequal to
             ' "ST", so those rows are removed too.
             Dim pRowState As String = BandedGridView1.GetFocusedRowCellValue("TRiga")
-            If pRowState <> "ST" Then DettList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.Remove)
-            BandedGridView1.MoveNext()
+            If pRowState <> "ST" Then DettList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.Remove) Else BandedGridView1.MoveNext()
         Next i
     End Sub
 
