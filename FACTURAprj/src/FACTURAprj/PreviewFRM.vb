@@ -35,12 +35,9 @@ Public Class PreviewFRM
 
         If ClickedItem = "BtnZoomOut" Or ClickedItem = "BtnZoomIn" Then
 
-            Dim zv As Single = Me.DocView.Zoom
-
-
-            ' Both zoom buttons reach here. The direction passed to Zoom depends only on the
-            ' current zoom compared with this value, not on which button was pressed.
-            If zv >= 0.654440463 Then
+            ' Both zoom buttons reach here. The direction passed to Zoom depends on which
+            ' button was pressed.
+            If ClickedItem = "BtnZoomIn" Then
                 Me.DocView.ExecCommand(PrintingSystemCommand.Zoom, New Object() {True})
             Else
                 Me.DocView.ExecCommand(PrintingSystemCommand.Zoom, New Object() {False})
