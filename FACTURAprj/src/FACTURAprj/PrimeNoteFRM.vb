@@ -107,6 +107,7 @@ Public Class PrimeNoteFRM
                 DataNav.Buttons.DoClick(DataNav.Buttons.CancelEdit)
                 ' RejectChanges reverts every pending change in DS, not only the current row.
                 DS.RejectChanges()
+                pNew = False
                 BtnOtherEnab(True)
                 ' Imposta la barra degli strumenti 
                 CH.SetDataNav("STD")
@@ -214,7 +215,7 @@ Public Class PrimeNoteFRM
             Or IsDBNull(TipoOpRadioGroup.EditValue) Then
             MsgHLP.MakeMessage("Non è possibile registrare. Mancano i dati necessari per il completamento dell'operazione.", MessageBoxIcon.Exclamation)
             Return False
-        ElseIf Importo.EditValue = 0 Then
+        ElseIf IsDBNull(Importo.EditValue) OrElse Importo.EditValue = 0 Then
             MsgHLP.MakeMessage("Non è possibile registrare. Inserire l'importo.", MessageBoxIcon.Exclamation)
             Return False
         End If
@@ -284,6 +285,7 @@ Public Class PrimeNoteFRM
             MsgHLP.MakeMessage("Errore in apertura del form. Controllare la connessione alla base dati", MessageBoxIcon.Error)
         End Try
         pFilterString = SearchForm.FilterString
+        SearchForm.Dispose()
         ' An empty string leaves BS.Filter untouched, so the year filter stays in force.
         Select Case pFilterString
             Case ""
