@@ -407,6 +407,7 @@ Partial Public Class RicevuteFRM
         ' If the dialog failed or was cancelled, FilterString is empty and the current filter
         ' stays.
         pFilterString = dlg.FilterString
+        dlg.Dispose()
 
         Select Case pFilterString
             Case ""
