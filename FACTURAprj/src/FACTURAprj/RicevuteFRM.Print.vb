@@ -45,6 +45,8 @@ Partial Public Class RicevuteFRM
         PreviewF.DocView.DocumentSource = RepRicevuta
 
         PreviewF.ShowDialog()
+        PreviewF.Dispose()
+        RepRicevuta.Dispose()
 
     End Sub
     Private Sub SetTextWatermark(ByVal _ThisRep As DevExpress.XtraReports.UI.XtraReport)
