@@ -88,6 +88,7 @@ Public Class SediFRM
                 DataNav.Buttons.DoClick(DataNav.Buttons.CancelEdit)
                 ' Reverts every uncommitted change in the dataset, not just the current row.
                 DS.RejectChanges()
+                pNew = False
                 CH.SetDataNav("STD")
 
             Case "BtnSave"
