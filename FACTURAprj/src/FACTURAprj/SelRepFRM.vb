@@ -2,7 +2,7 @@ Namespace FACTURAprj
 Public Class SelRepFRM
 
     Private CH As New CommonHLP
-    Private fDate As Date                                           'data iniziale asse x stampa per anno
+    Private fDate As Date = New Date(Today.Year, 1, 1)              'data iniziale asse x stampa per anno
 
     Private Sub RepSelectionFRM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -345,8 +345,8 @@ Public Class SelRepFRM
         Dim cmd1 As New SQLite.SQLiteCommand
         Dim ins_cmd As New SQLite.SQLiteCommand
 
-        Dim conn As SQLite.SQLiteConnection
-        Dim rdr, rdr1 As SQLite.SQLiteDataReader
+        Dim conn As SQLite.SQLiteConnection = Nothing
+        Dim rdr As SQLite.SQLiteDataReader = Nothing, rdr1 As SQLite.SQLiteDataReader = Nothing
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -359,6 +359,7 @@ Public Class SelRepFRM
         RepHLP.CreateTabScadenzario()
 
         '*** Lettura tabella
+        Try
         conn = New SQLite.SQLiteConnection(DataCommonHLP.GetConnStr())
         conn.Open()
 
@@ -469,6 +470,14 @@ Public Class SelRepFRM
         rdr.Close()
 
         conn.Close()
+        Catch
+            Me.Cursor = Cursors.Default
+            Throw
+        Finally
+            If rdr1 IsNot Nothing AndAlso Not rdr1.IsClosed Then rdr1.Close()
+            If rdr IsNot Nothing AndAlso Not rdr.IsClosed Then rdr.Close()
+            If conn IsNot Nothing Then conn.Close()
+        End Try
 
         '*** Fine Lettura tabella
 
