@@ -54,6 +54,7 @@ Public Class TipipagFRM
                 ' CancelEdit drops only the current row edit; RejectChanges also discards every
                 ' change not yet sent to the database.
                 DS.RejectChanges()
+                pNew = False
                 CH.SetDataNav("STD")
             Case "BtnSave"
                 If ExeUpdate() Then
