@@ -54,6 +54,7 @@ Public Class UnMisFRM
             Case "BtnUndo"
                 DataNav.Buttons.DoClick(DataNav.Buttons.CancelEdit)
                 DS.RejectChanges()
+                Me.pNew = False
                 CH.SetDataNav("STD")
 
             Case "BtnSave"
