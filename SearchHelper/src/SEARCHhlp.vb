@@ -123,9 +123,7 @@ Public Class SEARCHhlp
                             Case "T", "N", "D"
                                 .Text = ""
                             Case "LN", "LT"
-                                DirectCast(vT, DevExpress.XtraEditors.LookUpEdit).Select()
-                                Windows.Forms.SendKeys.Send("^{DEL}")
-                                Windows.Forms.SendKeys.Send("{TAB}")
+                                DirectCast(vT, DevExpress.XtraEditors.LookUpEdit).EditValue = Nothing
                             Case "R"
                                 DirectCast(vT, DevExpress.XtraEditors.RadioGroup).SelectedIndex = -1
                         End Select
@@ -187,6 +185,7 @@ Public Class SEARCHhlp
     Private Sub GetCriteria()
         Dim vCriteria As String, vCriVal As Object, vSign As String
         Dim vVal, vCriteria1 As String
+        Dim vOpen As String = ""
         Dim y, p As Integer
 
         vVal = Trim(vFldVal)
@@ -223,6 +222,8 @@ Public Class SEARCHhlp
                                 vCriVal = vCriVal & " OR " & vFldName & vSign & vParts(y)
                             End If
                         Next y
+                        vOpen = "("
+                        vCriVal = vCriVal & ")"
                     Else                                                            'No OR sign in the criteria object
                         p = InStr(1, vVal, opLike)
                         If p > 0 Then                                               'Asterisk found in criteria string, searching like
@@ -243,7 +244,7 @@ Public Class SEARCHhlp
 
         If vSign = "" Then vSign = " = "
         If vTag = "LT" Or vTag = "R" Then vCriVal = mConvertValue(vTag, vCriVal)
-        pDsFilter = pDsFilter & vCriteria & "[" & vFldName & "]" & vSign & vCriVal
+        pDsFilter = pDsFilter & vCriteria & vOpen & "[" & vFldName & "]" & vSign & vCriVal
     End Sub
 
     Private Function mConvertValue(ByVal cTag As String, ByVal cVal As Object) As Object
