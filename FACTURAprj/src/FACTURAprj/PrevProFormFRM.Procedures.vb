@@ -275,8 +275,8 @@ Partial Public Class PrevProFormFRM
         ' combo.
         BS.Current("AnnoDoc") = Year(DataDocDateEdit.EditValue)
         BS.Current("RifSede") = RifSedeLookUpEdit.EditValue
-        BS.Current("ImpTotale") = Me.BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
         Call CompletaDoc()                                                      'Create PayMents & Update contents
+        BS.Current("ImpTotale") = Me.BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
         pRes = DataSetSave()                                                    'Update and commit data changes
         If pRes Then                                                            'New Document,update PrvPro progressive in DB
             ' The number counter advances only for a new document and only after the save
