@@ -248,9 +248,9 @@ Partial Public Class RicevuteFRM
         BS.Current("AnnoDoc") = Year(DataDocDateEdit.EditValue)
         BS.Current("RifSede") = RifSedeLookUpEdit.EditValue
         '----
-        BS.Current("ImpTotale") = BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
-        '----
         CompletaDoc()
+        '----
+        BS.Current("ImpTotale") = BandedGridView1.Columns("Totale").SummaryItem.SummaryValue
         '----
         ExeUpdate = Me.DataSetSave()
 
@@ -473,8 +473,9 @@ Partial Public Class RicevuteFRM
             TRiga = BandedGridView1.GetFocusedRowCellValue("TRiga")
             If TRiga <> "ST" Then
                 DettList.EmbeddedNavigator.Buttons.DoClick(DettList.EmbeddedNavigator.Buttons.Remove)
+            Else
+                BandedGridView1.MoveNext()
             End If
-            BandedGridView1.MoveNext()
         Next
     End Sub
     ''' <summary>
