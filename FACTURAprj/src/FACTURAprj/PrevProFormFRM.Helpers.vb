@@ -181,6 +181,7 @@ Partial Public Class PrevProFormFRM
         End Try
 
         pFilterString = Src.FilterString
+        Src.Dispose()
 
         ' An empty FilterString means the search form set no filter, and the current filter stays
         ' in place.
@@ -273,13 +274,13 @@ Partial Public Class PrevProFormFRM
     End Sub
 
     Private Sub LockCondPagam(ByVal _enab As Boolean)
-        ' Locking (True) makes the payment fields read-only but enables the bank link button.
+        ' Locking (True) makes the payment fields read-only and disables the bank link button.
         ' Unlocking does the opposite.
         TiPagLookUp.ReadOnly = _enab
         ScadLookUp.ReadOnly = _enab
         ChkFineMese.ReadOnly = _enab
         BancheLookUp.ReadOnly = _enab
-        LinkBankBtn.Enabled = _enab
+        LinkBankBtn.Enabled = Not _enab
     End Sub
 
     Private Sub BtnLinkEnab()
