@@ -76,6 +76,7 @@ Public Class BancheFRM
                 ' RejectChanges discards every pending change in DS, not only the row being
                 ' edited.
                 DS.RejectChanges()
+                pNew = False
                 CH.SetDataNav("STD")
 
             Case "BtnSave"

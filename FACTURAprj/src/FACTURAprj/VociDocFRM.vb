@@ -60,6 +60,7 @@ Public Class VociDocFRM
                 DataNav.Buttons.DoClick(DataNav.Buttons.CancelEdit)
                 ' This discards pending changes in the whole DataSet, not just the current row.
                 DS.RejectChanges()
+                pNew = False
                 CH.SetDataNav("STD")
             Case "BtnSave"
                 If TestData() = False Then Exit Sub
