@@ -238,7 +238,7 @@ Partial Public Class FattMasterFRM
 
         ' The first column of the current header row is passed as the report parameter IDF.
         rowV = CType(BS.Current, DataRowView) : Rr.Parameters("IDF").Value = rowV(0) : Rr.CreateDocument()
-        PreView.DocView.DocumentSource = Rr : PreView.ShowDialog()
+        PreView.DocView.DocumentSource = Rr : PreView.ShowDialog() : PreView.Dispose() : Rr.Dispose()
     End Sub
 
     Private Sub SetTextWatermark(ByVal _ThisRep As DevExpress.XtraReports.UI.XtraReport)
@@ -259,7 +259,7 @@ Partial Public Class FattMasterFRM
         Catch ex As ApplicationException : MsgHLP.MakeMessage("Errore in apertura del form. Controllare la connessione alla base dati", MessageBoxIcon.Error)
         End Try
         ' An empty filter string leaves the current filter untouched.
-        pFilterString = SRCF.FilterString : Select Case pFilterString
+        pFilterString = SRCF.FilterString : SRCF.Dispose() : Select Case pFilterString
             Case "" : Exit Sub
             Case Else
                 BS.Filter = pFilterString : DataNav.TextStringFormat = "Rec. {0} di {1} (FILTRATI)" : DataNav.ForeColor = Color.Firebrick
@@ -279,6 +279,7 @@ Partial Public Class FattMasterFRM
             If SRCF.FilterString.Length > 0 Then BS.Filter = SRCF.FilterString
             CH.HasFilter = True
         End If
+        SRCF.Dispose()
 
         If CH.HasFilter Then
             DataNav.TextStringFormat = "Rec. {0} di {1} (FILTRATI)" : DataNav.ForeColor = Color.Firebrick : CH.SetDataNav("STD")

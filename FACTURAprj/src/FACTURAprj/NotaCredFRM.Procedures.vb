@@ -326,6 +326,7 @@ Partial Public Class NotaCredFRM
         ' An empty filter string from the dialog leaves the current filter and navigator state
         ' untouched.
         pFilterString = SrcForm.FilterString
+        SrcForm.Dispose()
         Select Case pFilterString
             Case ""
                 Exit Sub
