@@ -19,9 +19,10 @@ Public Class DocumentTests
     Private Shared Filter As String, Shown As Integer
 
     ''' <summary>Steps: the Prime Note search looks for the value given to its editor; the filter and the rows the list keeps are noted, the filter undone, the program closed.</summary>
-    Private Shared Function Search(editor As String, typed As Object) As Tuple(Of Func(Of Boolean), Action)()
+    Private Shared Function Search(editor As String, typed As Object, Optional editor2 As String = Nothing, Optional typed2 As Object = Nothing) As Tuple(Of Func(Of Boolean), Action)()
         Return {Ui.OnForm(Of PrNotaSrcFRM)(Sub(s)
                                                Ui.Edit(s, editor, typed)
+                                               If editor2 IsNot Nothing Then Ui.Edit(s, editor2, typed2)
                                                Ui.Bar(s, "BarMng", "BtnApplyFilter")
                                                Filter = s.FilterString
                                            End Sub),
@@ -83,17 +84,19 @@ Public Class DocumentTests
     End Sub
 
     ' SEARCHhlp's filter string as the Prime Note search dialog builds it: "|" gives an OR of equalities,
-    ' a leading "=" or "<" compares the text, "Movimenti CASSA" gives its value C; the list keeps the rows it matches.
+    ' a leading "=" or "<" compares the text, "Movimenti CASSA" gives its value C; the list keeps the rows it matches,
+    ' the OR only within its field.
     <Theory>
-    <InlineData("DescrOpMemoEdit", "Incasso|Affitto", "[DescrOp]='Incasso' OR DescrOp='Affitto'", 2)>
+    <InlineData("DescrOpMemoEdit", "Incasso|Affitto", "([DescrOp]='Incasso' OR DescrOp='Affitto')", 2)>
+    <InlineData("DescrOpMemoEdit", "Incasso|Affitto", "[Destinazione] = 'C' And ([DescrOp]='Incasso' OR DescrOp='Affitto')", 1, "RadioGroup1", "C")>
     <InlineData("DescrOpMemoEdit", "=Incasso", "[DescrOp]='Incasso'", 1)>
     <InlineData("DescrOpMemoEdit", "<B", "[DescrOp]<'B'", 1)>
     <InlineData("RadioGroup1", "C", "[Destinazione] = 'C'", 2)>
-    Public Sub Search_operators_make_the_filter(editor As String, typed As String, expected As String, rows As Integer)
+    Public Sub Search_operators_make_the_filter(editor As String, typed As String, expected As String, rows As Integer, Optional editor2 As String = Nothing, Optional typed2 As String = Nothing)
         Setup()
         Ui.Sql("INSERT INTO PrimaNota (DataPrNota, AnnoPN, Destinazione, TipoOp, Importo, DescrOp) VALUES (@p0, @p1, 'C', 'E', 20, 'Incasso'), (@p0, @p1, 'B', 'U', 150, 'Affitto'), (@p0, @p1, 'C', 'U', 5, 'Cancelleria')", Now.Date, Anno)
         Ui.Run({Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem8")),
-               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnFilter"))}.Concat(Search(editor, typed)).ToArray())
+               Ui.OnForm(Of PrimeNoteFRM)(Sub(f) Ui.Bar(f, "BarMng", "BtnFilter"))}.Concat(Search(editor, typed, editor2, typed2)).ToArray())
         Assert.Equal(expected, Filter)
         Assert.Equal(rows, Shown)
     End Sub

@@ -96,8 +96,9 @@ Public Class InvoiceTests
     End Sub
 
     ' A credit note of 100 + 22 % VAT on invoice 1 (instalments of 100: the first paid, two open) is
-    ' credited on the open ones from the first: 100 and 22, its line showing the VAT rate; its notes
-    ' edited and saved again, it keeps one payment row; deleting the note gives the credit back.
+    ' credited on the open ones from the first: 100 and 22, its line showing the VAT rate; its line
+    ' opened and confirmed and its notes edited, saved again it keeps its sign and one payment row;
+    ' deleting the note gives the credit back.
     <Fact>
     Public Sub Note_di_credito_adjust_and_restore_the_payments_of_the_invoice()
         Setup(contatori:=", ContFatt) VALUES (@p0, 1, 1")
@@ -121,6 +122,10 @@ Public Class InvoiceTests
                                              Dim g = f.DettList.Controls.OfType(Of DataGridView).First()
                                              aliquota = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.HeaderText = "Aliq. IVA").Index, 0).Value
                                              Ui.Bar(f, "BarMng", "BtnEdit")
+                                             Ui.Bar(f, "BarMng3", "BtnModItem")
+                                         End Sub),
+               Ui.OnForm(Of DocDetailsFRM)(Sub(d) Ui.Bar(d, "BarMng", "BtnUpdate")),
+               Ui.OnForm(Of NotaCredFRM)(Sub(f)
                                              Ui.Ctl(Of DevExpress.XtraTab.XtraTabControl)(f, "TabDataPanel").SelectedTabPageIndex = 1 : Ui.Edit(f, "MemoEdit2", "Nota")
                                              Ui.Bar(f, "BarMng", "BtnSave")
                                              saved = Ui.Sql("SELECT NrDocExt || '/' || ImpTotale || '/' || RifNota FROM DocTestata WHERE TipoDoc = 3") & " " & Accrediti()
@@ -233,12 +238,13 @@ Public Class InvoiceTests
 
     ' Extra lines of CommonCalc from AnagDitta: cassa 4 % of 1000 = 40 with 22 % VAT 8.80; ritenuta
     ' 20 % of 100 % of (1000 + 40) = 208 for a client sostituto d'imposta; marca da bollo 2.00 on an
-    ' exempt 100 over 77.47, and no ritenuta for a client who is not sostituto.
+    ' exempt 100 over 77.47, and no ritenuta for a client who is not sostituto. The stored total takes
+    ' the extra lines in.
     <Theory>
     <InlineData(", CassaPrev, CassaPrevPC, IvaCassaPrev, AliqCassaPrev, DescrCassaPrev, RitAcconto, RitAccPC, ImponRitAccPC, ImpPrevSoggettoRA, DescrRitAcc) VALUES (1, 'Studio Rossi', 1, 4, 1, 22, 'Cassa', 1, 20, 100, 1, 'Ritenuta'",
-                1, 1000, 1, "Cassa=40+8.8=48.8 | Ritenuta=0+0=-208 / 1220")>
+                1, 1000, 1, "Cassa=40+8.8=48.8 | Ritenuta=0+0=-208 / 1060.8")>
     <InlineData(", RitAcconto, RitAccPC, ImponRitAccPC, DescrRitAcc, MarcaBollo, MarcaBolloImp, ImpMinMarca, DesMarca) VALUES (1, 'Studio Rossi', 1, 20, 100, 'Ritenuta', 1, 2, 77.47, 'Bollo'",
-                0, 100, 2, "Bollo=0+0=2 / 100")>
+                0, 100, 2, "Bollo=0+0=2 / 102")>
     Public Sub Extra_lines_of_the_company_parameters(ditta As String, sostituto As Integer, prezzo As Double, iva As Integer, expected As String)
         Setup(ditta:=ditta, sostituto:=sostituto)
         Dim s = NewInvoice(New Date(Y, 1, 10), "00", False, {"Consulenza", 1, prezzo, iva})
