@@ -305,6 +305,9 @@ namespace DevExpress.XtraReports.UI
             {
                 if (band == null || !band.Visible) return;
                 rep.current = row;
+                var be = new PrintEventArgs();
+                band.RaiseBeforePrint(be);
+                if (be.Cancel) return;
                 var items = new List<PageItem>();
                 float h = Math.Max(band.HeightF, Render(band.Controls, 0, 0, items));
                 if (mayBreak && y + h > bottom && page.Items.Count > 0 && page.Placed.Any(p => !(p.Item1 is PageHeaderBand)))

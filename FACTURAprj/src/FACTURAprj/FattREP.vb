@@ -47,8 +47,9 @@ Partial Public Class FattREP
     Friend WithEvents XrTableCell23 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell24 As DevExpress.XtraReports.UI.XRTableCell
 
-    Private Sub FattREP_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
-        ' SetCellPos measures the current row again before it uses the height.
+    Private Sub Detail_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
+        ' Each row is measured before its cells print, because SetCellPos reads the height measured
+        ' here.
         GetTextMis()
     End Sub
 
@@ -79,7 +80,6 @@ Partial Public Class FattREP
         ' Top is half the description height minus half this cell's height, so the cell sits
         ' centred on the text beside it. Example: a 60-unit description and a 20-unit cell give Y
         ' = 30 - 10 = 20. A cell taller than the description gets a negative Y.
-        GetTextMis()
         _xrCell.LocationF = New PointF(_xrCell.LocationF.X, neighborCellHeightReportUnits / 2 - _xrCell.SizeF.Height / 2)
     End Sub
     Private Sub XrTableCell24_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell24.BeforePrint
