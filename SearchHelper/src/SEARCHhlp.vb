@@ -142,6 +142,7 @@ Public Class SEARCHhlp
         Dim vf() As String
         Dim x As Integer = 0
 
+        pDsFilter = ""
         For x = 0 To pFormPanel.Length - 1
             For Each vt In pFormPanel(x).Controls
                 If vt.GetType().ToString() = "System.Windows.Forms.Label" Then

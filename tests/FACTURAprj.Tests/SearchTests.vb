@@ -46,4 +46,13 @@ Public Class SearchTests
         Assert.Equal(filter, applied)
         Assert.Equal(shown, list)
     End Sub
+
+    ' The filter of a search reads the same each time it is asked for.
+    <Fact>
+    Public Sub Search_filter_reads_the_same_when_asked_again()
+        Dim panel As New Panel, sh As New SearchHelper.SEARCHhlp
+        panel.Controls.Add(New DevExpress.XtraEditors.TextEdit With {.Tag = "T#DescrOp", .Text = "Incasso"})
+        sh(0) = panel
+        Assert.Equal({"[DescrOp] = 'Incasso'", "[DescrOp] = 'Incasso'"}, {sh.DsFilter, sh.DsFilter})
+    End Sub
 End Class
