@@ -95,10 +95,10 @@ Public Class InvoiceTests
         Assert.Equal(String.Format(expected, Y), nr)
     End Sub
 
-    ' A credit note of 100 + 22 % VAT on invoice 1 (instalments of 100: the first paid, two open) is
-    ' credited on the open ones from the first: 100 and 22, its line showing the VAT rate; its line
-    ' opened and confirmed and its notes edited, saved again it keeps its sign and one payment row;
-    ' deleting the note gives the credit back.
+    ' A credit note of 100 + 22 % VAT on invoice 1 (instalments of 100: the first paid, two open; its
+    ' client chosen, cleared and chosen again) is credited on the open ones from the first: 100 and
+    ' 22, its line showing the VAT rate; its line opened and confirmed and its notes edited, saved
+    ' again it keeps its sign and one payment row; deleting the note gives the credit back.
     <Fact>
     Public Sub Note_di_credito_adjust_and_restore_the_payments_of_the_invoice()
         Setup(contatori:=", ContFatt) VALUES (@p0, 1, 1")
@@ -110,7 +110,7 @@ Public Class InvoiceTests
         Ui.Run(Ui.OnForm(Of MainFRM)(Sub(m) Ui.Tile(m, "TileItem3")),
                Ui.OnForm(Of NotaCredFRM)(Sub(f)
                                              Ui.Bar(f, "BarMng", "BtnNew")
-                                             Ui.Edit(f, "DataDocDateEdit", New Date(Y, 1, 20), "RifClienteLookUpEdit", 1, "RifNotaLookUpEdit", "1 del 10/01/" & Y)
+                                             Ui.Edit(f, "DataDocDateEdit", New Date(Y, 1, 20), "RifClienteLookUpEdit", 1, "RifClienteLookUpEdit", Nothing, "RifClienteLookUpEdit", 1, "RifNotaLookUpEdit", "1 del 10/01/" & Y)
                                              Ui.Bar(f, "BarMng3", "BtnNewItem")
                                          End Sub),
                Ui.OnForm(Of DocDetailsFRM)(Sub(d)

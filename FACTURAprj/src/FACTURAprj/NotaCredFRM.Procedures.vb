@@ -126,7 +126,7 @@ Partial Public Class NotaCredFRM
 
     Private Sub GetFattureCliente()
         ' With no client chosen, the invoice reference picker is disabled.
-        If Not IsDBNull(RifClienteLookUpEdit.EditValue) Then
+        If Not IsNothing(RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifClienteLookUpEdit.EditValue)) Then
             Dim IdCliente As Integer
             Dim CliRow As DataRowView = CType(RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifClienteLookUpEdit.EditValue), DataRowView)
             IdCliente = CInt(CliRow("IDCliente"))
