@@ -55,11 +55,9 @@ namespace Factura
             AsientoNuevo.NuevoMovimiento(CuentaInterfaz("Cuenta_efectivo"), "", tbComentario.Text, 0, Convert.ToDecimal(tbMonto.Text));
 
             // The entry is saved before the withdrawal row so its number can go into
-            // Asiento_numero. If the database block below fails, this entry stays saved.
+            // Asiento_numero. If the database block below fails, this entry is deleted again.
             string AsientoNumero = AsientoNuevo.guardarAsiento("NUEVO");
 
-            // This stays "0" if the database block fails, and the e-mail and receipt then use
-            // withdrawal number 0.
             object SigRetiro = "0";
 
             try
@@ -99,6 +97,10 @@ namespace Factura
             catch
             {
                 System.Windows.Forms.MessageBox.Show("Hubo un error al acceder a la base de datos, puede que el retiro no se haya guardado correctamente, favor informar al administrador del sistema!");
+                // guardarAsiento gives "0" when it saved nothing. No e-mail or receipt goes out
+                // for a withdrawal that was not recorded.
+                if (AsientoNumero != "0") AsientoNuevo.EliminarAsiento(Convert.ToInt32(AsientoNumero));
+                return;
             }
 
             string Mensaje;
@@ -110,7 +112,7 @@ namespace Factura
             //Envia correo
 
             EnviarMsg enviamensajes = new EnviarMsg();
-            // The subject carries the number read from NumFact, or 0 if that step failed.
+            // The subject carries the number read from NumFact.
             enviamensajes.Enviar("notificaciones@tienda.example", "Notificación de retiro de caja No. " + SigRetiro.ToString(), Mensaje, "", "", true);
 
             // Impimir ticket
