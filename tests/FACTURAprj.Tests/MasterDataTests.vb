@@ -106,6 +106,7 @@ Public Class MasterDataTests
 
     ' Codes worked out by hand: consonants, vowels, X; the name's 1st, 3rd and 4th consonant when it has
     ' more than three; month letter; day + 40 for women; town or state code; check letter over odd/even places.
+    ' A birth date changed afterwards clears the code.
     <Theory>
     <InlineData("Rossi", "Mario", "1980-01-01", "M", 0, "058091", "RSSMRA80A01H501U")>
     <InlineData("D'Angelo", "Luca", "1990-12-10", "M", 0, "015146", "DNGLCU90T10F205B")>
@@ -120,11 +121,13 @@ Public Class MasterDataTests
                                                     "SexRadioGroup", sesso, "StatoNasc", CShort(estero), If(estero = 0, "LookUpEdit1", "LookUpEdit2"), luogo)
                                             Ui.Press(f, "btnCfis")
                                             cf = Ui.Ctl(Of TextEdit)(f, "CodFisText").EditValue
+                                            Ui.Edit(f, "BrthDate", Date.Today)
+                                            cf &= "/" & Ui.Ctl(Of TextEdit)(f, "CodFisText").Text
                                             Ui.Bar(f, "BarMng", "BtnUndo")
                                             f.Close()
                                         End Sub),
                Ui.OnForm(Of MainFRM)(Sub(m) m.Close()))
-        Assert.Equal(expected, cf)
+        Assert.Equal(expected & "/", cf)
     End Sub
 
     ' Browsing (Bianchi found by typing "bi" in the list), editing, a warning and a delete leave every client's
