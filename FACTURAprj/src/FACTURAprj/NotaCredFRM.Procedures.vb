@@ -126,9 +126,9 @@ Partial Public Class NotaCredFRM
 
     Private Sub GetFattureCliente()
         ' With no client chosen, the invoice reference picker is disabled.
-        If Not IsNothing(RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifClienteLookUpEdit.EditValue)) Then
+        Dim CliRow As DataRowView = CType(RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifClienteLookUpEdit.EditValue), DataRowView)
+        If CliRow IsNot Nothing Then
             Dim IdCliente As Integer
-            Dim CliRow As DataRowView = CType(RifClienteLookUpEdit.Properties.GetDataSourceRowByKeyValue(RifClienteLookUpEdit.EditValue), DataRowView)
             IdCliente = CInt(CliRow("IDCliente"))
             FattCliTableAdapter.Fill(Me.FattCliDS.FattCli, IdCliente)
             RifNotaLookUpEdit.Enabled = True
